@@ -1,0 +1,383 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPurchaseReturnAddSelectPurchase
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPurchaseReturnAddSelectPurchase))
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel
+        Me.txtItemType = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel
+        Me.txtManufacturer = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
+        Me.txtItemNo = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel
+        Me.txtItemName = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStrip4 = New System.Windows.Forms.ToolStrip
+        Me.btnClose = New System.Windows.Forms.ToolStripButton
+        Me.btnSelect = New System.Windows.Forms.ToolStripButton
+        Me.dgrdItems = New System.Windows.Forms.DataGridView
+        Me.PurchaseNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PurchaseDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PeriodDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.VendorDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.VendorNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AmountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TaxDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AdditionalTaxDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DiscountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.TotalAmountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PurchaseBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PharmacyPro12DataSet = New BrabeDex.PharmacyPro12DataSet
+        Me.PurchaseTableAdapter = New BrabeDex.PharmacyPro12DataSetTableAdapters.PurchaseTableAdapter
+        Me.ToolStrip1.SuspendLayout()
+        Me.ToolStrip3.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.ToolStrip4.SuspendLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PurchaseBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel3, Me.ToolStripButton1})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(515, 37)
+        Me.ToolStrip1.TabIndex = 8
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'ToolStripLabel3
+        '
+        Me.ToolStripLabel3.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripLabel3.Name = "ToolStripLabel3"
+        Me.ToolStripLabel3.Size = New System.Drawing.Size(137, 34)
+        Me.ToolStripLabel3.Text = "Select Purchase"
+        '
+        'ToolStripButton1
+        '
+        Me.ToolStripButton1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripButton1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripButton1.ForeColor = System.Drawing.Color.White
+        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
+        Me.ToolStripButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton1.Name = "ToolStripButton1"
+        Me.ToolStripButton1.Size = New System.Drawing.Size(113, 34)
+        Me.ToolStripButton1.Text = "&Add New"
+        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStrip3
+        '
+        Me.ToolStrip3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel2, Me.txtItemType, Me.ToolStripSeparator2, Me.ToolStripLabel5, Me.txtManufacturer})
+        Me.ToolStrip3.Location = New System.Drawing.Point(0, 62)
+        Me.ToolStrip3.Name = "ToolStrip3"
+        Me.ToolStrip3.Size = New System.Drawing.Size(515, 25)
+        Me.ToolStrip3.TabIndex = 13
+        Me.ToolStrip3.Text = "ToolStrip3"
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Size = New System.Drawing.Size(106, 22)
+        Me.ToolStripLabel2.Text = "Purchase Month :"
+        '
+        'txtItemType
+        '
+        Me.txtItemType.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemType.Name = "txtItemType"
+        Me.txtItemType.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripLabel5
+        '
+        Me.ToolStripLabel5.Name = "ToolStripLabel5"
+        Me.ToolStripLabel5.Size = New System.Drawing.Size(98, 22)
+        Me.ToolStripLabel5.Text = "Vendor Name : "
+        '
+        'txtManufacturer
+        '
+        Me.txtManufacturer.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtManufacturer.Name = "txtManufacturer"
+        Me.txtManufacturer.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1, Me.txtItemNo, Me.ToolStripSeparator1, Me.ToolStripLabel4, Me.txtItemName})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 37)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(515, 25)
+        Me.ToolStrip2.TabIndex = 12
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(87, 22)
+        Me.ToolStripLabel1.Text = "Purchase No :"
+        '
+        'txtItemNo
+        '
+        Me.txtItemNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemNo.Name = "txtItemNo"
+        Me.txtItemNo.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripLabel4
+        '
+        Me.ToolStripLabel4.Name = "ToolStripLabel4"
+        Me.ToolStripLabel4.Size = New System.Drawing.Size(99, 22)
+        Me.ToolStripLabel4.Text = "Purchase Date :"
+        '
+        'txtItemName
+        '
+        Me.txtItemName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtItemName.Name = "txtItemName"
+        Me.txtItemName.Size = New System.Drawing.Size(100, 25)
+        '
+        'ToolStrip4
+        '
+        Me.ToolStrip4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.ToolStrip4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnClose, Me.btnSelect})
+        Me.ToolStrip4.Location = New System.Drawing.Point(0, 446)
+        Me.ToolStrip4.Name = "ToolStrip4"
+        Me.ToolStrip4.Size = New System.Drawing.Size(515, 37)
+        Me.ToolStrip4.TabIndex = 14
+        Me.ToolStrip4.Text = "ToolStrip4"
+        '
+        'btnClose
+        '
+        Me.btnClose.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnClose.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.Image = CType(resources.GetObject("btnClose.Image"), System.Drawing.Image)
+        Me.btnClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(113, 34)
+        Me.btnClose.Text = "&Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'btnSelect
+        '
+        Me.btnSelect.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnSelect.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSelect.ForeColor = System.Drawing.Color.White
+        Me.btnSelect.Image = CType(resources.GetObject("btnSelect.Image"), System.Drawing.Image)
+        Me.btnSelect.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnSelect.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnSelect.Name = "btnSelect"
+        Me.btnSelect.Size = New System.Drawing.Size(113, 34)
+        Me.btnSelect.Text = "&Select"
+        Me.btnSelect.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AllowUserToDeleteRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.PurchaseNoDataGridViewTextBoxColumn, Me.PurchaseDateDataGridViewTextBoxColumn, Me.PeriodDataGridViewTextBoxColumn, Me.VendorDataGridViewTextBoxColumn, Me.VendorNameDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.AmountDataGridViewTextBoxColumn, Me.TaxDataGridViewTextBoxColumn, Me.AdditionalTaxDataGridViewTextBoxColumn, Me.DiscountDataGridViewTextBoxColumn, Me.TotalAmountDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.PurchaseBindingSource
+        Me.dgrdItems.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdItems.Location = New System.Drawing.Point(0, 87)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        Me.dgrdItems.Size = New System.Drawing.Size(515, 359)
+        Me.dgrdItems.TabIndex = 15
+        '
+        'PurchaseNoDataGridViewTextBoxColumn
+        '
+        Me.PurchaseNoDataGridViewTextBoxColumn.DataPropertyName = "PurchaseNo"
+        Me.PurchaseNoDataGridViewTextBoxColumn.HeaderText = "PurchaseNo"
+        Me.PurchaseNoDataGridViewTextBoxColumn.Name = "PurchaseNoDataGridViewTextBoxColumn"
+        Me.PurchaseNoDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'PurchaseDateDataGridViewTextBoxColumn
+        '
+        Me.PurchaseDateDataGridViewTextBoxColumn.DataPropertyName = "PurchaseDate"
+        Me.PurchaseDateDataGridViewTextBoxColumn.HeaderText = "PurchaseDate"
+        Me.PurchaseDateDataGridViewTextBoxColumn.Name = "PurchaseDateDataGridViewTextBoxColumn"
+        Me.PurchaseDateDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'PeriodDataGridViewTextBoxColumn
+        '
+        Me.PeriodDataGridViewTextBoxColumn.DataPropertyName = "Period"
+        Me.PeriodDataGridViewTextBoxColumn.HeaderText = "Period"
+        Me.PeriodDataGridViewTextBoxColumn.Name = "PeriodDataGridViewTextBoxColumn"
+        Me.PeriodDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'VendorDataGridViewTextBoxColumn
+        '
+        Me.VendorDataGridViewTextBoxColumn.DataPropertyName = "Vendor"
+        Me.VendorDataGridViewTextBoxColumn.HeaderText = "Vendor"
+        Me.VendorDataGridViewTextBoxColumn.Name = "VendorDataGridViewTextBoxColumn"
+        Me.VendorDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'VendorNameDataGridViewTextBoxColumn
+        '
+        Me.VendorNameDataGridViewTextBoxColumn.DataPropertyName = "VendorName"
+        Me.VendorNameDataGridViewTextBoxColumn.HeaderText = "VendorName"
+        Me.VendorNameDataGridViewTextBoxColumn.Name = "VendorNameDataGridViewTextBoxColumn"
+        Me.VendorNameDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AddressDataGridViewTextBoxColumn
+        '
+        Me.AddressDataGridViewTextBoxColumn.DataPropertyName = "Address"
+        Me.AddressDataGridViewTextBoxColumn.HeaderText = "Address"
+        Me.AddressDataGridViewTextBoxColumn.Name = "AddressDataGridViewTextBoxColumn"
+        Me.AddressDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AmountDataGridViewTextBoxColumn
+        '
+        Me.AmountDataGridViewTextBoxColumn.DataPropertyName = "Amount"
+        Me.AmountDataGridViewTextBoxColumn.HeaderText = "Amount"
+        Me.AmountDataGridViewTextBoxColumn.Name = "AmountDataGridViewTextBoxColumn"
+        Me.AmountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'TaxDataGridViewTextBoxColumn
+        '
+        Me.TaxDataGridViewTextBoxColumn.DataPropertyName = "Tax"
+        Me.TaxDataGridViewTextBoxColumn.HeaderText = "Tax"
+        Me.TaxDataGridViewTextBoxColumn.Name = "TaxDataGridViewTextBoxColumn"
+        Me.TaxDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'AdditionalTaxDataGridViewTextBoxColumn
+        '
+        Me.AdditionalTaxDataGridViewTextBoxColumn.DataPropertyName = "AdditionalTax"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.HeaderText = "AdditionalTax"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.Name = "AdditionalTaxDataGridViewTextBoxColumn"
+        Me.AdditionalTaxDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'DiscountDataGridViewTextBoxColumn
+        '
+        Me.DiscountDataGridViewTextBoxColumn.DataPropertyName = "Discount"
+        Me.DiscountDataGridViewTextBoxColumn.HeaderText = "Discount"
+        Me.DiscountDataGridViewTextBoxColumn.Name = "DiscountDataGridViewTextBoxColumn"
+        Me.DiscountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'TotalAmountDataGridViewTextBoxColumn
+        '
+        Me.TotalAmountDataGridViewTextBoxColumn.DataPropertyName = "TotalAmount"
+        Me.TotalAmountDataGridViewTextBoxColumn.HeaderText = "TotalAmount"
+        Me.TotalAmountDataGridViewTextBoxColumn.Name = "TotalAmountDataGridViewTextBoxColumn"
+        Me.TotalAmountDataGridViewTextBoxColumn.ReadOnly = True
+        '
+        'PurchaseBindingSource
+        '
+        Me.PurchaseBindingSource.DataMember = "Purchase"
+        Me.PurchaseBindingSource.DataSource = Me.PharmacyPro12DataSet
+        '
+        'PharmacyPro12DataSet
+        '
+        Me.PharmacyPro12DataSet.DataSetName = "PharmacyPro12DataSet"
+        Me.PharmacyPro12DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'PurchaseTableAdapter
+        '
+        Me.PurchaseTableAdapter.ClearBeforeFill = True
+        '
+        'frmPurchaseReturnAddSelectPurchase
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(515, 483)
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.ToolStrip4)
+        Me.Controls.Add(Me.ToolStrip3)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.Name = "frmPurchaseReturnAddSelectPurchase"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Select Purchase"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ToolStrip3.ResumeLayout(False)
+        Me.ToolStrip3.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.ToolStrip4.ResumeLayout(False)
+        Me.ToolStrip4.PerformLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PurchaseBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemType As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel5 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtManufacturer As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemNo As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtItemName As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSelect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents PharmacyPro12DataSet As BrabeDex.PharmacyPro12DataSet
+    Friend WithEvents PurchaseBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PurchaseTableAdapter As BrabeDex.PharmacyPro12DataSetTableAdapters.PurchaseTableAdapter
+    Friend WithEvents PurchaseNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PurchaseDateDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PeriodDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VendorDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents VendorNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AddressDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TaxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AdditionalTaxDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DiscountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TotalAmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -1,0 +1,595 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmSalesInvoiceEdit
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.txtTax = New System.Windows.Forms.TextBox()
+        Me.lblTax = New System.Windows.Forms.Label()
+        Me.txtAdditionalTax = New System.Windows.Forms.TextBox()
+        Me.lblAdditionalTax = New System.Windows.Forms.Label()
+        Me.txtTotalAmount = New System.Windows.Forms.TextBox()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.txtDiscount = New System.Windows.Forms.TextBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.txtAmount = New System.Windows.Forms.TextBox()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.btnClose = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.btnSelectVendor = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
+        Me.dgrdItems = New System.Windows.Forms.DataGridView()
+        Me.dtpMonth = New System.Windows.Forms.DateTimePicker()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtAddress = New System.Windows.Forms.TextBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.txtVendorName = New System.Windows.Forms.TextBox()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.txtVendorNo = New System.Windows.Forms.TextBox()
+        Me.dtpDate = New System.Windows.Forms.DateTimePicker()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.txtPurchaseInvoiceNo = New System.Windows.Forms.TextBox()
+        Me.txtChangeReturn = New System.Windows.Forms.TextBox()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.txtAmountReceived = New System.Windows.Forms.TextBox()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.PharmacyPro12DataSet = New BrabeDex.PharmacyPro12DataSet()
+        Me.SalesItemBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SalesItemTableAdapter = New BrabeDex.PharmacyPro12DataSetTableAdapters.SalesItemTableAdapter()
+        Me.ItemSalesNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ItemNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ManufacturerNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MedicineNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.BatchNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QtyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PriceDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ItemAmountDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SalesItemBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'txtTax
+        '
+        Me.txtTax.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTax.Location = New System.Drawing.Point(551, 364)
+        Me.txtTax.Multiline = True
+        Me.txtTax.Name = "txtTax"
+        Me.txtTax.Size = New System.Drawing.Size(128, 21)
+        Me.txtTax.TabIndex = 1027
+        Me.txtTax.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblTax
+        '
+        Me.lblTax.AutoSize = True
+        Me.lblTax.BackColor = System.Drawing.Color.Transparent
+        Me.lblTax.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTax.Location = New System.Drawing.Point(506, 367)
+        Me.lblTax.Name = "lblTax"
+        Me.lblTax.Size = New System.Drawing.Size(39, 13)
+        Me.lblTax.TabIndex = 1028
+        Me.lblTax.Text = "Tax :"
+        Me.lblTax.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtAdditionalTax
+        '
+        Me.txtAdditionalTax.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAdditionalTax.Location = New System.Drawing.Point(551, 391)
+        Me.txtAdditionalTax.Multiline = True
+        Me.txtAdditionalTax.Name = "txtAdditionalTax"
+        Me.txtAdditionalTax.Size = New System.Drawing.Size(128, 21)
+        Me.txtAdditionalTax.TabIndex = 1025
+        Me.txtAdditionalTax.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblAdditionalTax
+        '
+        Me.lblAdditionalTax.AutoSize = True
+        Me.lblAdditionalTax.BackColor = System.Drawing.Color.Transparent
+        Me.lblAdditionalTax.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblAdditionalTax.Location = New System.Drawing.Point(436, 394)
+        Me.lblAdditionalTax.Name = "lblAdditionalTax"
+        Me.lblAdditionalTax.Size = New System.Drawing.Size(109, 13)
+        Me.lblAdditionalTax.TabIndex = 1026
+        Me.lblAdditionalTax.Text = "Additional Tax :"
+        Me.lblAdditionalTax.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTotalAmount
+        '
+        Me.txtTotalAmount.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTotalAmount.Location = New System.Drawing.Point(551, 445)
+        Me.txtTotalAmount.Multiline = True
+        Me.txtTotalAmount.Name = "txtTotalAmount"
+        Me.txtTotalAmount.Size = New System.Drawing.Size(128, 21)
+        Me.txtTotalAmount.TabIndex = 1023
+        Me.txtTotalAmount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.BackColor = System.Drawing.Color.Transparent
+        Me.Label16.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.Location = New System.Drawing.Point(443, 448)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(102, 13)
+        Me.Label16.TabIndex = 1024
+        Me.Label16.Text = "Total Amount :"
+        '
+        'txtDiscount
+        '
+        Me.txtDiscount.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDiscount.Location = New System.Drawing.Point(551, 418)
+        Me.txtDiscount.Multiline = True
+        Me.txtDiscount.Name = "txtDiscount"
+        Me.txtDiscount.Size = New System.Drawing.Size(128, 21)
+        Me.txtDiscount.TabIndex = 1021
+        Me.txtDiscount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.BackColor = System.Drawing.Color.Transparent
+        Me.Label17.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.Location = New System.Drawing.Point(474, 421)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(71, 13)
+        Me.Label17.TabIndex = 1022
+        Me.Label17.Text = "Discount :"
+        '
+        'txtAmount
+        '
+        Me.txtAmount.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmount.Location = New System.Drawing.Point(551, 337)
+        Me.txtAmount.Multiline = True
+        Me.txtAmount.Name = "txtAmount"
+        Me.txtAmount.Size = New System.Drawing.Size(128, 21)
+        Me.txtAmount.TabIndex = 1019
+        Me.txtAmount.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.BackColor = System.Drawing.Color.Transparent
+        Me.Label18.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.Location = New System.Drawing.Point(480, 340)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(65, 13)
+        Me.Label18.TabIndex = 1020
+        Me.Label18.Text = "Amount :"
+        '
+        'btnClose
+        '
+        Me.btnClose.AnimationOpacityChange = 0.1R
+        Me.btnClose.BackColor = System.Drawing.Color.Transparent
+        Me.btnClose.ButtonText = "Close"
+        Me.btnClose.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.ClickedColors_2 = System.Drawing.Color.Blue
+        Me.btnClose.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnClose.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnClose.ControlOpacity = 255
+        Me.btnClose.CornerRadius = 8
+        Me.btnClose.DrawHoverOverIcon = False
+        Me.btnClose.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.GlowColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.Icon = Nothing
+        Me.btnClose.IsAnimated = True
+        Me.btnClose.Location = New System.Drawing.Point(598, 488)
+        Me.btnClose.MaximumGlowOpacity = 0.8R
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnClose.NormalColors_2 = System.Drawing.Color.Blue
+        Me.btnClose.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnClose.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnClose.Size = New System.Drawing.Size(94, 33)
+        Me.btnClose.StartMenuIndex = 0
+        Me.btnClose.TabIndex = 1011
+        Me.btnClose.TextCentered = True
+        Me.btnClose.TextDistanceFromBorder = 5
+        Me.btnClose.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.TextNext_IconPrevious
+        '
+        'btnSelectVendor
+        '
+        Me.btnSelectVendor.AnimationOpacityChange = 0.1R
+        Me.btnSelectVendor.BackColor = System.Drawing.Color.Transparent
+        Me.btnSelectVendor.ButtonText = "..."
+        Me.btnSelectVendor.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectVendor.ClickedColors_2 = System.Drawing.Color.Blue
+        Me.btnSelectVendor.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSelectVendor.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSelectVendor.ControlOpacity = 255
+        Me.btnSelectVendor.CornerRadius = 8
+        Me.btnSelectVendor.DrawHoverOverIcon = False
+        Me.btnSelectVendor.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSelectVendor.ForeColor = System.Drawing.Color.White
+        Me.btnSelectVendor.GlowColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectVendor.Icon = Nothing
+        Me.btnSelectVendor.IsAnimated = True
+        Me.btnSelectVendor.Location = New System.Drawing.Point(419, 108)
+        Me.btnSelectVendor.MaximumGlowOpacity = 0.8R
+        Me.btnSelectVendor.Name = "btnSelectVendor"
+        Me.btnSelectVendor.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSelectVendor.NormalColors_2 = System.Drawing.Color.Blue
+        Me.btnSelectVendor.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSelectVendor.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSelectVendor.Size = New System.Drawing.Size(28, 21)
+        Me.btnSelectVendor.StartMenuIndex = 0
+        Me.btnSelectVendor.TabIndex = 1010
+        Me.btnSelectVendor.TextCentered = True
+        Me.btnSelectVendor.TextDistanceFromBorder = 5
+        Me.btnSelectVendor.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.TextNext_IconPrevious
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        Me.dgrdItems.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
+        Me.dgrdItems.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemSalesNoDataGridViewTextBoxColumn, Me.ItemNoDataGridViewTextBoxColumn, Me.ManufacturerNameDataGridViewTextBoxColumn, Me.MedicineNameDataGridViewTextBoxColumn, Me.BatchNoDataGridViewTextBoxColumn, Me.QtyDataGridViewTextBoxColumn, Me.PriceDataGridViewTextBoxColumn, Me.ItemAmountDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.SalesItemBindingSource
+        Me.dgrdItems.Location = New System.Drawing.Point(170, 198)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        Me.dgrdItems.Size = New System.Drawing.Size(533, 133)
+        Me.dgrdItems.StandardTab = True
+        Me.dgrdItems.TabIndex = 1002
+        '
+        'dtpMonth
+        '
+        Me.dtpMonth.CustomFormat = "yyyy/MMMM"
+        Me.dtpMonth.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpMonth.Location = New System.Drawing.Point(530, 101)
+        Me.dtpMonth.Name = "dtpMonth"
+        Me.dtpMonth.Size = New System.Drawing.Size(143, 21)
+        Me.dtpMonth.TabIndex = 998
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.BackColor = System.Drawing.Color.Transparent
+        Me.Label6.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label6.Location = New System.Drawing.Point(470, 103)
+        Me.Label6.Name = "Label6"
+        Me.Label6.Size = New System.Drawing.Size(54, 13)
+        Me.Label6.TabIndex = 999
+        Me.Label6.Text = "Month :"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.BackColor = System.Drawing.Color.Transparent
+        Me.Label5.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label5.Location = New System.Drawing.Point(177, 165)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(101, 13)
+        Me.Label5.TabIndex = 997
+        Me.Label5.Text = "Address/City :"
+        '
+        'txtAddress
+        '
+        Me.txtAddress.Location = New System.Drawing.Point(286, 162)
+        Me.txtAddress.Name = "txtAddress"
+        Me.txtAddress.Size = New System.Drawing.Size(335, 21)
+        Me.txtAddress.TabIndex = 996
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.BackColor = System.Drawing.Color.Transparent
+        Me.Label4.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label4.Location = New System.Drawing.Point(160, 138)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(118, 13)
+        Me.Label4.TabIndex = 995
+        Me.Label4.Text = "Customer Name :"
+        '
+        'txtVendorName
+        '
+        Me.txtVendorName.Location = New System.Drawing.Point(286, 135)
+        Me.txtVendorName.Name = "txtVendorName"
+        Me.txtVendorName.Size = New System.Drawing.Size(296, 21)
+        Me.txtVendorName.TabIndex = 994
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.BackColor = System.Drawing.Color.Transparent
+        Me.Label3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(180, 112)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(98, 13)
+        Me.Label3.TabIndex = 993
+        Me.Label3.Text = "Customer No :"
+        '
+        'txtVendorNo
+        '
+        Me.txtVendorNo.Location = New System.Drawing.Point(286, 108)
+        Me.txtVendorNo.Name = "txtVendorNo"
+        Me.txtVendorNo.Size = New System.Drawing.Size(127, 21)
+        Me.txtVendorNo.TabIndex = 992
+        '
+        'dtpDate
+        '
+        Me.dtpDate.CustomFormat = "yyyy/MM/dd"
+        Me.dtpDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
+        Me.dtpDate.Location = New System.Drawing.Point(530, 74)
+        Me.dtpDate.Name = "dtpDate"
+        Me.dtpDate.Size = New System.Drawing.Size(143, 21)
+        Me.dtpDate.TabIndex = 988
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.BackColor = System.Drawing.Color.Transparent
+        Me.Label2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(479, 77)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(45, 13)
+        Me.Label2.TabIndex = 991
+        Me.Label2.Text = "Date :"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.BackColor = System.Drawing.Color.Transparent
+        Me.Label1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(193, 77)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(85, 13)
+        Me.Label1.TabIndex = 990
+        Me.Label1.Text = "Invoice No :"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.BackColor = System.Drawing.Color.Transparent
+        Me.Label9.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.Location = New System.Drawing.Point(176, 30)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(172, 18)
+        Me.Label9.TabIndex = 989
+        Me.Label9.Text = "Sale Invoice Details"
+        '
+        'txtPurchaseInvoiceNo
+        '
+        Me.txtPurchaseInvoiceNo.Location = New System.Drawing.Point(286, 74)
+        Me.txtPurchaseInvoiceNo.Name = "txtPurchaseInvoiceNo"
+        Me.txtPurchaseInvoiceNo.Size = New System.Drawing.Size(127, 21)
+        Me.txtPurchaseInvoiceNo.TabIndex = 987
+        '
+        'txtChangeReturn
+        '
+        Me.txtChangeReturn.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtChangeReturn.Location = New System.Drawing.Point(301, 364)
+        Me.txtChangeReturn.Multiline = True
+        Me.txtChangeReturn.Name = "txtChangeReturn"
+        Me.txtChangeReturn.Size = New System.Drawing.Size(128, 21)
+        Me.txtChangeReturn.TabIndex = 1031
+        Me.txtChangeReturn.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.BackColor = System.Drawing.Color.Transparent
+        Me.Label19.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.Location = New System.Drawing.Point(185, 367)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(110, 13)
+        Me.Label19.TabIndex = 1032
+        Me.Label19.Text = "Change Return :"
+        '
+        'txtAmountReceived
+        '
+        Me.txtAmountReceived.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtAmountReceived.Location = New System.Drawing.Point(301, 337)
+        Me.txtAmountReceived.Multiline = True
+        Me.txtAmountReceived.Name = "txtAmountReceived"
+        Me.txtAmountReceived.Size = New System.Drawing.Size(128, 21)
+        Me.txtAmountReceived.TabIndex = 1029
+        Me.txtAmountReceived.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.BackColor = System.Drawing.Color.Transparent
+        Me.Label20.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.Location = New System.Drawing.Point(167, 340)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(128, 13)
+        Me.Label20.TabIndex = 1030
+        Me.Label20.Text = "Amount Received :"
+        '
+        'PharmacyPro12DataSet
+        '
+        Me.PharmacyPro12DataSet.DataSetName = "PharmacyPro12DataSet"
+        Me.PharmacyPro12DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'SalesItemBindingSource
+        '
+        Me.SalesItemBindingSource.DataMember = "SalesItem"
+        Me.SalesItemBindingSource.DataSource = Me.PharmacyPro12DataSet
+        '
+        'SalesItemTableAdapter
+        '
+        Me.SalesItemTableAdapter.ClearBeforeFill = True
+        '
+        'ItemSalesNoDataGridViewTextBoxColumn
+        '
+        Me.ItemSalesNoDataGridViewTextBoxColumn.DataPropertyName = "ItemSalesNo"
+        Me.ItemSalesNoDataGridViewTextBoxColumn.HeaderText = "ItemSalesNo"
+        Me.ItemSalesNoDataGridViewTextBoxColumn.Name = "ItemSalesNoDataGridViewTextBoxColumn"
+        Me.ItemSalesNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ItemSalesNoDataGridViewTextBoxColumn.Visible = False
+        Me.ItemSalesNoDataGridViewTextBoxColumn.Width = 105
+        '
+        'ItemNoDataGridViewTextBoxColumn
+        '
+        Me.ItemNoDataGridViewTextBoxColumn.DataPropertyName = "ItemNo"
+        Me.ItemNoDataGridViewTextBoxColumn.HeaderText = "ItemNo"
+        Me.ItemNoDataGridViewTextBoxColumn.Name = "ItemNoDataGridViewTextBoxColumn"
+        Me.ItemNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ItemNoDataGridViewTextBoxColumn.Width = 74
+        '
+        'ManufacturerNameDataGridViewTextBoxColumn
+        '
+        Me.ManufacturerNameDataGridViewTextBoxColumn.DataPropertyName = "ManufacturerName"
+        Me.ManufacturerNameDataGridViewTextBoxColumn.HeaderText = "ManufacturerName"
+        Me.ManufacturerNameDataGridViewTextBoxColumn.Name = "ManufacturerNameDataGridViewTextBoxColumn"
+        Me.ManufacturerNameDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ManufacturerNameDataGridViewTextBoxColumn.Visible = False
+        Me.ManufacturerNameDataGridViewTextBoxColumn.Width = 140
+        '
+        'MedicineNameDataGridViewTextBoxColumn
+        '
+        Me.MedicineNameDataGridViewTextBoxColumn.DataPropertyName = "MedicineName"
+        Me.MedicineNameDataGridViewTextBoxColumn.HeaderText = "MedicineName"
+        Me.MedicineNameDataGridViewTextBoxColumn.Name = "MedicineNameDataGridViewTextBoxColumn"
+        Me.MedicineNameDataGridViewTextBoxColumn.ReadOnly = True
+        Me.MedicineNameDataGridViewTextBoxColumn.Width = 114
+        '
+        'BatchNoDataGridViewTextBoxColumn
+        '
+        Me.BatchNoDataGridViewTextBoxColumn.DataPropertyName = "BatchNo"
+        Me.BatchNoDataGridViewTextBoxColumn.HeaderText = "BatchNo"
+        Me.BatchNoDataGridViewTextBoxColumn.Name = "BatchNoDataGridViewTextBoxColumn"
+        Me.BatchNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.BatchNoDataGridViewTextBoxColumn.Width = 79
+        '
+        'QtyDataGridViewTextBoxColumn
+        '
+        Me.QtyDataGridViewTextBoxColumn.DataPropertyName = "Qty"
+        Me.QtyDataGridViewTextBoxColumn.HeaderText = "Qty"
+        Me.QtyDataGridViewTextBoxColumn.Name = "QtyDataGridViewTextBoxColumn"
+        Me.QtyDataGridViewTextBoxColumn.ReadOnly = True
+        Me.QtyDataGridViewTextBoxColumn.Width = 52
+        '
+        'PriceDataGridViewTextBoxColumn
+        '
+        Me.PriceDataGridViewTextBoxColumn.DataPropertyName = "Price"
+        Me.PriceDataGridViewTextBoxColumn.HeaderText = "Price"
+        Me.PriceDataGridViewTextBoxColumn.Name = "PriceDataGridViewTextBoxColumn"
+        Me.PriceDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PriceDataGridViewTextBoxColumn.Width = 60
+        '
+        'ItemAmountDataGridViewTextBoxColumn
+        '
+        Me.ItemAmountDataGridViewTextBoxColumn.DataPropertyName = "ItemAmount"
+        Me.ItemAmountDataGridViewTextBoxColumn.HeaderText = "ItemAmount"
+        Me.ItemAmountDataGridViewTextBoxColumn.Name = "ItemAmountDataGridViewTextBoxColumn"
+        Me.ItemAmountDataGridViewTextBoxColumn.ReadOnly = True
+        Me.ItemAmountDataGridViewTextBoxColumn.Width = 103
+        '
+        'frmSalesInvoiceEdit
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.Lavender
+        Me.BackgroundImage = My.Resources.Resources.Main1
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ClientSize = New System.Drawing.Size(734, 538)
+        Me.Controls.Add(Me.txtChangeReturn)
+        Me.Controls.Add(Me.Label19)
+        Me.Controls.Add(Me.txtAmountReceived)
+        Me.Controls.Add(Me.Label20)
+        Me.Controls.Add(Me.txtTax)
+        Me.Controls.Add(Me.lblTax)
+        Me.Controls.Add(Me.txtAdditionalTax)
+        Me.Controls.Add(Me.lblAdditionalTax)
+        Me.Controls.Add(Me.txtTotalAmount)
+        Me.Controls.Add(Me.Label16)
+        Me.Controls.Add(Me.txtDiscount)
+        Me.Controls.Add(Me.Label17)
+        Me.Controls.Add(Me.txtAmount)
+        Me.Controls.Add(Me.Label18)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnSelectVendor)
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.dtpMonth)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.txtAddress)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.txtVendorName)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.txtVendorNo)
+        Me.Controls.Add(Me.dtpDate)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.txtPurchaseInvoiceNo)
+        Me.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
+        Me.KeyPreview = True
+        Me.Name = "frmSalesInvoiceEdit"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Sale Invoice Details"
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SalesItemBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents txtTax As System.Windows.Forms.TextBox
+    Friend WithEvents lblTax As System.Windows.Forms.Label
+    Friend WithEvents txtAdditionalTax As System.Windows.Forms.TextBox
+    Friend WithEvents lblAdditionalTax As System.Windows.Forms.Label
+    Friend WithEvents txtTotalAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtDiscount As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtAmount As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents btnClose As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents btnSelectVendor As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents dtpMonth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents txtVendorName As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtVendorNo As System.Windows.Forms.TextBox
+    Friend WithEvents dtpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtPurchaseInvoiceNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtChangeReturn As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtAmountReceived As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents PharmacyPro12DataSet As BrabeDex.PharmacyPro12DataSet
+    Friend WithEvents SalesItemBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SalesItemTableAdapter As BrabeDex.PharmacyPro12DataSetTableAdapters.SalesItemTableAdapter
+    Friend WithEvents ItemSalesNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ManufacturerNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MedicineNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents BatchNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QtyDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PriceDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ItemAmountDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class

@@ -56,7 +56,7 @@ Public Class frmQuickLaunch
         End Try
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim btn As Button
         btn = sender
         ' The caption doubles as the activation state: "Activate Now" opens the activation dialog,
@@ -91,7 +91,7 @@ Public Class frmQuickLaunch
 
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         ' MdiParent is set before Show so the form opens inside frmMain. The default instance is
         ' reused, and Activate brings it to the front if it is already open.
         frmItemsInStock.MdiParent = frmMain
@@ -99,7 +99,7 @@ Public Class frmQuickLaunch
         frmItemsInStock.Activate()
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         frmDamageStock.MdiParent = frmMain
         frmDamageStock.Show()
         frmDamageStock.Activate()
@@ -109,43 +109,43 @@ Public Class frmQuickLaunch
 
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         frmVendors.MdiParent = frmMain
         frmVendors.Show()
         frmVendors.Activate()
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         frmPurchaseInvoice.MdiParent = frmMain
         frmPurchaseInvoice.Show()
         frmPurchaseInvoice.Activate()
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         frmPurchaseReturn.MdiParent = frmMain
         frmPurchaseReturn.Show()
         frmPurchaseReturn.Activate()
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         frmAccountRegister.MdiParent = frmMain
         frmAccountRegister.Show()
         frmAccountRegister.Activate()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         frmPatient.MdiParent = frmMain
         frmPatient.Show()
         frmPatient.Activate()
     End Sub
 
-    Private Sub btnSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSalesInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalesInvoice.Click
         frmSalesInvoice.MdiParent = frmMain
         frmSalesInvoice.Show()
         frmSalesInvoice.Activate()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         frmSalesReturn.MdiParent = frmMain
         frmSalesReturn.Show()
         frmSalesReturn.Activate()

@@ -1,0 +1,3 @@
+Public Class rptAccountMaster
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptAccountRegisterSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptAccountsRegister
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

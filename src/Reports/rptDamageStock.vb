@@ -1,0 +1,3 @@
+Public Class rptDamageStock
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

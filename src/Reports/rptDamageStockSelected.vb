@@ -1,0 +1,3 @@
+Public Class rptDamageStockSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptDoctor
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

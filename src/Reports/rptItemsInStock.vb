@@ -1,0 +1,3 @@
+Public Class rptItemsInStock
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptItemsLabel
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPatients
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPrescriptionAll
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

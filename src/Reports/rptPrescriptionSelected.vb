@@ -1,0 +1,3 @@
+Public Class rptPrescriptionSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseInvoice
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseInvoiceSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

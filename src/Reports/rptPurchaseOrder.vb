@@ -1,0 +1,3 @@
+Public Class rptPurchaseOrder
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptPurchaseOrderSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesInvoice
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesInvoiceSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

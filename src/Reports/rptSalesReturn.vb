@@ -1,0 +1,3 @@
+Public Class rptSalesReturn
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

@@ -1,0 +1,3 @@
+Public Class rptSalesReturnSelected
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

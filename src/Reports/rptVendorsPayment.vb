@@ -1,0 +1,3 @@
+Public Class rptVendorsPayment
+    Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+End Class

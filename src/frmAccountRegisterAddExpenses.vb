@@ -1,0 +1,2 @@
+Public Class frmAccountRegisterAddExpenses
+End Class

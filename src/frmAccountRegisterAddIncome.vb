@@ -1,0 +1,2 @@
+Public Class frmAccountRegisterAddIncome
+End Class

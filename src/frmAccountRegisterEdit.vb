@@ -1,0 +1,2 @@
+Public Class frmAccountRegisterEdit
+End Class

@@ -1,0 +1,2 @@
+Public Class frmAccountsMasterAdd
+End Class

@@ -1,0 +1,2 @@
+Public Class frmAccountsMasterEdit
+End Class

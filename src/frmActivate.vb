@@ -1,0 +1,2 @@
+Public Class frmActivate
+End Class

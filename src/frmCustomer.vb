@@ -1,0 +1,2 @@
+Public Class frmCustomer
+End Class

@@ -1,0 +1,2 @@
+Public Class frmDamageStockAddSelectItem
+End Class

@@ -1,0 +1,2 @@
+Public Class frmItemTypes
+End Class

@@ -1,0 +1,2 @@
+Public Class frmLogin
+End Class

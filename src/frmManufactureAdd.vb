@@ -1,0 +1,2 @@
+Public Class frmManufactureAdd
+End Class

@@ -1,0 +1,2 @@
+Public Class frmManufactureEdit
+End Class

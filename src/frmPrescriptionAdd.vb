@@ -1,0 +1,2 @@
+Public Class frmPrescriptionAdd
+End Class

@@ -1,0 +1,33 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPrescriptionEdit
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.dtpDate = New System.Windows.Forms.DateTimePicker()
+        Me.Controls.Add(Me.dtpDate)
+        Me.dtpMonth = New System.Windows.Forms.DateTimePicker()
+        Me.Controls.Add(Me.dtpMonth)
+        Me.txtAdditionalNotes = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtAdditionalNotes)
+        Me.txtDoctorName = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtDoctorName)
+        Me.txtDoctorNo = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtDoctorNo)
+        Me.txtPatientName = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtPatientName)
+        Me.txtPatientNo = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtPatientNo)
+        Me.txtPrescriptionNo = New System.Windows.Forms.TextBox()
+        Me.Controls.Add(Me.txtPrescriptionNo)
+        Me.Name = "frmPrescriptionEdit"
+    End Sub
+    Friend WithEvents dtpDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpMonth As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtAdditionalNotes As System.Windows.Forms.TextBox
+    Friend WithEvents txtDoctorName As System.Windows.Forms.TextBox
+    Friend WithEvents txtDoctorNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtPatientName As System.Windows.Forms.TextBox
+    Friend WithEvents txtPatientNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrescriptionNo As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPrescriptionEdit
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPurchaseInvoiceAddSelectVendor
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPurchaseOrderAddSelectItem
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPurchaseOrderAddSelectVendor
+End Class

@@ -1,0 +1,2 @@
+Public Class frmPurchaseOrderEdit_AdminSelectVendor
+End Class

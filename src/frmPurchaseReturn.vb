@@ -1,0 +1,2 @@
+Public Class frmPurchaseReturn
+End Class

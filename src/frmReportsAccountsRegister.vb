@@ -1,0 +1,2 @@
+Public Class frmReportsAccountsRegister
+End Class

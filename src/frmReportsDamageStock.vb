@@ -1,0 +1,2 @@
+Public Class frmReportsDamageStock
+End Class

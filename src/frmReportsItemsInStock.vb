@@ -1,0 +1,2 @@
+Public Class frmReportsItemsInStock
+End Class

@@ -1,0 +1,2 @@
+Public Class frmReportsPurchase
+End Class

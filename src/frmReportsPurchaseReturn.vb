@@ -1,0 +1,2 @@
+Public Class frmReportsPurchaseReturn
+End Class

@@ -1,0 +1,2 @@
+Public Class frmReportsSales
+End Class

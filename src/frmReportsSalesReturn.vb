@@ -1,0 +1,2 @@
+Public Class frmReportsSalesReturn
+End Class

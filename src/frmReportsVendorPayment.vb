@@ -1,0 +1,2 @@
+Public Class frmReportsVendorPayment
+End Class

@@ -1,0 +1,3 @@
+Public Class frmReportsViewer
+
+End Class

@@ -1,0 +1,2 @@
+Public Class frmSalesReturnAddSelectItem
+End Class

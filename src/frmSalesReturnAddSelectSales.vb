@@ -1,0 +1,2 @@
+Public Class frmSalesReturnAddSelectSales
+End Class

@@ -1,0 +1,2 @@
+Public Class frmSetupComplete
+End Class

@@ -1,0 +1,2 @@
+Public Class frmStoreInfo
+End Class

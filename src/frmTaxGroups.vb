@@ -1,0 +1,2 @@
+Public Class frmTaxGroups
+End Class

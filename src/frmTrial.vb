@@ -1,0 +1,2 @@
+Public Class frmTrial
+End Class

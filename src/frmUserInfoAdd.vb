@@ -1,0 +1,2 @@
+Public Class frmUserInfoAdd
+End Class

@@ -1,0 +1,2 @@
+Public Class frmUserInfoEdit
+End Class

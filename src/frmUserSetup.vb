@@ -1,0 +1,2 @@
+Public Class frmUserSetup
+End Class

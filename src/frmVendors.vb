@@ -1,0 +1,2 @@
+Public Class frmVendors
+End Class

@@ -1,0 +1,2 @@
+Public Class frmVendorsPaymentAdd
+End Class

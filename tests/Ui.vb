@@ -1,0 +1,156 @@
+Imports System.IO
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one UI thread with a message loop, answers the message boxes they open,
+''' and starts the SQL Server stand-in on a fresh database file for the whole test run.
+''' </summary>
+Public Module Ui
+    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private uiContext As SynchronizationContext
+    Private server As Process
+    Public ReadOnly ConnectionString As String
+
+    Sub New()
+        Dim port As Integer = 14330
+        Dim db As String = Path.Combine(Path.GetTempPath(), "brabedex-test-" & Guid.NewGuid().ToString("N") & ".db")
+        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"), db, port)) With {.UseShellExecute = False})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+        BrabeDex.My.MySettings.Default("BriraVex14ConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString.Replace(",1433;", "," & port & ";")
+        BrabeDex.My.MySettings.Default("TalreTroConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString
+        ConnectionString = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString
+        For i As Integer = 1 To 100
+            Try
+                Using c As New SqlConnection(ConnectionString)
+                    c.Open()
+                End Using
+                Exit For
+            Catch ex As SqlException
+                Thread.Sleep(100)
+            End Try
+        Next
+        Dim ready As New ManualResetEventSlim()
+        Dim t As New Thread(Sub()
+                                Application.EnableVisualStyles()
+                                Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+                                AddHandler timer.Tick, AddressOf AnswerMessageBoxes
+                                timer.Start()
+                                uiContext = New WindowsFormsSynchronizationContext()
+                                SynchronizationContext.SetSynchronizationContext(uiContext)
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        ready.Wait()
+    End Sub
+
+    ''' <summary>Runs an action on the UI thread and waits for it; its exception fails the test.</summary>
+    Public Sub Run(action As Action)
+        Dim err As Exception = Nothing
+        uiContext.Send(Sub()
+                           Try
+                               action()
+                           Catch ex As Exception
+                               err = ex
+                           End Try
+                       End Sub, Nothing)
+        If err IsNot Nothing Then Throw New Exception(err.Message, err)
+    End Sub
+
+    Public Function Run(Of T)(f As Func(Of T)) As T
+        Dim result As T
+        Run(Sub() result = f())
+        Return result
+    End Function
+
+    ''' <summary>Queues the answers for the next message boxes; unqueued ones are answered Yes or OK.</summary>
+    Public Sub Answer(ParamArray results As DialogResult())
+        SyncLock Answers
+            For Each r In results
+                Answers.Enqueue(r)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
+            Dim wanted As DialogResult = DialogResult.None
+            SyncLock Answers
+                If Answers.Count > 0 Then wanted = Answers.Dequeue()
+            End SyncLock
+            SyncLock Messages
+                Messages.Add(MessageText(f))
+            End SyncLock
+            Dim buttons = AllControls(f).OfType(Of Button)().ToList()
+            Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted)
+            If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+            If b Is Nothing Then b = buttons.First()
+            b.PerformClick()
+        Next
+    End Sub
+
+    Private Function MessageText(f As Form) As String
+        For Each fi In f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            If fi.FieldType Is GetType(String) AndAlso fi.Name.ToLower().Contains("text") Then Return CStr(fi.GetValue(f))
+        Next
+        Return f.Text
+    End Function
+
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>The last message box text seen, then forgets the list.</summary>
+    Public Function TakeMessages() As List(Of String)
+        SyncLock Messages
+            Dim l As New List(Of String)(Messages)
+            Messages.Clear()
+            Return l
+        End SyncLock
+    End Function
+
+    ''' <summary>Lets the UI thread work for a while (timers, modal loops).</summary>
+    Public Sub Pump(Optional ms As Integer = 300)
+        Thread.Sleep(ms)
+        Run(Sub() Application.DoEvents())
+    End Sub
+End Module
+
+''' <summary>Reads and writes the test database directly.</summary>
+Public Module Db
+    Public Function Query(sql As String, ParamArray args As Object()) As DataTable
+        Using c As New SqlConnection(Ui.ConnectionString)
+            Dim da As New SqlDataAdapter(sql, c)
+            For i As Integer = 0 To args.Length - 1
+                da.SelectCommand.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            Dim dt As New DataTable
+            da.Fill(dt)
+            Return dt
+        End Using
+    End Function
+
+    Public Sub Exec(sql As String, ParamArray args As Object())
+        Using c As New SqlConnection(Ui.ConnectionString)
+            c.Open()
+            Dim cmd As New SqlCommand(sql, c)
+            For i As Integer = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Public Sub Clear(ParamArray tables As String())
+        For Each t In tables
+            Exec("Delete From " & t)
+        Next
+    End Sub
+End Module

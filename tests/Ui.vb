@@ -16,9 +16,10 @@ Public Module Ui
     Public ReadOnly ConnectionString As String
 
     Sub New()
-        Dim port As Integer = 14330
+        Dim port As Integer = CInt(If(Environment.GetEnvironmentVariable("BRABEDEX_TEST_PORT"), "14330"))
+        Dim exe As String = If(Environment.GetEnvironmentVariable("BRABEDEX_SQLSERVER"), Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"))
         Dim db As String = Path.Combine(Path.GetTempPath(), "brabedex-test-" & Guid.NewGuid().ToString("N") & ".db")
-        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"), db, port)) With {.UseShellExecute = False})
+        server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", exe, db, port)) With {.UseShellExecute = False})
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
         BrabeDex.My.MySettings.Default("BriraVex14ConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString.Replace(",1433;", "," & port & ";")
         BrabeDex.My.MySettings.Default("TalreTroConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString
@@ -33,14 +34,13 @@ Public Module Ui
                 Thread.Sleep(100)
             End Try
         Next
+        ' The UI thread touches nothing of this module until its initializer has finished.
         Dim ready As New ManualResetEventSlim()
+        Dim context As SynchronizationContext = Nothing
         Dim t As New Thread(Sub()
                                 Application.EnableVisualStyles()
-                                Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-                                AddHandler timer.Tick, AddressOf AnswerMessageBoxes
-                                timer.Start()
-                                uiContext = New WindowsFormsSynchronizationContext()
-                                SynchronizationContext.SetSynchronizationContext(uiContext)
+                                context = New WindowsFormsSynchronizationContext()
+                                SynchronizationContext.SetSynchronizationContext(context)
                                 ready.Set()
                                 Application.Run()
                             End Sub)
@@ -48,6 +48,12 @@ Public Module Ui
         t.IsBackground = True
         t.Start()
         ready.Wait()
+        uiContext = context
+        Run(Sub()
+                Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+                AddHandler timer.Tick, AddressOf AnswerMessageBoxes
+                timer.Start()
+            End Sub)
     End Sub
 
     ''' <summary>Runs an action on the UI thread and waits for it; its exception fails the test.</summary>
@@ -67,6 +73,21 @@ Public Module Ui
         Dim result As T
         Run(Sub() result = f())
         Return result
+    End Function
+
+    ''' <summary>Starts an action on the UI thread without waiting, for one that opens a modal dialog.</summary>
+    Public Sub Post(action As Action)
+        uiContext.Post(Sub() action(), Nothing)
+    End Sub
+
+    ''' <summary>Waits until a form of the type is open and visible, and returns it.</summary>
+    Public Function WaitFor(Of T As Form)() As T
+        For i As Integer = 1 To 100
+            Dim f = Run(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible))
+            If f IsNot Nothing Then Return f
+            Threading.Thread.Sleep(100)
+        Next
+        Throw New TimeoutException(GetType(T).Name & " did not open")
     End Function
 
     ''' <summary>Queues the answers for the next message boxes; unqueued ones are answered Yes or OK.</summary>
@@ -89,25 +110,22 @@ Public Module Ui
                 Messages.Add(MessageText(f))
             End SyncLock
             Dim buttons = AllControls(f).OfType(Of Button)().ToList()
-            Dim b = buttons.FirstOrDefault(Function(x) x.DialogResult = wanted)
-            If b Is Nothing Then b = buttons.FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes OrElse x.DialogResult = DialogResult.OK)
+            Dim b = buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = wanted.ToString())
             If b Is Nothing Then b = buttons.First()
             b.PerformClick()
         Next
     End Sub
 
     Private Function MessageText(f As Form) As String
-        For Each fi In f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-            If fi.FieldType Is GetType(String) AndAlso fi.Name.ToLower().Contains("text") Then Return CStr(fi.GetValue(f))
-        Next
-        Return f.Text
+        Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
     End Function
 
     Public Function AllControls(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
     End Function
 
-    ''' <summary>The last message box text seen, then forgets the list.</summary>
+    ''' <summary>The message box texts seen since the last call.</summary>
     Public Function TakeMessages() As List(Of String)
         SyncLock Messages
             Dim l As New List(Of String)(Messages)

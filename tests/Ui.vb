@@ -8,7 +8,7 @@ Imports System.Threading
 ''' and starts the SQL Server stand-in on a fresh database file for the whole test run.
 ''' </summary>
 Public Module Ui
-    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", ".."))
+    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ui).Assembly.Location), "..", "..", "..", ".."))
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Answers As New Queue(Of DialogResult)
     Private uiContext As SynchronizationContext
@@ -20,7 +20,6 @@ Public Module Ui
         Dim exe As String = If(Environment.GetEnvironmentVariable("BRABEDEX_SQLSERVER"), Path.Combine(Root, "stubs", "SqlServer", "bin", "Debug", "net48", "SqlServer.exe"))
         Dim db As String = Path.Combine(Path.GetTempPath(), "brabedex-test-" & Guid.NewGuid().ToString("N") & ".db")
         server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", exe, db, port)) With {.UseShellExecute = False})
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
         BrabeDex.My.MySettings.Default("BriraVex14ConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString.Replace(",1433;", "," & port & ";")
         BrabeDex.My.MySettings.Default("TalreTroConnectionString") = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString
         ConnectionString = BrabeDex.My.MySettings.Default.BriraVex14ConnectionString
@@ -54,6 +53,20 @@ Public Module Ui
                 AddHandler timer.Tick, AddressOf AnswerMessageBoxes
                 timer.Start()
             End Sub)
+        AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Shutdown
+    End Sub
+
+    ' Disposes the forms on their own thread (Mono's finalizers can't), and stops the server.
+    Private Sub Shutdown(sender As Object, e As EventArgs)
+        Try
+            Run(Sub()
+                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                End Sub)
+        Finally
+            If Not server.HasExited Then server.Kill()
+        End Try
     End Sub
 
     ''' <summary>Runs an action on the UI thread and waits for it; its exception fails the test.</summary>

@@ -60,6 +60,7 @@ Partial Class frmDamageStockAdd
         Me.btnSelect = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton
         Me.txtStockValue = New System.Windows.Forms.TextBox
         Me.txtQtyLeft = New System.Windows.Forms.TextBox
+        Me.txtBatchNo = New System.Windows.Forms.TextBox
         Me.Label14 = New System.Windows.Forms.Label
         CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -506,6 +507,14 @@ Partial Class frmDamageStockAdd
         Me.txtStockValue.TabIndex = 116
         Me.txtStockValue.Visible = False
         '
+        'txtBatchNo
+        '
+        Me.txtBatchNo.Location = New System.Drawing.Point(793, 62)
+        Me.txtBatchNo.Name = "txtBatchNo"
+        Me.txtBatchNo.Size = New System.Drawing.Size(146, 21)
+        Me.txtBatchNo.TabIndex = 118
+        Me.txtBatchNo.Visible = False
+        '
         'txtQtyLeft
         '
         Me.txtQtyLeft.Location = New System.Drawing.Point(793, 35)
@@ -533,6 +542,7 @@ Partial Class frmDamageStockAdd
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(805, 577)
         Me.Controls.Add(Me.Label14)
+        Me.Controls.Add(Me.txtBatchNo)
         Me.Controls.Add(Me.txtQtyLeft)
         Me.Controls.Add(Me.txtStockValue)
         Me.Controls.Add(Me.btnSelect)
@@ -616,5 +626,6 @@ Partial Class frmDamageStockAdd
     Friend WithEvents Amount As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents txtStockValue As System.Windows.Forms.TextBox
     Friend WithEvents txtQtyLeft As System.Windows.Forms.TextBox
+    Friend WithEvents txtBatchNo As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
 End Class

@@ -88,7 +88,7 @@ Public Class frmDamageStockAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Select * from Items Where ItemNo=@ItemNo"
+                str = "Select * from SubItems Where ItemNo=@ItemNo"
                 Dim da As New SqlClient.SqlDataAdapter(str, conn)
                 da.SelectCommand.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 Dim dt As New DataTable
@@ -98,11 +98,12 @@ Public Class frmDamageStockAdd
                     MsgBox("No Items In Stock With This Item No.", MsgBoxStyle.Critical)
                 Else
                     ' These are positional reads from "Select *", so they depend on the column
-                    ' order of Items.
-                    txtMEdicineName.Text = dt.Rows(0).Item(3)
-                    txtCOstPrice.Text = dt.Rows(0).Item(6)
-                    txtQtyAvailable.Text = dt.Rows(0).Item(8)
-                    txtStockValue.Text = dt.Rows(0).Item(10)
+                    ' order of SubItems.
+                    txtMEdicineName.Text = dt.Rows(0).Item(1)
+                    txtBatchNo.Text = dt.Rows(0).Item(2)
+                    txtCOstPrice.Text = dt.Rows(0).Item(3)
+                    txtQtyAvailable.Text = dt.Rows(0).Item(5)
+                    txtStockValue.Text = dt.Rows(0).Item(7)
                     txtDamageQty.Select()
                 End If
             Catch ex As Exception
@@ -161,20 +162,22 @@ Public Class frmDamageStockAdd
                 End If
                 ' Stock is reduced before the line is recorded. The two commands run separately on
                 ' the shared connection, which Add leaves open.
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                 Dim cmd As New SqlCommand(str, conn)
                 ' txtQtyLeft and txtStockValue are hidden boxes, filled by
                 ' txtDamageQty_TextChanged.
                 cmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.ExecuteNonQuery()
 
-                str = "Insert into DamageStockItem values(@AdjustmentId,@ItemNo,@MedicineName,@CostPrice,@DamageQty,@Amount,@Reason)"
+                str = "Insert into DamageStockItem values(@AdjustmentId,@ItemNo,@MedicineName,@BatchNo,@CostPrice,@DamageQty,@Amount,@Reason)"
                 Dim cmd1 As New SqlCommand(str, conn)
                 cmd1.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd1.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd1.Parameters.AddWithValue("@MedicineName", txtMEdicineName.Text)
+                cmd1.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd1.Parameters.AddWithValue("@CostPrice", txtCOstPrice.Text)
                 cmd1.Parameters.AddWithValue("@DamageQty", txtDamageQty.Text)
                 cmd1.Parameters.AddWithValue("@Amount", txtAmount.Text)
@@ -191,6 +194,7 @@ Public Class frmDamageStockAdd
                 dgrdItems.Item(2, x).Value = txtCOstPrice.Text
                 dgrdItems.Item(3, x).Value = txtDamageQty.Text
                 dgrdItems.Item(4, x).Value = txtAmount.Text
+                dgrdItems.Rows(x).Tag = txtBatchNo.Text
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtDamageQty.Clear()
@@ -222,7 +226,7 @@ Public Class frmDamageStockAdd
 
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         Try
-            ' txtQtyAvailable was reloaded from Items in dgrdItems_Click, after the earlier
+            ' txtQtyAvailable was reloaded from SubItems in dgrdItems_Click, after the earlier
             ' deduction. Adding the damaged qty back restores the count, so 45 + 5 gives 50. This
             ' runs before the checks below.
             Me.txtQtyLeft.Text = Val(txtQtyAvailable.Text) + Val(txtDamageQty.Text)
@@ -244,11 +248,12 @@ Public Class frmDamageStockAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.ExecuteNonQuery()
 
                 ' This removes every DamageStockItem row with this adjustment id and item number.
@@ -311,9 +316,11 @@ Public Class frmDamageStockAdd
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            str = "Select QtyAvailable From Items Where ItemNo=@ItemNo"
+            txtBatchNo.Text = dgrdItems.Rows(index).Tag
+            str = "Select Qty From SubItems Where ItemNo=@ItemNo AND BatchNo=@BatchNo"
             Dim da As New SqlClient.SqlDataAdapter(str, conn)
             da.SelectCommand.Parameters.AddWithValue("@ItemNo", CStr(dgrdItems.Item(0, index).Value))
+            da.SelectCommand.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
             Dim dt As New DataTable
 
             da.Fill(dt)

@@ -24,6 +24,7 @@ Partial Class frmDamageStockEdit_Admin
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.txtQtyLeft = New System.Windows.Forms.TextBox()
+        Me.txtBatchNo = New System.Windows.Forms.TextBox()
         Me.txtStockValue = New System.Windows.Forms.TextBox()
         Me.btnSelect = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.Label13 = New System.Windows.Forms.Label()
@@ -70,6 +71,13 @@ Partial Class frmDamageStockEdit_Admin
         CType(Me.DamageStockItemBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
+        '
+        'txtBatchNo
+        '
+        Me.txtBatchNo.Location = New System.Drawing.Point(737, 58)
+        Me.txtBatchNo.Name = "txtBatchNo"
+        Me.txtBatchNo.Size = New System.Drawing.Size(146, 21)
+        Me.txtBatchNo.TabIndex = 151
         '
         'txtQtyLeft
         '
@@ -568,6 +576,7 @@ Partial Class frmDamageStockEdit_Admin
         Me.BackgroundImage = My.Resources.Resources.Main1
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(734, 556)
+        Me.Controls.Add(Me.txtBatchNo)
         Me.Controls.Add(Me.txtQtyLeft)
         Me.Controls.Add(Me.txtStockValue)
         Me.Controls.Add(Me.btnSelect)
@@ -614,6 +623,7 @@ Partial Class frmDamageStockEdit_Admin
 
     End Sub
     Friend WithEvents txtQtyLeft As System.Windows.Forms.TextBox
+    Friend WithEvents txtBatchNo As System.Windows.Forms.TextBox
     Friend WithEvents txtStockValue As System.Windows.Forms.TextBox
     Friend WithEvents btnSelect As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents Label13 As System.Windows.Forms.Label

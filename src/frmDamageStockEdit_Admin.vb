@@ -145,19 +145,21 @@ Public Class frmDamageStockEdit_Admin
                 If conn.State = ConnectionState.Closed Then conn.Open()
 
                 ' Stock is set to the QtyLeft already computed by txtDamageQty_TextChanged.
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                 Dim updtCmd As New SqlCommand(str, conn)
                 updtCmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 updtCmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 updtCmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                updtCmd.ExecuteReader()
+                updtCmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
+                updtCmd.ExecuteNonQuery()
                 ''End of Update Code
 
-                str = "Insert into DamageStockItem values(@AdjustmentId,@ItemNo,@MedicineName,@CostPrice,@DamageQty,@Amount,@Reason)"
+                str = "Insert into DamageStockItem values(@AdjustmentId,@ItemNo,@MedicineName,@BatchNo,@CostPrice,@DamageQty,@Amount,@Reason)"
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.Parameters.AddWithValue("@MedicineName", txtMEdicineName.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.Parameters.AddWithValue("@CostPrice", txtCOstPrice.Text)
                 cmd.Parameters.AddWithValue("@DamageQty", txtDamageQty.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtAmount.Text)
@@ -232,12 +234,13 @@ Public Class frmDamageStockEdit_Admin
 
                 ''''''''UPDATE CODE '''''
                 'QUANTITY UPDATED IN DATABASE ITEMS WHEN ITEMS REMOVED FROM ISSUE
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                 Dim updtCmd As New SqlCommand(str, conn)
                 updtCmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 updtCmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 updtCmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
-                updtCmd.ExecuteReader()
+                updtCmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
+                updtCmd.ExecuteNonQuery()
                 ''End of Update Code
 
                 'DELETE THE ITEM NO FROM DB ISSUANCE
@@ -304,13 +307,15 @@ Public Class frmDamageStockEdit_Admin
 
             If conn.State = ConnectionState.Closed Then conn.Open()
 
-            str = "Select QtyAvailable From Items Where ItemNo=@ItemNo"
+            txtBatchNo.Text = dgrdItems.CurrentRow.DataBoundItem("BatchNo")
+            str = "Select Qty From SubItems Where ItemNo=@ItemNo AND BatchNo=@BatchNo"
             dAdp = New SqlDataAdapter(str, conn)
             dAdp.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(1, curRow).Value)
+            dAdp.SelectCommand.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
 
             Dim dTbl As New DataTable
             dAdp.Fill(dTbl)
-            ' If no Items row matches the ItemNo, Rows(0) throws and the fields below stay
+            ' If no SubItems row matches the ItemNo and batch, Rows(0) throws and the fields below stay
             ' unfilled, though Remove is already enabled.
             txtQtyAvailable.Text = dTbl.Rows(0).Item(0)
 

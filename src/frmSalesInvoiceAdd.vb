@@ -143,8 +143,8 @@ Public Class frmSalesInvoiceAdd
                 ' This is a running sum; for example, an earlier 100 plus this line's 24 gives
                 ' 124.
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
-                ' The tax boxes are not recomputed here, so the total uses the tax figures they
-                ' last held.
+                txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
+                txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
                 txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
                 ' Only the per-line boxes are cleared. Customer, txtBatchNo, txtCP and
                 ' txtStockValue keep their values.
@@ -192,7 +192,7 @@ Public Class frmSalesInvoiceAdd
 
     ''' <summary>
     ''' This button is created with Visible = False, so users reach this handler only if it is
-    ''' shown. It updates Items by ItemNo and recomputes both taxes from the rates.
+    ''' shown. It updates the batch in SubItems and recomputes both taxes from the rates.
     ''' </summary>
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         Try
@@ -218,25 +218,27 @@ Public Class frmSalesInvoiceAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
 
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmd.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.ExecuteReader()
                 conn.Close()
 
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Insert into SalesItem values(@SalesNo,@ItemNo,@MfgName,@MedicineName,@Qty,@Price,@Amount)"
+                str = "Insert into SalesItem values(@SalesNo,@ItemNo,@MfgName,@MedicineName,@BatchNo,@Qty,@Price,@Amount)"
 
                 Dim cmd3 As New SqlCommand(str, conn)
                 cmd3.Parameters.AddWithValue("@SalesNo", txtPurchaseInvoiceNo.Text)
                 cmd3.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd3.Parameters.AddWithValue("@MfgName", txtMfgName.Text)
                 cmd3.Parameters.AddWithValue("@MedicineName", txtMEdicineName.Text)
+                cmd3.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd3.Parameters.AddWithValue("@Qty", txtPurchaseQty.Text)
                 cmd3.Parameters.AddWithValue("@Price", txtCostPrice.Text)
                 cmd3.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
@@ -515,6 +517,8 @@ Public Class frmSalesInvoiceAdd
             txtVendorName.Text = "Cash"
 
             txtAddress.Text = "--"
+            txtTaxRate.Text = dtTaxAmount.Rows(0).Item(10)
+            txtAdditionalTaxRate.Text = dtTaxAmount.Rows(0).Item(12)
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -102,8 +102,8 @@ Public Class frmSalesInvoiceAddSelectCustomer
             ' The cells are read by grid column position, so reordering or inserting grid columns
             ' changes what is copied.
             frmSalesInvoiceAdd.txtVendorNo.Text = dgrdItems.Item(0, i).Value
-            frmSalesInvoiceAdd.txtVendorName.Text = dgrdItems.Item(2, i).Value
-            frmSalesInvoiceAdd.txtAddress.Text = dgrdItems.Item(3, i).Value & ", " & dgrdItems.Item(4, i).Value
+            frmSalesInvoiceAdd.txtVendorName.Text = dgrdItems.Item(1, i).Value
+            frmSalesInvoiceAdd.txtAddress.Text = dgrdItems.Item(2, i).Value & ", " & dgrdItems.Item(3, i).Value
             ' Focus moves to the invoice's item number box before this dialog closes.
             frmSalesInvoiceAdd.txtItemNo.Select()
             Me.Close()
@@ -117,8 +117,8 @@ Public Class frmSalesInvoiceAddSelectCustomer
                 Try
                     Dim i As Integer = dgrdItems.CurrentRow.Index
                     frmSalesInvoiceAdd.txtVendorNo.Text = dgrdItems.Item(0, i).Value
-                    frmSalesInvoiceAdd.txtVendorName.Text = dgrdItems.Item(2, i).Value
-                    frmSalesInvoiceAdd.txtAddress.Text = dgrdItems.Item(3, i).Value & ", " & dgrdItems.Item(4, i).Value
+                    frmSalesInvoiceAdd.txtVendorName.Text = dgrdItems.Item(1, i).Value
+                    frmSalesInvoiceAdd.txtAddress.Text = dgrdItems.Item(2, i).Value & ", " & dgrdItems.Item(3, i).Value
                     frmSalesInvoiceAdd.txtItemNo.Select()
                     Me.Close()
                 Catch ex As Exception : MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -16,7 +16,7 @@ Public Class frmSalesInvoiceAddSelectItem
             End If
             ' Replaces the designer-bound items with only rows whose ExpiryDate is today or later,
             ' compared against today's date written as yyyy/MM/dd.
-            Dim da As New SqlDataAdapter("Select * from Items where ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
+            Dim da As New SqlDataAdapter("Select *,Qty QtyAvailable,SellingPrice SellPrice from Items join SubItems on Items.ItemNo=SubItems.ItemNo where ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
             Dim DS As New DataSet
             da.Fill(DS, "Items")
             dgrdItems.DataSource = DS.Tables(0)
@@ -40,7 +40,7 @@ Public Class frmSalesInvoiceAddSelectItem
             End If
             ' Each filter box queries on its own and ignores the text in the other three boxes.
             ' Empty text gives '%%', which lists every unexpired item.
-            Dim da As New SqlDataAdapter("Select * from Items where ItemNo LIKE '%' + @Search + '%' and ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
+            Dim da As New SqlDataAdapter("Select *,Qty QtyAvailable,SellingPrice SellPrice from Items join SubItems on Items.ItemNo=SubItems.ItemNo where Items.ItemNo LIKE '%' + @Search + '%' and ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
             da.SelectCommand.Parameters.AddWithValue("@Search", txtItemNo.Text)
 
             Dim DS As New DataSet
@@ -59,7 +59,7 @@ Public Class frmSalesInvoiceAddSelectItem
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            Dim da As New SqlDataAdapter("Select * from Items where MedicineName LIKE '%' + @Search + '%' And ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
+            Dim da As New SqlDataAdapter("Select *,Qty QtyAvailable,SellingPrice SellPrice from Items join SubItems on Items.ItemNo=SubItems.ItemNo where MedicineName LIKE '%' + @Search + '%' And ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
             da.SelectCommand.Parameters.AddWithValue("@Search", txtItemName.Text)
 
             Dim DS As New DataSet
@@ -75,7 +75,7 @@ Public Class frmSalesInvoiceAddSelectItem
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            Dim da As New SqlDataAdapter("Select * from Items where ItemTypes LIKE '%' + @Search + '%' AND ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
+            Dim da As New SqlDataAdapter("Select *,Qty QtyAvailable,SellingPrice SellPrice from Items join SubItems on Items.ItemNo=SubItems.ItemNo where ItemTypes LIKE '%' + @Search + '%' AND ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
             da.SelectCommand.Parameters.AddWithValue("@Search", txtItemType.Text)
 
             Dim DS As New DataSet
@@ -94,7 +94,7 @@ Public Class frmSalesInvoiceAddSelectItem
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            Dim da As New SqlDataAdapter("Select * from Items where ManufacturerName LIKE '%' + @Search + '%' AND ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
+            Dim da As New SqlDataAdapter("Select *,Qty QtyAvailable,SellingPrice SellPrice from Items join SubItems on Items.ItemNo=SubItems.ItemNo where ManufacturerName LIKE '%' + @Search + '%' AND ExpiryDate >= '" & Format(Now, "yyyy/MM/dd") & "'", conn)
             da.SelectCommand.Parameters.AddWithValue("@Search", txtManufacturer.Text)
 
             Dim DS As New DataSet
@@ -131,6 +131,7 @@ Public Class frmSalesInvoiceAddSelectItem
 
             frmSalesInvoiceAdd.txtItemNo.Text = dgrdItems.Item(0, row).Value
             frmSalesInvoiceAdd.txtMEdicineName.Text = dgrdItems.Item(3, row).Value
+            frmSalesInvoiceAdd.txtBatchNo.Text = dgrdItems.Item(4, row).Value
 
             frmSalesInvoiceAdd.txtCP.Text = dgrdItems.Item(6, row).Value
             frmSalesInvoiceAdd.txtCostPrice.Text = dgrdItems.Item(7, row).Value
@@ -178,6 +179,7 @@ Public Class frmSalesInvoiceAddSelectItem
 
                 frmSalesInvoiceAdd.txtItemNo.Text = dgrdItems.Item(0, row).Value
                 frmSalesInvoiceAdd.txtMEdicineName.Text = dgrdItems.Item(3, row).Value
+                frmSalesInvoiceAdd.txtBatchNo.Text = dgrdItems.Item(4, row).Value
 
                 frmSalesInvoiceAdd.txtCP.Text = dgrdItems.Item(6, row).Value
                 frmSalesInvoiceAdd.txtCostPrice.Text = dgrdItems.Item(7, row).Value

@@ -110,9 +110,9 @@ Public Class frmSalesReturnAdd
             End If
             If MsgBox("Are You Sure To Add Items ? " & Chr(13) & "You Cannot Restore the Items Once You Add", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                 ' The stock update and the row insert are separate commands with no transaction.
-                ' If the insert throws, the new quantity stays in Items.
+                ' If the insert throws, the new quantity stays in SubItems.
                 If conn.State = ConnectionState.Closed Then conn.Open()
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                 Dim cmdl As New SqlCommand(str, conn)
                 ' txtQtyLeft already holds stock plus returned quantity, computed in the
                 ' txtReturnQty.TextChanged handler, so this writes the absolute new level rather
@@ -120,13 +120,15 @@ Public Class frmSalesReturnAdd
                 cmdl.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmdl.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmdl.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmdl.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmdl.ExecuteNonQuery()
-                str = "Insert into SalesReturnItem values(@ReturnNo,@ItemNo,@MfgName,@MedicineName,@Qty,@CostPrice,@Amount)"
+                str = "Insert into SalesReturnItem values(@ReturnNo,@ItemNo,@MfgName,@MedicineName,@BatchNo,@Qty,@CostPrice,@Amount)"
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@ReturnNo", txtPurchaseReturnNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.Parameters.AddWithValue("@MfgName", txtMfgName.Text)
                 cmd.Parameters.AddWithValue("@MedicineName", txtMEdicineName.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.Parameters.AddWithValue("@Qty", txtReturnQty.Text)
                 cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
@@ -138,9 +140,10 @@ Public Class frmSalesReturnAdd
                 j = CInt(i.ToString)
                 dgrdItems.Item(0, j).Value = txtItemNo.Text
                 dgrdItems.Item(1, j).Value = txtMEdicineName.Text
-                dgrdItems.Item(2, j).Value = txtReturnQty.Text
-                dgrdItems.Item(3, j).Value = txtCostPrice.Text
-                dgrdItems.Item(4, j).Value = txtItemAmount.Text
+                dgrdItems.Item(2, j).Value = txtBatchNo.Text
+                dgrdItems.Item(3, j).Value = txtReturnQty.Text
+                dgrdItems.Item(4, j).Value = txtCostPrice.Text
+                dgrdItems.Item(5, j).Value = txtItemAmount.Text
                 ' Val gives 0 for the empty box, so the first item starts the running amount from
                 ' zero: "" plus 150 gives 150.
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
@@ -195,7 +198,7 @@ Public Class frmSalesReturnAdd
                 If MsgBox("Are You Sure To Add Items ? " & Chr(13) & "You Cannot Restore the Items Once You Add", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     If conn.State = ConnectionState.Closed Then conn.Open()
                     ' This path updates the batch row in SubItems, matched on both ItemNo and
-                    ' BatchNo, where btnAdd updates the item-level row in Items.
+                    ' BatchNo, as btnAdd does.
                     str = "Update SubItems set Qty=@Qty,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
                     Dim cmdl As New SqlCommand(str, conn)
                     cmdl.Parameters.AddWithValue("@Qty", txtQtyLeft.Text)
@@ -350,7 +353,7 @@ Public Class frmSalesReturnAdd
 
     ''' <summary>
     ''' btnRemove starts hidden in the designer, and dgrdItems_Click enables it. It takes the
-    ''' returned quantity back out of Items stock and deletes every SalesReturnItem row for this
+    ''' returned quantity back out of the batch's stock and deletes every SalesReturnItem row for this
     ''' item on this return.
     ''' </summary>
     Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
@@ -378,12 +381,13 @@ Public Class frmSalesReturnAdd
                 End Try
 
                 If conn.State = ConnectionState.Closed Then conn.Open()
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) AND BatchNo=(@BatchNo)"
 
                 Dim cmdl As New SqlCommand(str, conn)
                 cmdl.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmdl.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmdl.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmdl.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmdl.ExecuteNonQuery()
                 str = "Delete From SalesReturnItem Where ItemReturnNo=@ReturnNo And ItemNo=@ItemNo"
                 Dim cmd As New SqlCommand(str, conn)
@@ -428,10 +432,10 @@ Public Class frmSalesReturnAdd
             index = dgrdItems.CurrentRow.Index
             txtItemNo.Text = dgrdItems.Item(0, index).Value
             Try
-                ' If the Items lookup fails, txtQtyInStock and txtCP keep their previous values,
+                ' If the SubItems lookup fails, txtQtyInStock and txtCP keep their previous values,
                 ' and the grid values are still copied below.
                 If conn.State = ConnectionState.Closed Then conn.Open()
-                str = "Select QtyAvailable,CostPrice From Items Where ItemNo=@ItemNo"
+                str = "Select Qty,CostPrice From SubItems Where ItemNo=@ItemNo"
                 Dim sda As New SqlDataAdapter(str, conn)
                 sda.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems.Item(0, index).Value)
                 Dim dt As New DataTable
@@ -441,9 +445,9 @@ Public Class frmSalesReturnAdd
             Catch ex As Exception
             End Try
             txtMEdicineName.Text = dgrdItems.Item(1, index).Value
-            txtReturnQty.Text = dgrdItems.Item(2, index).Value
-            txtCostPrice.Text = dgrdItems.Item(3, index).Value
-            txtItemAmount.Text = dgrdItems.Item(4, index).Value
+            txtReturnQty.Text = dgrdItems.Item(3, index).Value
+            txtCostPrice.Text = dgrdItems.Item(4, index).Value
+            txtItemAmount.Text = dgrdItems.Item(5, index).Value
             btnRemove.Enabled = True
         Catch ex As Exception
         End Try

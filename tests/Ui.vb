@@ -11,6 +11,7 @@ Public Module Ui
     Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(Path.GetDirectoryName(GetType(Ui).Assembly.Location), "..", "..", "..", ".."))
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Answers As New Queue(Of DialogResult)
+    Private ReadOnly Seen As New HashSet(Of Form)
     Private uiContext As SynchronizationContext
     Private server As Process
     Public ReadOnly ConnectionString As String
@@ -56,11 +57,11 @@ Public Module Ui
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Shutdown
     End Sub
 
-    ' Disposes the forms on their own thread (Mono's finalizers can't), and stops the server.
+    ' Disposes the forms on their own thread, dialogs closed earlier too (Mono's finalizers can't), and stops the server.
     Private Sub Shutdown(sender As Object, e As EventArgs)
         Try
             Run(Sub()
-                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                    For Each f In Application.OpenForms.Cast(Of Form)().Concat(Seen).ToList()
                         f.Dispose()
                     Next
                 End Sub)
@@ -114,6 +115,7 @@ Public Module Ui
 
     Private Sub AnswerMessageBoxes(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Seen.Add(f)
             If Not f.GetType().Name.Contains("MessageBox") OrElse Not f.Visible Then Continue For
             Dim wanted As DialogResult = DialogResult.None
             SyncLock Answers

@@ -1,2 +1,71 @@
+Imports System.Data.SqlClient
 Public Class frmUserInfoEdit
+    Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+    Dim str As String
+    Dim Flag As Boolean
+
+    ''' <summary>
+    ''' Returns True when a mandatory field is empty (highlighted silver) or the two passwords differ.
+    ''' </summary>
+    Private Function textfieldsValidations() As Boolean
+        Flag = True
+        For Each c As Control In New Control() {txtFirstName, cboDesignation, txtPassword, txtConfirmPassword}
+            If c.Text = "" Then
+                c.BackColor = Color.Silver
+                Flag = False
+            Else
+                c.BackColor = Color.White
+            End If
+        Next
+        If Flag = False Then
+            MsgBox("Error! Please Fill-in The Highlighted Textfields! They Are Compulsory!", MsgBoxStyle.Critical, "Please Fill Highlighted Textfields")
+            Return True
+        End If
+        If txtPassword.Text <> txtConfirmPassword.Text Then
+            txtConfirmPassword.BackColor = Color.Silver
+            MsgBox("Error! Password And Confirm Password Do Not Match!", MsgBoxStyle.Critical)
+            Return True
+        End If
+        Return False
+    End Function
+
+    Private Sub frmUserInfoEdit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.S And e.Modifiers = Keys.Control Then
+            btnSave_Click(sender, e)
+        End If
+        If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then
+            btnClose_Click(sender, e)
+        End If
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        If Not textfieldsValidations() Then
+            Try
+                If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    str = "Update UserAccount Set FullName=@FullName,Designation=@Designation,Password=@Password Where UserName=@UserName"
+                    Dim cmd As New SqlCommand(str, conn)
+                    cmd.Parameters.AddWithValue("@FullName", txtFirstName.Text)
+                    cmd.Parameters.AddWithValue("@Designation", cboDesignation.Text)
+                    cmd.Parameters.AddWithValue("@Password", txtPassword.Text)
+                    cmd.Parameters.AddWithValue("@UserName", txtUserName.Text)
+                    If conn.State = ConnectionState.Closed Then conn.Open()
+                    cmd.ExecuteNonQuery()
+                    conn.Close()
+                    MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
+                    frmUserInfo.UserAccountTableAdapter.Fill(frmUserInfo.PharmacyPro12DataSet.UserAccount)
+                    Me.Close()
+                Else
+                    MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
+                End If
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+            End Try
+        End If
+    End Sub
+
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
 End Class

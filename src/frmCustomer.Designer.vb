@@ -2,12 +2,404 @@
 Partial Class frmCustomer
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.CustomerTableAdapter = New BrabeDex.PharmacyPro12DataSetTableAdapters.CustomerTableAdapter()
-        Me.PharmacyPro12DataSet = New BrabeDex.PharmacyPro12DataSet()
+        Me.components = New System.ComponentModel.Container
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel1 = New System.Windows.Forms.ToolStripLabel
+        Me.TaskPane1 = New XPExplorerBar.TaskPane
+        Me.Expando1 = New XPExplorerBar.Expando
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
+        Me.btnAddNew = New System.Windows.Forms.ToolStripButton
+        Me.btnDelete = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.btnClose = New System.Windows.Forms.ToolStripButton
+        Me.ToolStrip3 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel
+        Me.txtCustomerNo = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel
+        Me.txtCustomerName = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel
+        Me.txtCity = New System.Windows.Forms.ToolStripTextBox
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.dgrdItems = New System.Windows.Forms.DataGridView
+        Me.CustomerNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CustomerNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.AddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CityDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.PhoneNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.CustomerBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PharmacyPro12DataSet = New BrabeDex.PharmacyPro12DataSet
+        Me.CustomerTableAdapter = New BrabeDex.PharmacyPro12DataSetTableAdapters.CustomerTableAdapter
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar
+        Me.ToolStrip1.SuspendLayout()
+        CType(Me.TaskPane1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TaskPane1.SuspendLayout()
+        CType(Me.Expando1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Expando1.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.ToolStrip3.SuspendLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CustomerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel1})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(760, 25)
+        Me.ToolStrip1.TabIndex = 3
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'ToolStripLabel1
+        '
+        Me.ToolStripLabel1.Font = New System.Drawing.Font("Verdana", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripLabel1.Name = "ToolStripLabel1"
+        Me.ToolStripLabel1.Size = New System.Drawing.Size(90, 22)
+        Me.ToolStripLabel1.Text = "Customers"
+        '
+        'TaskPane1
+        '
+        Me.TaskPane1.AutoScrollMargin = New System.Drawing.Size(12, 12)
+        Me.TaskPane1.CustomSettings.GradientDirection = System.Drawing.Drawing2D.LinearGradientMode.ForwardDiagonal
+        Me.TaskPane1.CustomSettings.GradientEndColor = System.Drawing.Color.White
+        Me.TaskPane1.CustomSettings.GradientStartColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.TaskPane1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.TaskPane1.Expandos.AddRange(New XPExplorerBar.Expando() {Me.Expando1})
+        Me.TaskPane1.Location = New System.Drawing.Point(0, 25)
+        Me.TaskPane1.Name = "TaskPane1"
+        Me.TaskPane1.Size = New System.Drawing.Size(760, 70)
+        Me.TaskPane1.TabIndex = 4
+        Me.TaskPane1.Text = "TaskPane1"
+        '
+        'Expando1
+        '
+        Me.Expando1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Top) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Expando1.Animate = True
+        Me.Expando1.Collapsed = True
+        Me.Expando1.CustomHeaderSettings.Margin = 1
+        Me.Expando1.CustomHeaderSettings.NormalGradientEndColor = System.Drawing.Color.White
+        Me.Expando1.CustomHeaderSettings.NormalGradientStartColor = System.Drawing.Color.White
+        Me.Expando1.ExpandedHeight = 60
+        Me.Expando1.Font = New System.Drawing.Font("Tahoma", 8.25!)
+        Me.Expando1.Items.AddRange(New System.Windows.Forms.Control() {Me.ToolStrip2})
+        Me.Expando1.Location = New System.Drawing.Point(12, 12)
+        Me.Expando1.Margin = New System.Windows.Forms.Padding(0)
+        Me.Expando1.Name = "Expando1"
+        Me.Expando1.Size = New System.Drawing.Size(736, 60)
+        Me.Expando1.TabIndex = 0
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnAddNew, Me.btnDelete, Me.ToolStripSeparator1, Me.btnClose})
+        Me.ToolStrip2.Location = New System.Drawing.Point(1, 25)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(734, 37)
+        Me.ToolStrip2.TabIndex = 0
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'btnAddNew
+        '
+        Me.btnAddNew.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAddNew.ForeColor = System.Drawing.Color.White
+        Me.btnAddNew.Image = Global.BrabeDex.My.Resources.Resources.Button
+        Me.btnAddNew.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnAddNew.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnAddNew.Name = "btnAddNew"
+        Me.btnAddNew.Size = New System.Drawing.Size(113, 34)
+        Me.btnAddNew.Text = "Add New"
+        Me.btnAddNew.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        Me.btnAddNew.ToolTipText = "Add New (Ctrl + N)"
+        '
+        'btnDelete
+        '
+        Me.btnDelete.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnDelete.ForeColor = System.Drawing.Color.White
+        Me.btnDelete.Image = Global.BrabeDex.My.Resources.Resources.Button
+        Me.btnDelete.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnDelete.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(113, 34)
+        Me.btnDelete.Text = "&Delete"
+        Me.btnDelete.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 37)
+        '
+        'btnClose
+        '
+        Me.btnClose.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.Color.White
+        Me.btnClose.Image = Global.BrabeDex.My.Resources.Resources.Button
+        Me.btnClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btnClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(113, 34)
+        Me.btnClose.Text = "&Close"
+        Me.btnClose.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        Me.btnClose.ToolTipText = "Close (Ctrl + C)"
+        '
+        'ToolStrip3
+        '
+        Me.ToolStrip3.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripLabel2, Me.txtCustomerNo, Me.ToolStripSeparator2, Me.ToolStripLabel3, Me.txtCustomerName, Me.ToolStripSeparator3, Me.ToolStripLabel4, Me.txtCity, Me.ToolStripSeparator4, Me.ToolStripButton1})
+        Me.ToolStrip3.Location = New System.Drawing.Point(0, 95)
+        Me.ToolStrip3.Name = "ToolStrip3"
+        Me.ToolStrip3.Size = New System.Drawing.Size(760, 37)
+        Me.ToolStrip3.TabIndex = 5
+        Me.ToolStrip3.Text = "ToolStrip3"
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Size = New System.Drawing.Size(91, 34)
+        Me.ToolStripLabel2.Text = "Customer No :"
+        '
+        'txtCustomerNo
+        '
+        Me.txtCustomerNo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCustomerNo.Name = "txtCustomerNo"
+        Me.txtCustomerNo.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 37)
+        '
+        'ToolStripLabel3
+        '
+        Me.ToolStripLabel3.Name = "ToolStripLabel3"
+        Me.ToolStripLabel3.Size = New System.Drawing.Size(105, 34)
+        Me.ToolStripLabel3.Text = "Customer Name :"
+        '
+        'txtCustomerName
+        '
+        Me.txtCustomerName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCustomerName.Name = "txtCustomerName"
+        Me.txtCustomerName.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 37)
+        '
+        'ToolStripLabel4
+        '
+        Me.ToolStripLabel4.Name = "ToolStripLabel4"
+        Me.ToolStripLabel4.Size = New System.Drawing.Size(42, 34)
+        Me.ToolStripLabel4.Text = "City :"
+        '
+        'txtCity
+        '
+        Me.txtCity.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.txtCity.Name = "txtCity"
+        Me.txtCity.Size = New System.Drawing.Size(100, 37)
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 37)
+        '
+        'ToolStripButton1
+        '
+        Me.ToolStripButton1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStripButton1.ForeColor = System.Drawing.Color.White
+        Me.ToolStripButton1.Image = Global.BrabeDex.My.Resources.Resources.Button
+        Me.ToolStripButton1.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton1.Name = "ToolStripButton1"
+        Me.ToolStripButton1.Size = New System.Drawing.Size(113, 34)
+        Me.ToolStripButton1.Text = "&Show All"
+        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.Overlay
+        '
+        'dgrdItems
+        '
+        Me.dgrdItems.AllowUserToAddRows = False
+        Me.dgrdItems.AllowUserToDeleteRows = False
+        Me.dgrdItems.AutoGenerateColumns = False
+        Me.dgrdItems.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.SystemColors.WindowText
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.dgrdItems.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dgrdItems.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.CustomerNoDataGridViewTextBoxColumn, Me.CustomerNameDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CityDataGridViewTextBoxColumn, Me.PhoneNoDataGridViewTextBoxColumn})
+        Me.dgrdItems.DataSource = Me.CustomerBindingSource
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.SystemColors.ControlText
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
+        Me.dgrdItems.DefaultCellStyle = DataGridViewCellStyle2
+        Me.dgrdItems.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgrdItems.Location = New System.Drawing.Point(0, 132)
+        Me.dgrdItems.Name = "dgrdItems"
+        Me.dgrdItems.ReadOnly = True
+        Me.dgrdItems.Size = New System.Drawing.Size(760, 388)
+        Me.dgrdItems.StandardTab = True
+        Me.dgrdItems.TabIndex = 11
+        '
+        'CustomerNoDataGridViewTextBoxColumn
+        '
+        Me.CustomerNoDataGridViewTextBoxColumn.DataPropertyName = "CustomerNo"
+        Me.CustomerNoDataGridViewTextBoxColumn.HeaderText = "CustomerNo"
+        Me.CustomerNoDataGridViewTextBoxColumn.Name = "CustomerNoDataGridViewTextBoxColumn"
+        Me.CustomerNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.CustomerNoDataGridViewTextBoxColumn.Width = 100
+        '
+        'CustomerNameDataGridViewTextBoxColumn
+        '
+        Me.CustomerNameDataGridViewTextBoxColumn.DataPropertyName = "CustomerName"
+        Me.CustomerNameDataGridViewTextBoxColumn.HeaderText = "CustomerName"
+        Me.CustomerNameDataGridViewTextBoxColumn.Name = "CustomerNameDataGridViewTextBoxColumn"
+        Me.CustomerNameDataGridViewTextBoxColumn.ReadOnly = True
+        Me.CustomerNameDataGridViewTextBoxColumn.Width = 160
+        '
+        'AddressDataGridViewTextBoxColumn
+        '
+        Me.AddressDataGridViewTextBoxColumn.DataPropertyName = "Address"
+        Me.AddressDataGridViewTextBoxColumn.HeaderText = "Address"
+        Me.AddressDataGridViewTextBoxColumn.Name = "AddressDataGridViewTextBoxColumn"
+        Me.AddressDataGridViewTextBoxColumn.ReadOnly = True
+        Me.AddressDataGridViewTextBoxColumn.Width = 160
+        '
+        'CityDataGridViewTextBoxColumn
+        '
+        Me.CityDataGridViewTextBoxColumn.DataPropertyName = "City"
+        Me.CityDataGridViewTextBoxColumn.HeaderText = "City"
+        Me.CityDataGridViewTextBoxColumn.Name = "CityDataGridViewTextBoxColumn"
+        Me.CityDataGridViewTextBoxColumn.ReadOnly = True
+        Me.CityDataGridViewTextBoxColumn.Width = 110
+        '
+        'PhoneNoDataGridViewTextBoxColumn
+        '
+        Me.PhoneNoDataGridViewTextBoxColumn.DataPropertyName = "PhoneNo"
+        Me.PhoneNoDataGridViewTextBoxColumn.HeaderText = "PhoneNo"
+        Me.PhoneNoDataGridViewTextBoxColumn.Name = "PhoneNoDataGridViewTextBoxColumn"
+        Me.PhoneNoDataGridViewTextBoxColumn.ReadOnly = True
+        Me.PhoneNoDataGridViewTextBoxColumn.Width = 110
+        '
+        'CustomerBindingSource
+        '
+        Me.CustomerBindingSource.DataMember = "Customer"
+        Me.CustomerBindingSource.DataSource = Me.PharmacyPro12DataSet
+        '
+        'PharmacyPro12DataSet
+        '
+        Me.PharmacyPro12DataSet.DataSetName = "PharmacyPro12DataSet"
+        Me.PharmacyPro12DataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'CustomerTableAdapter
+        '
+        Me.CustomerTableAdapter.ClearBeforeFill = True
+        '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        '
+        'ProgressBar1
+        '
+        Me.ProgressBar1.Location = New System.Drawing.Point(304, 334)
+        Me.ProgressBar1.Name = "ProgressBar1"
+        Me.ProgressBar1.Size = New System.Drawing.Size(100, 23)
+        Me.ProgressBar1.TabIndex = 12
+        Me.ProgressBar1.Visible = False
+        '
+        'frmCustomer
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(760, 520)
+        Me.Controls.Add(Me.ProgressBar1)
+        Me.Controls.Add(Me.dgrdItems)
+        Me.Controls.Add(Me.ToolStrip3)
+        Me.Controls.Add(Me.TaskPane1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.KeyPreview = True
         Me.Name = "frmCustomer"
+        Me.Text = "Customers"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        CType(Me.TaskPane1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TaskPane1.ResumeLayout(False)
+        CType(Me.Expando1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Expando1.ResumeLayout(False)
+        Me.Expando1.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.ToolStrip3.ResumeLayout(False)
+        Me.ToolStrip3.PerformLayout()
+        CType(Me.dgrdItems, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CustomerBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PharmacyPro12DataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
     End Sub
-    Friend WithEvents CustomerTableAdapter As BrabeDex.PharmacyPro12DataSetTableAdapters.CustomerTableAdapter
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents TaskPane1 As XPExplorerBar.TaskPane
+    Friend WithEvents Expando1 As XPExplorerBar.Expando
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnAddNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtCustomerNo As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtCustomerName As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripLabel4 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents txtCity As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgrdItems As System.Windows.Forms.DataGridView
+    Friend WithEvents CustomerNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AddressDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CityDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PhoneNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CustomerBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents PharmacyPro12DataSet As BrabeDex.PharmacyPro12DataSet
+    Friend WithEvents CustomerTableAdapter As BrabeDex.PharmacyPro12DataSetTableAdapters.CustomerTableAdapter
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
 End Class

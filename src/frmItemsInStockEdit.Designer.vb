@@ -368,7 +368,7 @@ Partial Class frmItemsInStockEdit
         '
         'dgrdItems
         '
-        Me.dgrdItems.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells
+        ' No AutoSizeColumnsMode here: Mono's grid throws when it auto-generates columns under one (the batch grid stayed empty).
         Me.dgrdItems.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.dgrdItems.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.dgrdItems.Location = New System.Drawing.Point(152, 272)

@@ -162,6 +162,9 @@ Public Class frmItemsInStockEdit
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        ' The stock list sets the type and manufacturer before their lists are filled above, so they
+        ' did not take; the Enter lookup of the item number sets them again.
+        txtItemNo_KeyPress(txtItemNo, New KeyPressEventArgs(ChrW(13)))
     End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

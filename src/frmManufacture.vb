@@ -169,4 +169,30 @@ Public Class frmManufacture
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
+
+    'FILTER ON BASIS OF MANUFACTURER NAME OR CITY (the search boxes had no handlers)
+    Private Sub txtName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtName.TextChanged
+        Filter("ManufacturerName", txtName.Text)
+    End Sub
+
+    Private Sub txtCity_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtCity.TextChanged
+        Filter("ManufacturerCity", txtCity.Text)
+    End Sub
+
+    Private Sub Filter(ByVal column As String, ByVal text As String)
+        Try
+            Dim da As New SqlDataAdapter("Select * from Manufacturer where " & column & " LIKE '%' + @Search + '%'", conn)
+            da.SelectCommand.Parameters.AddWithValue("@Search", text)
+            Dim dt As New DataTable
+            da.Fill(dt)
+            dgrdManufacture.DataSource = dt
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Me.ManufacturerTableAdapter.Fill(Me.PharmacyPro12DataSet.Manufacturer)
+        dgrdManufacture.DataSource = ManufacturerBindingSource
+    End Sub
 End Class

@@ -1,2 +1,50 @@
+Imports System.Data.SqlClient
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Report launcher for damage stock entries. Each Show button fills one DataSet with a DamageStock table
+''' (all rows or one filter) and a StoreInfo table for the header, then hands it to rptDamageStock.
+''' </summary>
 Public Class frmReportsDamageStock
+
+    ''' <summary>
+    ''' where is "" (Show All) or a condition on @Search, which takes search.
+    ''' </summary>
+    Private Sub ShowReport(ByVal where As String, ByVal search As String)
+        Try
+            Dim con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+            con.Open()
+            Dim da As New SqlDataAdapter("SELECT * FROM DamageStock" & where, con)
+            da.SelectCommand.Parameters.AddWithValue("@Search", search)
+            Dim ds As New DataSet
+            da.Fill(ds, "DamageStock")
+
+            da = New SqlDataAdapter("SELECT * FROM StoreInfo where StoreName= @StoreName", con)
+            da.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            da.Fill(ds, "StoreInfo")
+
+            Dim rpt As New rptDamageStock
+            rpt.SetDataSource(ds)
+            frmReportsViewer.CrystalReportViewer1.ReportSource = rpt
+            frmReportsViewer.MdiParent = frmMain
+            frmReportsViewer.Show()
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
+        ShowReport("", "")
+    End Sub
+
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
+        ShowReport(" Where AdjustmentDate LIKE '%' + @Search + '%'", txtAdjustmentDate.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton7.Click
+        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
 End Class

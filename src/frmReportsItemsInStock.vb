@@ -1,2 +1,58 @@
+Imports System.Data.SqlClient
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Report launcher for stock items. Each Show button fills one DataSet with a Items table
+''' (all rows or one filter) and a StoreInfo table for the header, then hands it to rptItemsInStock.
+''' </summary>
 Public Class frmReportsItemsInStock
+
+    ''' <summary>
+    ''' where is "" (Show All) or a condition on @Search, which takes search.
+    ''' </summary>
+    Private Sub ShowReport(ByVal where As String, ByVal search As String)
+        Try
+            Dim con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+            con.Open()
+            Dim da As New SqlDataAdapter("SELECT * FROM Items" & where, con)
+            da.SelectCommand.Parameters.AddWithValue("@Search", search)
+            Dim ds As New DataSet
+            da.Fill(ds, "Items")
+
+            da = New SqlDataAdapter("SELECT * FROM StoreInfo where StoreName= @StoreName", con)
+            da.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            da.Fill(ds, "StoreInfo")
+
+            Dim rpt As New rptItemsInStock
+            rpt.SetDataSource(ds)
+            frmReportsViewer.CrystalReportViewer1.ReportSource = rpt
+            frmReportsViewer.MdiParent = frmMain
+            frmReportsViewer.Show()
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
+        ShowReport("", "")
+    End Sub
+
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
+        ShowReport(" Where ItemTypes LIKE '%' + @Search + '%'", txtItemTypes.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
+        ShowReport(" Where MedicineName LIKE '%' + @Search + '%'", txtMedicineName.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
+        ShowReport(" Where ManufacturerName LIKE '%' + @Search + '%'", txtManufacturerName.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton7.Click
+        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
 End Class

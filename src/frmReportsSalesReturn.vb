@@ -1,2 +1,63 @@
+Imports System.Data.SqlClient
+Imports CrystalDecisions.CrystalReports.Engine
+
+''' <summary>
+''' Report launcher for sales returns. Each Show button fills one DataSet with a SalesReturn table (all rows or
+''' one filter), the SalesReturnItem rows of those returns and a StoreInfo table for the header, then hands it
+''' to rptSalesReturn.
+''' </summary>
 Public Class frmReportsSalesReturn
+
+    ''' <summary>
+    ''' where is "" (Show All) or a condition on @Search, which takes search.
+    ''' </summary>
+    Private Sub ShowReport(ByVal where As String, ByVal search As String)
+        Try
+            Dim con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+            con.Open()
+            Dim da As New SqlDataAdapter("SELECT * FROM SalesReturn" & where, con)
+            da.SelectCommand.Parameters.AddWithValue("@Search", search)
+            Dim ds As New DataSet
+            da.Fill(ds, "SalesReturn")
+
+            da = New SqlDataAdapter("SELECT * FROM SalesReturnItem Where ItemReturnNo IN (SELECT SalesReturnNo FROM SalesReturn" & where & ")", con)
+            da.SelectCommand.Parameters.AddWithValue("@Search", search)
+            da.Fill(ds, "SalesReturnItem")
+
+            da = New SqlDataAdapter("SELECT * FROM StoreInfo where StoreName= @StoreName", con)
+            da.SelectCommand.Parameters.AddWithValue("@StoreName", frmMain.lblCompanyName.Text)
+            da.Fill(ds, "StoreInfo")
+
+            Dim rpt As New rptSalesReturn
+            rpt.SetDataSource(ds)
+            frmReportsViewer.CrystalReportViewer1.ReportSource = rpt
+            frmReportsViewer.MdiParent = frmMain
+            frmReportsViewer.Show()
+            con.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
+        ShowReport("", "")
+    End Sub
+
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
+        ShowReport(" Where SalesNo LIKE '%' + @Search + '%'", txtSalesNo.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
+        ShowReport(" Where CustomerName LIKE '%' + @Search + '%'", txtCustomerName.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
+        ShowReport(" Where Address LIKE '%' + @Search + '%'", txtAddress.Text)
+    End Sub
+
+    Private Sub CloudStartMenuButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton7.Click
+        If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close " & Me.Text & " ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Me.Close()
+        End If
+    End Sub
 End Class

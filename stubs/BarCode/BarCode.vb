@@ -118,12 +118,16 @@ Namespace Aspose.BarCode.Windows.Forms
         Public Property xDimension As Single
         Public Property yDimension As Single
 
+        ' The control takes the width of its barcode (1 pixel per bar, the text below) so that all of it shows.
         Public Property CodeText As String
             Get
                 Return _CodeText
             End Get
             Set(value As String)
                 _CodeText = value
+                Using image = Draw(0, Height)
+                    If image IsNot Nothing Then Width = image.Width
+                End Using
                 Invalidate()
             End Set
         End Property
@@ -131,18 +135,22 @@ Namespace Aspose.BarCode.Windows.Forms
         ' A new Code 128 image of CodeText (Nothing when there is no text to encode).
         Public ReadOnly Property BarCodeImage As Image
             Get
-                If String.IsNullOrEmpty(_CodeText) Then Return Nothing
-                Dim writer As New ZXing.BarcodeWriter With {.Format = ZXing.BarcodeFormat.CODE_128}
-                writer.Options.Width = 300
-                writer.Options.Height = 100
-                Return writer.Write(_CodeText)
+                Return Draw(300, 100)
             End Get
         End Property
 
+        Private Function Draw(width As Integer, height As Integer) As Bitmap
+            If String.IsNullOrEmpty(_CodeText) Then Return Nothing
+            Dim writer As New ZXing.BarcodeWriter With {.Format = ZXing.BarcodeFormat.CODE_128}
+            writer.Options.Width = width
+            writer.Options.Height = height
+            Return writer.Write(_CodeText)
+        End Function
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Using image = BarCodeImage
-                If image IsNot Nothing Then e.Graphics.DrawImage(image, ClientRectangle)
+            Using image = Draw(0, ClientSize.Height)
+                If image IsNot Nothing Then e.Graphics.DrawImageUnscaled(image, 0, 0)
             End Using
         End Sub
     End Class

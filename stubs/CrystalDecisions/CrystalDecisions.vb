@@ -72,10 +72,28 @@ Namespace CrystalDecisions.Windows.Forms
                 Dim report = TryCast(value, CrystalReports.Engine.ReportDocument)
                 If report Is Nothing Then Return
                 lblTitle.Text = report.Name
+                ' Show does nothing to a viewer window that is already open, so a new report brings it to the front.
+                If FindForm() IsNot Nothing AndAlso FindForm().Visible Then FindForm().Activate()
                 If report.DataSource Is Nothing Then Return
                 For Each table As DataTable In report.DataSource.Tables
                     Dim page As New TabPage(table.TableName) With {.Name = table.TableName}
-                    page.Controls.Add(New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .DataSource = table})
+                    Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .AutoGenerateColumns = False}
+                    ' A column for each of the table's; pictures (the items' barcodes), which Mono's own columns leave out, as images.
+                    For Each column As DataColumn In table.Columns
+                        Dim gridColumn As DataGridViewColumn = New DataGridViewTextBoxColumn
+                        If column.DataType Is GetType(Byte()) Then
+                            gridColumn = New DataGridViewImageColumn With {.Width = 160, .ImageLayout = DataGridViewImageCellLayout.Zoom}
+                            grid.RowTemplate.Height = 60
+                        End If
+                        gridColumn.Name = column.ColumnName
+                        gridColumn.DataPropertyName = column.ColumnName
+                        grid.Columns.Add(gridColumn)
+                    Next
+                    ' An item without a barcode (NULL) shows an empty cell (Mono's image cell cannot format DBNull).
+                    AddHandler grid.CellFormatting, Sub(sender, e) If IsDBNull(e.Value) AndAlso TypeOf grid.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then e.Value = Nothing : e.FormattingApplied = True
+                    grid.BindingContext = New BindingContext()
+                    grid.DataSource = table
+                    page.Controls.Add(grid)
                     tabTables.TabPages.Add(page)
                 Next
             End Set

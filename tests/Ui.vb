@@ -2,6 +2,25 @@ Imports System.IO
 Imports System.Threading
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+<Assembly: FreshForms>
+
+''' <summary>Each test starts with new default instances of the program's forms.</summary>
+<AttributeUsage(AttributeTargets.Assembly)>
+Public Class FreshFormsAttribute
+    Inherits Xunit.Sdk.BeforeAfterTestAttribute
+
+    Public Overrides Sub Before(methodUnderTest As Reflection.MethodInfo)
+        Ui.Pump(100)
+        Ui.ForgetPostError()
+        Ui.Run(Sub()
+                   Dim forms = BrabeDex.My.MyProject.Forms
+                   For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType))
+                       Dim f = forms.GetType().GetField("m_" & p.Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+                       If f IsNot Nothing AndAlso f.GetValue(forms) IsNot Nothing Then p.SetValue(forms, Nothing)
+                   Next
+               End Sub)
+    End Sub
+End Class
 
 ''' <summary>
 ''' Runs the program's forms on one UI thread with a message loop, answers the message boxes they open,
@@ -91,17 +110,36 @@ Public Module Ui
 
     ''' <summary>Starts an action on the UI thread without waiting, for one that opens a modal dialog.</summary>
     Public Sub Post(action As Action)
-        uiContext.Post(Sub() action(), Nothing)
+        ' A dialog closed by the last step is hidden but its ShowDialog has not returned yet: wait for that first.
+        For i As Integer = 1 To 100
+            If Not Run(Function() Application.OpenForms.Cast(Of Form)().Concat(Seen).Any(Function(f) Not f.IsDisposed AndAlso f.Modal AndAlso Not f.Visible)) Then Exit For
+            Thread.Sleep(50)
+        Next
+        uiContext.Post(Sub()
+                           Try
+                               action()
+                           Catch ex As Exception
+                               postError = ex
+                           End Try
+                       End Sub, Nothing)
+    End Sub
+    Private postError As Exception
+
+    ''' <summary>A posted action of an earlier test that failed after that test ended (its form closed under it).</summary>
+    Public Sub ForgetPostError()
+        postError = Nothing
     End Sub
 
-    ''' <summary>Waits until a form of the type is open and visible, and returns it.</summary>
+    ''' <summary>Waits until a form of the type is visible, and returns the newest.</summary>
     Public Function WaitFor(Of T As Form)() As T
-        For i As Integer = 1 To 100
-            Dim f = Run(Function() Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible))
+        For i As Integer = 1 To 300
+            Dim err = Threading.Interlocked.Exchange(postError, Nothing)
+            If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
+            Dim f = Run(Function() Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible AndAlso Not x.IsDisposed))
             If f IsNot Nothing Then Return f
             Threading.Thread.Sleep(100)
         Next
-        Throw New TimeoutException(GetType(T).Name & " did not open")
+        Throw New TimeoutException(GetType(T).Name & " did not open. Messages: " & String.Join(" | ", TakeMessages()))
     End Function
 
     ''' <summary>Queues the answers for the next message boxes; unqueued ones are answered Yes or OK.</summary>

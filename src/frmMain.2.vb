@@ -147,6 +147,7 @@ Partial Public Class frmMain
                 End
             Else : End
             End If
+        Else : e.Cancel = True
         End If
     End Sub
     ''' <summary>
@@ -246,11 +247,11 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub Expando1_StateChanged(ByVal sender As System.Object, ByVal e As XPExplorerBar.ExpandoEventArgs)
+    Private Sub Expando1_StateChanged(ByVal sender As System.Object, ByVal e As XPExplorerBar.ExpandoEventArgs) Handles Expando1.StateChanged
 
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -285,17 +286,17 @@ Partial Public Class frmMain
 
     End Sub
 
-    Private Sub FileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileToolStripMenuItem.Click
     End Sub
 
-    Private Sub FileToolStripMenuItem_DropDownOpened(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub FileToolStripMenuItem_DropDownOpened(ByVal sender As Object, ByVal e As System.EventArgs) Handles FileToolStripMenuItem.DropDownOpened
     End Sub
 
-    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
 
     End Sub
 
-    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click, ExitToolStripMenuItem.Click
         'End the Application.
         If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", Are You Sure To Close ?", MsgBoxStyle.Question + vbYesNo) = MsgBoxResult.Yes Then
             If MsgBox(frmQuickLaunch.lblUserName.Text & ", There Seems To " & _
@@ -304,17 +305,18 @@ Partial Public Class frmMain
                 "Do You Want To Create Backup Of Database?", vbQuestion + vbYesNo, _
                "Close Interface?") = MsgBoxResult.Yes Then
                 Form1.ShowDialog()
+                End
             Else : End
             End If
         End If
     End Sub
 
-    Private Sub CompanyInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CompanyInformationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CompanyInformationToolStripMenuItem.Click
         frmStoreInfo.ShowDialog()
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim btn As Button = CType(sender, Button)
 
         ' The branch depends on the exact button text set in Load. Any other text, including a
@@ -335,18 +337,18 @@ Partial Public Class frmMain
     ''' This uses the same default instance as the Sales Invoice menu item, so both open one shared
     ''' window.
     ''' </summary>
-    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         frmSalesInvoice.MdiParent = Me
         frmSalesInvoice.Show()
         frmSalesInvoice.Activate()
     End Sub
 
-    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         frmSalesReturn.MdiParent = Me
         frmSalesReturn.Show()
     End Sub
 
-    Private Sub btnLogOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLogOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogOff.Click, LogOffToolStripMenuItem.Click
         ' The progress bar is reset before Timer3 starts, so it begins from 0 on each log off.
         frmQuickLaunch.ProgressBar1.Value = 0
         frmQuickLaunch.Timer3.Enabled = True
@@ -354,26 +356,26 @@ Partial Public Class frmMain
     End Sub
 
 
-    Private Sub UserAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UserAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserAccountToolStripMenuItem.Click
         frmUserInfo.MdiParent = Me
         frmUserInfo.Show()
         frmUserInfo.Activate()
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         frmTaxGroups.MdiParent = Me
         frmTaxGroups.Show()
         frmTaxGroups.Activate()
     End Sub
 
-    Private Sub ItemTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ItemTypesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemTypesToolStripMenuItem.Click
         frmItemTypes.MdiParent = Me
         frmItemTypes.Show()
         frmItemTypes.Activate()
 
     End Sub
 
-    Private Sub ManufactureCompanyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ManufactureCompanyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManufactureCompanyToolStripMenuItem.Click, CloudStartMenuButton8.Click
         frmManufacture.MdiParent = Me
         frmManufacture.Show()
         frmManufacture.Activate()
@@ -384,33 +386,33 @@ Partial Public Class frmMain
     ''' forward instead of creating another. After the window is closed, the next use gets a new
     ''' instance.
     ''' </summary>
-    Private Sub ItemsInStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ItemsInStockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ItemsInStockToolStripMenuItem.Click, CloudStartMenuButton6.Click
         frmItemsInStock.MdiParent = Me
         frmItemsInStock.Show()
         frmItemsInStock.Activate()
 
     End Sub
 
-    Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VendorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsToolStripMenuItem.Click, CloudStartMenuButton9.Click
         frmVendors.MdiParent = Me
         frmVendors.Show()
         frmVendors.Activate()
 
     End Sub
 
-    Private Sub DamageSTockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DamageSTockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageSTockToolStripMenuItem.Click, CloudStartMenuButton7.Click
         frmDamageStock.MdiParent = Me
         frmDamageStock.Show()
         frmDamageStock.Activate()
     End Sub
 
-    Private Sub PurchaseOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PurchaseOrderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseOrderToolStripMenuItem.Click
         frmPurchaseOrder.MdiParent = Me
         frmPurchaseOrder.Show()
         frmPurchaseOrder.Activate()
     End Sub
 
-    Private Sub InventoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub InventoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InventoryToolStripMenuItem.Click
 
     End Sub
 
@@ -430,7 +432,7 @@ Partial Public Class frmMain
     ''' <summary>
     ''' The timeout is counted in ticks, so the real delay depends on Timer2's interval.
     ''' </summary>
-    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
 
         Counter += 1
@@ -451,103 +453,163 @@ Partial Public Class frmMain
 
 
     End Sub
-    Private Sub Expando1_StateChanged_1(ByVal sender As System.Object, ByVal e As XPExplorerBar.ExpandoEventArgs)
+    Private Sub Expando1_StateChanged_1(ByVal sender As System.Object, ByVal e As XPExplorerBar.ExpandoEventArgs) Handles Expando1.StateChanged
 
     End Sub
 
-    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PurchaseInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseInvoiceToolStripMenuItem.Click, CloudStartMenuButton2.Click
         frmPurchaseInvoice.MdiParent = Me
         frmPurchaseInvoice.Show()
         frmPurchaseInvoice.Activate()
     End Sub
 
-    Private Sub PurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PurchaseReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnToolStripMenuItem.Click, CloudStartMenuButton3.Click
         frmPurchaseReturn.MdiParent = Me
         frmPurchaseReturn.Show()
         frmPurchaseReturn.Activate()
     End Sub
 
-    Private Sub VendorPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VendorPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorPaymentToolStripMenuItem.Click, CloudStartMenuButton11.Click
         frmVendorsPayment.MdiParent = Me
         frmVendorsPayment.Show()
         frmVendorsPayment.Activate()
     End Sub
 
-    Private Sub AccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AccountsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountsToolStripMenuItem.Click, CloudStartMenuButton10.Click
         frmAccountsMaster.MdiParent = Me
         frmAccountsMaster.Show()
         frmAccountsMaster.Activate()
     End Sub
 
-    Private Sub AccountsRegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AccountsRegisterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccountsRegisterToolStripMenuItem.Click
         frmAccountRegister.MdiParent = Me
         frmAccountRegister.Show()
         frmAccountRegister.Activate()
     End Sub
 
-    Private Sub CustomersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CustomersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustomersToolStripMenuItem.Click, CloudStartMenuButton5.Click
         frmCustomer.MdiParent = Me
         frmCustomer.Show()
         frmCustomer.Activate()
     End Sub
-    Private Sub SalesInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesInvoiceToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesInvoiceToolStripMenuItem.Click
         frmSalesInvoice.MdiParent = Me
         frmSalesInvoice.Show()
         frmSalesInvoice.Activate()
     End Sub
 
-    Private Sub SalesReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesReturnToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReturnToolStripMenuItem.Click
         frmSalesReturn.MdiParent = Me
         frmSalesReturn.Show()
         frmSalesReturn.Activate()
     End Sub
 
-    Private Sub StockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StockToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StockToolStripMenuItem.Click
         frmReportsItemsInStock.MdiParent = Me
         frmReportsItemsInStock.Show()
         frmReportsItemsInStock.Activate()
     End Sub
 
-    Private Sub SalesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesToolStripMenuItem2.Click
         frmReportsSales.MdiParent = Me
         frmReportsSales.Show()
         frmReportsSales.Activate()
     End Sub
 
-    Private Sub SalesReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SalesReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesReturnToolStripMenuItem1.Click
         frmReportsSalesReturn.MdiParent = Me
         frmReportsSalesReturn.Show()
         frmReportsSalesReturn.Activate()
     End Sub
 
-    Private Sub PurchaseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PurchaseToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseToolStripMenuItem2.Click
         frmReportsPurchase.MdiParent = Me
         frmReportsPurchase.Show()
         frmReportsPurchase.Activate()
     End Sub
 
-    Private Sub PurchaseReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PurchaseReturnToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PurchaseReturnToolStripMenuItem1.Click
         frmReportsPurchaseReturn.MdiParent = Me
         frmReportsPurchaseReturn.Show()
         frmReportsPurchaseReturn.Activate()
     End Sub
 
-    Private Sub VendorsPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VendorsPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VendorsPaymentToolStripMenuItem.Click
         frmReportsVendorPayment.MdiParent = Me
         frmReportsVendorPayment.Show()
         frmReportsVendorPayment.Activate()
     End Sub
 
-    Private Sub DamageStockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DamageStockToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DamageStockToolStripMenuItem1.Click
         frmReportsDamageStock.MdiParent = Me
         frmReportsDamageStock.Show()
         frmReportsDamageStock.Activate()
 
     End Sub
 
-    Private Sub ProfitAndLossAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProfitAndLossAccountToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfitAndLossAccountToolStripMenuItem.Click
         frmReportsAccountsRegister.MdiParent = Me
         frmReportsAccountsRegister.Show()
         frmReportsAccountsRegister.Activate()
+    End Sub
+
+    Private Sub DoctorsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorsToolStripMenuItem.Click
+        frmDoctor.MdiParent = Me
+        frmDoctor.Show()
+        frmDoctor.Activate()
+    End Sub
+
+    Private Sub PatientToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientToolStripMenuItem.Click
+        frmPatient.MdiParent = Me
+        frmPatient.Show()
+        frmPatient.Activate()
+    End Sub
+
+    Private Sub PatientPrescriptionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientPrescriptionToolStripMenuItem.Click, PatientPrescriptionToolStripMenuItem1.Click
+        frmPrescription.MdiParent = Me
+        frmPrescription.Show()
+        frmPrescription.Activate()
+    End Sub
+
+    Private Sub DoctorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DoctorToolStripMenuItem.Click
+        frmReportsDoctor.MdiParent = Me
+        frmReportsDoctor.Show()
+        frmReportsDoctor.Activate()
+    End Sub
+
+    Private Sub PatientToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PatientToolStripMenuItem1.Click
+        frmReportsPatient.MdiParent = Me
+        frmReportsPatient.Show()
+        frmReportsPatient.Activate()
+    End Sub
+
+    Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupToolStripMenuItem.Click
+        Form1.ShowDialog()
+    End Sub
+
+    ''' <summary>
+    ''' The chosen backup file replaces the whole database.
+    ''' </summary>
+    Private Sub RestoreToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestoreToolStripMenuItem.Click
+        Dim OpenFileDialog As New OpenFileDialog
+        OpenFileDialog.Filter = "Backup Files (*.bak)|*.bak|All Files (*.*)|*.*"
+        If OpenFileDialog.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+            If MsgBox("" & frmQuickLaunch.lblUserName.Text & ", The Database Will Be Replaced By The Backup. Are You Sure To Restore ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                Try
+                    If conn.State = ConnectionState.Closed Then conn.Open()
+                    str = "RESTORE DATABASE BriraVex14 FROM DISK = @Path"
+                    Dim cmd As New SqlCommand(str, conn)
+                    cmd.Parameters.AddWithValue("@Path", OpenFileDialog.FileName)
+                    cmd.ExecuteNonQuery()
+                    MsgBox("Database Restored Successfully!", MsgBoxStyle.Information)
+                Catch ex As Exception
+                    MsgBox(ex.Message, MsgBoxStyle.Critical)
+                End Try
+            End If
+        End If
+    End Sub
+
+    Private Sub CheckForUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckForUpdatesToolStripMenuItem.Click
+        AutomaticUpdater1.ForceCheckForUpdate()
     End Sub
 End Class

@@ -77,6 +77,15 @@ Public Class frmQuickLaunch
         ' Each tick adds 10, and a value past the bar's Maximum makes the setter throw; with a
         ' maximum of 100, ten ticks fill it.
         ProgressBar1.Value = ProgressBar1.Value + 10
+        ' Log off ends when the bar is full: back to frmLogin, as frmMain.Timer2_Tick does after idle time.
+        If ProgressBar1.Value = 100 Then
+            Timer3.Enabled = False
+            ProgressBar1.Value = 0
+            frmLogin.txtUserName.ReadOnly = False
+            frmLogin.Show()
+            frmLogin.Activate()
+            frmMain.Hide()
+        End If
     End Sub
 
     Private Sub Ex4_StateChanged(ByVal sender As System.Object, ByVal e As XPExplorerBar.ExpandoEventArgs)

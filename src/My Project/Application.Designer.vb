@@ -16,7 +16,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.BrabeDex.frmMain
+            Me.MainForm = Global.BrabeDex.frmLogin
         End Sub
     End Class
 End Namespace

@@ -25,6 +25,11 @@ Namespace SoftwareLock
             End Get
         End Property
 
+        ' The maker's key check is not here, so no serial key is accepted.
+        Public Function Register(ByVal SerialKey As String) As Boolean
+            Return False
+        End Function
+
         Public Function CancelRegistration() As Boolean
             Return False
         End Function

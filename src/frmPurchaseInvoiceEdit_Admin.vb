@@ -171,7 +171,7 @@ Public Class frmPurchaseInvoiceEdit_Admin
                 If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     'update Purchase table record
 
-                    str = ("Update Purchase Set VendorNo=@VendorNo,VendorName=@VendorName,Address=@Address,Amount=@Amount,Tax=@Tax,AdditionalTax=@AdditionalTax,Discount=@Discount,TotalAmount=@TotalAmount Where PurchaseNo=(@PurchaseNo)")
+                    str = ("Update Purchase Set Vendor=@VendorNo,VendorName=@VendorName,Address=@Address,Amount=@Amount,Tax=@Tax,AdditionalTax=@AdditionalTax,Discount=@Discount,TotalAmount=@TotalAmount Where PurchaseNo=(@PurchaseNo)")
                     Dim cmd1 As New SqlCommand(str, conn)
                     cmd1.Parameters.AddWithValue("@VendorNo", txtVendorNo.Text)
                     cmd1.Parameters.AddWithValue("@VendorName", txtVendorName.Text)

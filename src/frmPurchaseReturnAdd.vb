@@ -130,17 +130,19 @@ Public Class frmPurchaseReturnAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Update Items set QtyAvailable=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo)"
+                str = "Update SubItems set Qty=@QtyAvailable,StockValue=@StockValue where ItemNo=(@ItemNo) And BatchNo=(@BatchNo)"
                 Dim cmds As SqlCommand = New SqlCommand(str, conn)
                 cmds.Parameters.AddWithValue("@QtyAvailable", txtQtyLeft.Text)
                 cmds.Parameters.AddWithValue("@StockValue", txtStockValue.Text)
                 cmds.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmds.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmds.ExecuteReader()
-                str = "Insert into PurchaseReturnItem values(@PurchaseReturnNo,@ItemNo,@MedicineName,@Qty,@CostPrice,@Amount)"
+                str = "Insert into PurchaseReturnItem values(@PurchaseReturnNo,@ItemNo,@MedicineName,@BatchNo,@Qty,@CostPrice,@Amount)"
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@PurchaseReturnNo", txtPurchaseReturnNo.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
                 cmd.Parameters.AddWithValue("@MedicineName", txtMEdicineName.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.Parameters.AddWithValue("@Qty", txtPurchaseQty.Text)
                 cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
@@ -498,7 +500,7 @@ Public Class frmPurchaseReturnAdd
                 If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = Windows.Forms.DialogResult.Yes Then
                     ' The header insert and the vendor update run as separate commands. If the
                     ' update fails, the return row stays saved and the balance is unchanged.
-                    str = "Insert Into PurchaseReturn Values (@PurchaseReturnNo,@Date,@Month,@PurchaseNo,@PurchaseDate,@VendorNo,@VendorName,@Address,@Amount,'0','0','0',@TotalAmount,@Description)"
+                    str = "Insert Into PurchaseReturn Values (@PurchaseReturnNo,@Date,@Month,@PurchaseNo,@PurchaseDate,@VendorNo,@VendorName,@Address,@Amount,'0','0',@TotalAmount,@Description)"
                     Dim cmd As New SqlCommand(str, conn)
                     cmd.Parameters.AddWithValue("@PurchaseReturnNo", txtPurchaseReturnNo.Text)
                     cmd.Parameters.AddWithValue("@Date", dtpDate.Text)

@@ -104,7 +104,7 @@ Public Class frmPurchaseReturnAddSelectItem
                 conn.Open()
             End If
 
-            str = "Select QtyAvailable From Items Where ItemNo=@ItemNo"
+            str = "Select Qty From SubItems Where ItemNo=@ItemNo"
 
             Dim oeasy03Cmd As New SqlDataAdapter(str, conn)
             oeasy03Cmd.SelectCommand.Parameters.AddWithValue("@ItemNo", Convert.ToString(dgrdItems(1, RowIndex).Value))
@@ -142,7 +142,7 @@ Public Class frmPurchaseReturnAddSelectItem
                     conn.Open()
                 End If
 
-                str = "Select QtyAvailable From Items Where ItemNo=@ItemNo"
+                str = "Select Qty From SubItems Where ItemNo=@ItemNo"
 
                 Dim oeasy03Cmd As New SqlDataAdapter(str, conn)
                 oeasy03Cmd.SelectCommand.Parameters.AddWithValue("@ItemNo", Convert.ToString(dgrdItems(1, RowIndex).Value))

@@ -28,6 +28,7 @@ Partial Class frmVendorsPaymentEdit
         Me.btnSelectVendor = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.txtDescription = New System.Windows.Forms.TextBox()
         Me.Label11 = New System.Windows.Forms.Label()
+        Me.btnSave = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.btnClose = New CloudToolkitN6.Windows.Vista.CloudStartMenuButton()
         Me.cmbPaymentMode = New System.Windows.Forms.ComboBox()
         Me.txtChequeNo = New System.Windows.Forms.TextBox()
@@ -126,6 +127,37 @@ Partial Class frmVendorsPaymentEdit
         Me.Label11.Size = New System.Drawing.Size(80, 13)
         Me.Label11.TabIndex = 993
         Me.Label11.Text = "Description :"
+        '
+        'btnSave
+        '
+        Me.btnSave.AnimationOpacityChange = 0.1R
+        Me.btnSave.BackColor = System.Drawing.Color.Transparent
+        Me.btnSave.ButtonText = "Save"
+        Me.btnSave.ClickedColors_1 = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(70, Byte), Integer))
+        Me.btnSave.ClickedColors_2 = System.Drawing.Color.FromArgb(CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer), CType(CType(49, Byte), Integer))
+        Me.btnSave.ClickedColors_3 = System.Drawing.Color.FromArgb(CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer), CType(CType(12, Byte), Integer))
+        Me.btnSave.ClickedColors_4 = System.Drawing.Color.FromArgb(CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer), CType(CType(10, Byte), Integer))
+        Me.btnSave.ControlOpacity = CType(255, Short)
+        Me.btnSave.CornerRadius = CType(8, Short)
+        Me.btnSave.DrawHoverOverIcon = False
+        Me.btnSave.Font = New System.Drawing.Font("Segoe UI", 13.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Pixel)
+        Me.btnSave.ForeColor = System.Drawing.Color.White
+        Me.btnSave.GlowColor = System.Drawing.Color.FromArgb(CType(CType(79, Byte), Integer), CType(CType(215, Byte), Integer), CType(CType(226, Byte), Integer))
+        Me.btnSave.Icon = Nothing
+        Me.btnSave.IsAnimated = True
+        Me.btnSave.Location = New System.Drawing.Point(459, 337)
+        Me.btnSave.MaximumGlowOpacity = 0.8R
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.NormalColors_1 = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.btnSave.NormalColors_2 = System.Drawing.Color.Blue
+        Me.btnSave.NormalColors_3 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSave.NormalColors_4 = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnSave.Size = New System.Drawing.Size(100, 31)
+        Me.btnSave.StartMenuIndex = 0
+        Me.btnSave.TabIndex = 992
+        Me.btnSave.TextCentered = True
+        Me.btnSave.TextDistanceFromBorder = 5
+        Me.btnSave.TextIconRelation = CloudToolkitN6.Windows.Vista.CloudStartMenuButton.TextIconRelation_Enum.Horizontal_Text_Icon
         '
         'btnClose
         '
@@ -347,6 +379,7 @@ Partial Class frmVendorsPaymentEdit
         Me.Controls.Add(Me.btnSelectVendor)
         Me.Controls.Add(Me.txtDescription)
         Me.Controls.Add(Me.Label11)
+        Me.Controls.Add(Me.btnSave)
         Me.Controls.Add(Me.btnClose)
         Me.Controls.Add(Me.cmbPaymentMode)
         Me.Controls.Add(Me.txtChequeNo)
@@ -384,6 +417,7 @@ Partial Class frmVendorsPaymentEdit
     Friend WithEvents btnSelectVendor As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents txtDescription As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btnSave As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents btnClose As CloudToolkitN6.Windows.Vista.CloudStartMenuButton
     Friend WithEvents cmbPaymentMode As System.Windows.Forms.ComboBox
     Friend WithEvents txtChequeNo As System.Windows.Forms.TextBox

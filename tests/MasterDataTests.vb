@@ -7,11 +7,6 @@ Imports BrabeDex.My
 ''' records through its own dialog or boxes, finds one by search, edits one and deletes one.
 ''' </summary>
 Public Class MasterDataTests
-    ''' <summary>Raises a protected On... event method (OnClick, OnDoubleClick, OnKeyPress) as a user would.</summary>
-    Private Shared Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
-        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {If(e, EventArgs.Empty)})
-    End Sub
-
     ''' <summary>Makes row i of the grid current and clicks it.</summary>
     Private Shared Sub ClickRow(g As DataGridView, i As Integer)
         g.CurrentCell = g(0, i)

@@ -7,10 +7,6 @@ Imports BrabeDex.My
 ''' </summary>
 Public Class PeopleAndAccountsTests
     ' Raises a protected On... event method (the CloudStartMenuButton stand-in has no PerformClick).
-    Private Shared Sub Raise(c As Object, Optional method As String = "OnClick")
-        c.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {GetType(EventArgs)}, Nothing).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ' Opens a modal dialog with the list's action, fills it, clicks Save answering Yes, and checks it closed.
     Private Shared Sub Dialog(Of T As Form)(open As Action, fill As Action(Of T))
         Ui.Post(open)

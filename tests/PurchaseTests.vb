@@ -32,11 +32,6 @@ Public Class PurchaseTests
         Ui.TakeMessages()
     End Sub
 
-    ''' <summary>Raises a control's event as the user's click or key does (OnClick, OnKeyPress, ...).</summary>
-    Private Sub Raise(c As Control, method As String, Optional e As EventArgs = Nothing)
-        GetType(Control).GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, New Object() {If(e, EventArgs.Empty)})
-    End Sub
-
     ''' <summary>Makes row i of a grid the current one, then clicks it (or double-clicks).</summary>
     Private Sub Pick(grid As DataGridView, i As Integer, Optional method As String = "OnClick")
         grid.CurrentCell = grid.Rows(i).Cells.Cast(Of DataGridViewCell)().First(Function(x) x.Visible)

@@ -27,10 +27,6 @@ Public Class SalesTests
         End If
     End Sub
 
-    Private Shared Sub Raise(c As Object, method As String, e As EventArgs)
-        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     Private Shared Sub Enter(t As TextBox)
         Raise(t, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
     End Sub

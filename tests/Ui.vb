@@ -136,7 +136,10 @@ Public Module Ui
             Dim err = Threading.Interlocked.Exchange(postError, Nothing)
             If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
             Dim f = Run(Function() Application.OpenForms.OfType(Of T)().LastOrDefault(Function(x) x.Visible AndAlso Not x.IsDisposed))
-            If f IsNot Nothing Then Return f
+            If f IsNot Nothing Then
+                Run(Sub() Seen.Add(f))
+                Return f
+            End If
             Threading.Thread.Sleep(100)
         Next
         Throw New TimeoutException(GetType(T).Name & " did not open. Messages: " & String.Join(" | ", TakeMessages()))
@@ -173,6 +176,12 @@ Public Module Ui
         Dim fi = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Return If(fi Is Nothing, f.Text, CStr(fi.GetValue(f)))
     End Function
+
+    ''' <summary>Raises a protected On... event method (OnClick, OnDoubleClick, OnKeyPress) as a user would.</summary>
+    Public Sub Raise(c As Object, Optional method As String = "OnClick", Optional e As EventArgs = Nothing)
+        e = If(e, EventArgs.Empty)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
 
     Public Function AllControls(c As Control) As IEnumerable(Of Control)
         Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))

@@ -90,8 +90,9 @@ Public Class frmPatientEdit
                 If txtSpeciality.Text = "" Then txtSpeciality.Text = "--"
                 If txtAffiliation.Text = "" Then txtAffiliation.Text = "--"
                 If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
-                    str = "Update Patient Set FullName=@FullName,Address=@Address,City=@City,State=@State,Postal=@Postal,Country=@Country,PhoneNo=@PhoneNo,Allergies=@Allergies Where PatientNo=@PatientNo"
+                    str = "Update Patient Set [Patient Type]=@PatientType,FullName=@FullName,Address=@Address,City=@City,State=@State,Postal=@Postal,Country=@Country,PhoneNo=@PhoneNo,Allergies=@Allergies Where PatientNo=@PatientNo"
                     Dim cmd As New SqlCommand(str, conn)
+                    cmd.Parameters.AddWithValue("@PatientType", txtAffiliation.Text)
                     cmd.Parameters.AddWithValue("@FullName", txtName.Text)
                     cmd.Parameters.AddWithValue("@Address", txtAddress.Text)
                     cmd.Parameters.AddWithValue("@City", txtCity.Text)
@@ -145,8 +146,9 @@ Public Class frmPatientEdit
             If txtSpeciality.Text = "" Then txtSpeciality.Text = "--"
             If txtAffiliation.Text = "" Then txtAffiliation.Text = "--"
             If MsgBox("Are You Sure To Save Record?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = MsgBoxResult.Yes Then
-                str = "Update Patient Set FullName=@FullName,Address=@Address,City=@City,State=@State,Postal=@Postal,Country=@Country,PhoneNo=@PhoneNo,Allergies=@Allergies Where PatientNo=@PatientNo"
+                str = "Update Patient Set [Patient Type]=@PatientType,FullName=@FullName,Address=@Address,City=@City,State=@State,Postal=@Postal,Country=@Country,PhoneNo=@PhoneNo,Allergies=@Allergies Where PatientNo=@PatientNo"
                 Dim cmd As New SqlCommand(str, conn)
+                cmd.Parameters.AddWithValue("@PatientType", txtAffiliation.Text)
                 cmd.Parameters.AddWithValue("@FullName", txtName.Text)
                 cmd.Parameters.AddWithValue("@Address", txtAddress.Text)
                 cmd.Parameters.AddWithValue("@City", txtCity.Text)

@@ -8,10 +8,10 @@ Public Class frmPurchaseInvoiceAdd
     Dim str As String
     Dim Flag As Boolean
     ''' <summary>
-    ''' Total is an Integer, so amount plus both taxes is rounded when stored here; for example,
-    ''' 100.4 + 5.02 = 105.42 becomes 105. The discount handler subtracts from this rounded figure.
+    ''' Amount plus both taxes; for example, 100.4 + 5.02 = 105.42. The discount handler subtracts
+    ''' from this figure.
     ''' </summary>
-    Dim Total As Integer
+    Dim Total As Double
     Dim QtyInStock As Integer = 0
 
     ''' <summary>

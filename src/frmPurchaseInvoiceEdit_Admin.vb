@@ -7,7 +7,7 @@ Public Class frmPurchaseInvoiceEdit_Admin
     Private conn As SqlConnection = New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
     Dim Flag As Boolean
-    Dim Total As Integer
+    Dim Total As Double
     'clear all controls
     Sub clearAllFields()
         ' Errors from setting Text are skipped so the loop keeps going. Only direct children of
@@ -41,11 +41,11 @@ Public Class frmPurchaseInvoiceEdit_Admin
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' Only ItemNo is matched here, so when several batches exist only the first
-                ' returned row is read.
-                str = "Select Qty From SubItems Where ItemNo=@ItemNo"
+                ' The line's own batch is read.
+                str = "Select Qty From SubItems Where ItemNo=@ItemNo AND BatchNo=@BatchNo"
                 Dim da1 As New SqlDataAdapter(str, conn)
                 da1.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems(1, i).Value)
+                da1.SelectCommand.Parameters.AddWithValue("@BatchNo", dgrdItems(3, i).Value)
                 Dim dtbl1 As New DataTable
                 da1.Fill(dtbl1)
                 ' With no SubItems row this throws, and the inner Catch leaves the stock box as it
@@ -96,7 +96,8 @@ Public Class frmPurchaseInvoiceEdit_Admin
                     txtQtyLeft.Text = Val(txtQtyInStock.Text) - Val(txtPurchaseQty.Text)
                     txtStockValue.Text = Val(txtQtyLeft.Text) * Val(txtCostPrice.Text)
                     ' The item amount is recomputed here as qty times cost (20 * 4 = 80), and that
-                    ' value is what gets subtracted from the invoice amount below.
+                    ' value is what gets subtracted from the invoice amount and the vendor balance
+                    ' below.
                     txtItemAmount.Text = Val(txtPurchaseQty.Text) * Val(txtCostPrice.Text)
 
                 Catch ex As Exception
@@ -135,8 +136,8 @@ Public Class frmPurchaseInvoiceEdit_Admin
                 dgrdItems.Rows.Remove(dgrdItems.CurrentRow)
                 'Here we subtract remove item amount from previous amount
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtItemAmount.Text)
-
-                txtTotalAmount.Text = txtAmount.Text
+                txtBalanceAmount.Text = Val(txtBalanceAmount.Text) - Val(txtItemAmount.Text)
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtQtyInStock.Clear()
@@ -187,10 +188,6 @@ Public Class frmPurchaseInvoiceEdit_Admin
                     End If
                     cmd1.ExecuteReader()
                     conn.Close()
-
-                    ' After a removal txtItemAmount has been cleared, so Val gives 0 and the
-                    ' balance is unchanged. Otherwise, for example, 1000 - 80 gives 920.
-                    txtBalanceAmount.Text = Val(txtBalanceAmount.Text) - Val(txtItemAmount.Text)
 
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
@@ -306,9 +303,8 @@ Public Class frmPurchaseInvoiceEdit_Admin
                 End If
                 cmd1.ExecuteReader()
                 conn.Close()
-                ' Same rule as the Ctrl+S path: an empty txtItemAmount subtracts 0. If the vendor
-                ' update fails, the Purchase update already made stays and the form stays open.
-                txtBalanceAmount.Text = Val(txtBalanceAmount.Text) - Val(txtItemAmount.Text)
+                ' If the vendor update fails, the Purchase update already made stays and the form
+                ' stays open.
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If

@@ -47,11 +47,10 @@ Public Class frmPurchaseReturnAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' The invoice text is also looked up as a PurchaseReturnNo, and a matching row
-                ' stops the header from loading.
-                str = "Select * from PurchaseReturn Where PurchaseReturnNo=@PurchaseReturnNo"
+                ' A return of this purchase already on record stops the header from loading.
+                str = "Select * from PurchaseReturn Where PurchaseNo=@PurchaseNo"
                 Dim da1 As SqlDataAdapter = New SqlDataAdapter(str, conn)
-                da1.SelectCommand.Parameters.AddWithValue("@PurchaseReturnNo", txtPurchaseInvoiceNo.Text)
+                da1.SelectCommand.Parameters.AddWithValue("@PurchaseNo", txtPurchaseInvoiceNo.Text)
                 Dim dt1 As DataTable = New DataTable
                 da1.Fill(dt1)
                 If dt1.Rows.Count = 0 Then

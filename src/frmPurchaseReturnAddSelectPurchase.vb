@@ -116,9 +116,9 @@ Public Class frmPurchaseReturnAddSelectPurchase
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
-            ' A purchase counts as returned when a PurchaseReturn row has PurchaseReturnNo equal
-            ' to this purchase number.
-            str = "Select * from PurchaseReturn Where PurchaseReturnNo=@PurchaseNo"
+            ' A purchase counts as returned when a PurchaseReturn row has PurchaseNo equal to
+            ' this purchase number.
+            str = "Select * from PurchaseReturn Where PurchaseNo=@PurchaseNo"
             da = New SqlDataAdapter(str, conn)
             da.SelectCommand.Parameters.AddWithValue("@PurchaseNo", dgrdItems.Item(0, curRow).Value)
             dt = New DataTable
@@ -172,7 +172,7 @@ Public Class frmPurchaseReturnAddSelectPurchase
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                str = "Select * from PurchaseReturn Where PurchaseReturnNo=@PurchaseNo"
+                str = "Select * from PurchaseReturn Where PurchaseNo=@PurchaseNo"
                 da = New SqlDataAdapter(str, conn)
                 da.SelectCommand.Parameters.AddWithValue("@PurchaseNo", dgrdItems.Item(0, curRow).Value)
                 dt = New DataTable

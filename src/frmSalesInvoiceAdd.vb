@@ -19,7 +19,7 @@ Public Class frmSalesInvoiceAdd
     ''' </summary>
     Dim str As String
     Dim Flag As Boolean
-    Dim Total As Integer
+    Dim Total As Double
 
     ''' <summary>
     ''' Me.Controls holds only top-level controls, so boxes inside containers are not cleared. On
@@ -391,7 +391,7 @@ Public Class frmSalesInvoiceAdd
                     ' The values are positional. The eleventh value, @ClosingBalance, is the
                     ' column 10 that the next save reads back as its opening balance, so the
                     ' column order here and the index used above must stay in step.
-                    str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,'0',@TotalAmount,@ClosingBalance,'--')"
+                    str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,@TotalAmount,'0',@ClosingBalance,'--')"
                     Dim cmd1 As New SqlCommand(str, conn)
                     cmd1.Parameters.AddWithValue("@VoucherNo", txtVoucherNo.Text)
                     cmd1.Parameters.AddWithValue("@VoucherDate", Format(Now, "yyyy/MM/dd"))
@@ -576,6 +576,10 @@ Public Class frmSalesInvoiceAdd
 
                 dgrdItems.Rows.Remove(dgrdItems.CurrentRow)
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtItemAmount.Text)
+                txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
+                txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+                txtChangeReturn.Text = Val(txtAmountReceived.Text) - Val(txtTotalAmount.Text)
 
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
@@ -619,14 +623,14 @@ Public Class frmSalesInvoiceAdd
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                ' The lookup is by ItemNo only and row 0 is taken, so with several batches the
-                ' first returned one supplies stock and txtCP. With no rows, Rows(0) throws, the
+                ' The lookup is by ItemNo and the line's batch. With no rows, Rows(0) throws, the
                 ' inner catch swallows it, and the stock boxes keep their old values.
-                str = "Select Qty, CostPrice From SubItems Where ItemNo=@ItemNo"
+                str = "Select Qty, CostPrice From SubItems Where ItemNo=@ItemNo AND BatchNo=@BatchNo"
 
                 Dim daQty As SqlDataAdapter
                 daQty = New SqlDataAdapter(str, conn)
                 daQty.SelectCommand.Parameters.AddWithValue("@ItemNo", CStr(dgrdItems.Item(0, a).Value))
+                daQty.SelectCommand.Parameters.AddWithValue("@BatchNo", CStr(dgrdItems.Item(2, a).Value))
 
                 Dim dtQty As DataTable
                 dtQty = New DataTable
@@ -728,7 +732,7 @@ Public Class frmSalesInvoiceAdd
 
                 End If
 
-                str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,'0',@TotalAmount,@ClosingBalance,'--')"
+                str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,@TotalAmount,'0',@ClosingBalance,'--')"
                 Dim cmd1 As New SqlCommand(str, conn)
                 cmd1.Parameters.AddWithValue("@VoucherNo", txtVoucherNo.Text)
                 cmd1.Parameters.AddWithValue("@VoucherDate", Format(Now, "yyyy/MM/dd"))
@@ -974,7 +978,7 @@ Public Class frmSalesInvoiceAdd
 
                     End If
 
-                    str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,'0',@TotalAmount,@ClosingBalance,'--')"
+                    str = "Insert Into AccountRegister Values (@VoucherNo,@VoucherDate,@VoucherMonth,@VoucherYear,'10002','Sales',@Description,@OpeningBalance,@TotalAmount,'0',@ClosingBalance,'--')"
                     Dim cmd1 As New SqlCommand(str, conn)
                     cmd1.Parameters.AddWithValue("@VoucherNo", txtVoucherNo.Text)
                     cmd1.Parameters.AddWithValue("@VoucherDate", Format(Now, "yyyy/MM/dd"))
@@ -1054,8 +1058,8 @@ Public Class frmSalesInvoiceAdd
 
 
     ''' <summary>
-    ''' For example, 150 received against a total of 120.2 gives 29.8. The change is recomputed only
-    ''' when this box changes, not when the total does.
+    ''' For example, 150 received against a total of 120.2 gives 29.8. The change is recomputed when
+    ''' this box changes and by Remove Item, not when a line or the discount changes the total.
     ''' </summary>
     Private Sub TextBox3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAmountReceived.TextChanged
         Try

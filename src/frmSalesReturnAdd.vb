@@ -8,7 +8,7 @@ Public Class frmSalesReturnAdd
     Private conn As SqlConnection = New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
     Dim Flag As Boolean
-    Dim Total As Integer
+    Dim Total As Double
 #Region " Clear All Fields "
     Public Sub clearAllFields()
         ' The loop variable is untyped and late bound; On Error Resume Next keeps one failing
@@ -49,11 +49,11 @@ Public Class frmSalesReturnAdd
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
-                    ' The typed number is looked up as SalesReturnNo. Any match shows the message
-                    ' below and leaves the customer fields unchanged.
-                    str = "Select * from SalesReturn Where SalesReturnNo=@SalesReturnNo"
+                    ' A return of this sale already on record shows the message below and leaves
+                    ' the customer fields unchanged.
+                    str = "Select * from SalesReturn Where SalesNo=@SalesNo"
                     Dim sds As New SqlDataAdapter(str, conn)
-                    sds.SelectCommand.Parameters.AddWithValue("@SalesReturnNo", txtPurchaseInvoiceNo.Text)
+                    sds.SelectCommand.Parameters.AddWithValue("@SalesNo", txtPurchaseInvoiceNo.Text)
                     Dim ds As New DataTable
                     sds.Fill(ds)
                     If ds.Rows.Count = 0 Then
@@ -152,8 +152,7 @@ Public Class frmSalesReturnAdd
                 ' then runs after both database commands have already executed.
                 txtTax.Text = Val(((txtAmount.Text * txtTaxRate.Text) / 100))
                 txtAdditionalTax.Text = Val(((txtAmount.Text * txtAdditionalTaxRate.Text) / 100))
-                ' Total is an Integer, so the Double sum is rounded half to even when stored: 150
-                ' + 18 + 7.5 = 175.5 becomes 176, and 176.5 also becomes 176.
+                ' For example, 150 + 18 + 7.5 gives 175.5.
                 Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
                 txtTotalAmount.Text = Total
                 txtItemNo.Text = ""
@@ -322,11 +321,7 @@ Public Class frmSalesReturnAdd
                     txtMfgName.Text = dt.Rows(0).Item(2)
                     txtMEdicineName.Text = dt.Rows(0).Item(3)
                     txtBatchNo.Text = dt.Rows(0).Item(4)
-                    ' Setting this text fires txtReturnQty.TextChanged now, before txtQtyInStock
-                    ' and txtCP are loaded below. The stock figures it derives therefore come from
-                    ' whatever those boxes held at this point. The sold quantity becomes the
-                    ' default return quantity.
-                    txtReturnQty.Text = dt.Rows(0).Item(5)
+                    txtPurchaseQty.Text = dt.Rows(0).Item(5)
                     txtCostPrice.Text = dt.Rows(0).Item(6)
                     txtItemAmount.Text = dt.Rows(0).Item(7)
                     If conn.State = ConnectionState.Closed Then conn.Open()
@@ -340,6 +335,10 @@ Public Class frmSalesReturnAdd
                     ' filled above stay as they are, and the message shows.
                     txtQtyInStock.Text = ds.Rows(0).Item(0)
                     txtCP.Text = ds.Rows(0).Item(1)
+                    ' Set last, as the item picker does: txtReturnQty.TextChanged works out the
+                    ' stock left and the line amount from the boxes above. The sold quantity
+                    ' becomes the default return quantity.
+                    txtReturnQty.Text = dt.Rows(0).Item(5)
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

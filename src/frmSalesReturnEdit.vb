@@ -5,7 +5,7 @@ Public Class frmSalesReturnEdit
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
     Dim Flag As Boolean
-    Dim Total As Integer
+    Dim Total As Double
     ''' <summary>
     ''' The caller must fill txtPurchaseReturnNo before showing the form, because Load queries only
     ''' once with its text.

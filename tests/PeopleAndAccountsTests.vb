@@ -90,12 +90,14 @@ Public Class PeopleAndAccountsTests
         Ui.Run(Sub() list.txtDoctorName.Text = "Dan")
         Assert.Equal(1, Rows(list.dgrdItems))
         SelectRow(list.dgrdItems, "10002")
-        Dialog(Of frmPatientEdit)(Sub() Raise(list.dgrdItems, "OnDoubleClick"), Sub(d) d.txtSpeciality.Text = "Penicillin")
+        Dialog(Of frmPatientEdit)(Sub() Raise(list.dgrdItems, "OnDoubleClick"), Sub(d)
+                                                                                                   d.txtAffiliation.Text = "Inpatient" : d.txtSpeciality.Text = "Penicillin"
+                                                                                               End Sub)
         Ui.Run(Sub() list.txtDoctorName.Text = "")
         SelectRow(list.dgrdItems, "10001")
         DeleteSelected(Sub() list.btnDelete.PerformClick())
         Ui.Run(Sub() list.Close())
-        Assert.Equal({"10002|Regular|Dan Moe|Penicillin"}, Col("Select PatientNo, [Patient Type], FullName, Allergies From Patient"))
+        Assert.Equal({"10002|Inpatient|Dan Moe|Penicillin"}, Col("Select PatientNo, [Patient Type], FullName, Allergies From Patient"))
     End Sub
 
     <Fact>

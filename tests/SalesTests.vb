@@ -146,7 +146,7 @@ Public Class SalesTests
         Assert.Equal({"10", "20"}, Stock("B0"))
         Assert.Equal({"18", "108"}, Stock("S1"))
         Assert.Equal({"B1", "4"}, Cells("Select * From SalesItem Where ItemNo='1001' And ItemSalesNo='10001'", "BatchNo", "Qty"))
-        Assert.Equal({"Sales", "0", "45", "45"}, Cells("Select * From AccountRegister Where VoucherNo='100001'", "AccountName", "OpeningBal", "Expenses", "ClosingBal"))
+        Assert.Equal({"Sales", "0", "45", "0", "45"}, Cells("Select * From AccountRegister Where VoucherNo='100001'", "AccountName", "OpeningBal", "Income", "Expenses", "ClosingBal"))
         Assert.Equal({"45", "56.5"}, Cells("Select * From AccountRegister Where VoucherNo='100002'", "OpeningBal", "ClosingBal"))
         ' Viewing the first invoice, then deleting the second.
         Ui.Run(Sub() Pick(list.dgrdItems, 0, "10001"))
@@ -191,6 +191,55 @@ Public Class SalesTests
                 End Sub)
         Return Dialog(Of frmSalesInvoiceAdd)()
     End Function
+
+    ''' <summary>
+    ''' Remove Item puts the line back into its own batch and recomputes the totals, in a new sale and in
+    ''' an administrator's purchase edit, where the removed amount also comes off the vendor's balance.
+    ''' </summary>
+    <Fact>
+    Public Sub RemoveItemRecomputesTheTotalsOfASaleAndOfAPurchaseEdit()
+        Start("Sales", "SalesId", "SalesItem", "Vendor", "Purchase", "PurchaseItem")
+        Db.Exec("Insert Into SubItems Values ('1001','Paracetamol','B2',2,5,30,'2099/12/31',60)")
+        Dim f = OpenSalesInvoice()
+        Ui.Run(Sub()
+                   For Each line In {"1002 S1 5", "1001 B2 4"}
+                       f.txtItemNo.Text = line.Split(" "c)(0)
+                       Enter(f.txtItemNo)
+                       Pick(f.dgrdSelectSubItem, 2, line.Split(" "c)(1), True)
+                       f.txtPurchaseQty.Text = line.Split(" "c)(2)
+                       Enter(f.txtPurchaseQty)
+                   Next
+                   f.txtAmountReceived.Text = "60"
+                   Pick(f.dgrdItems, 2, "B2")
+                   Click(f.btnRemove)
+                   Click(f.btnSave)
+                   Click(f.btnClose)
+                   MyProject.Forms.frmSalesInvoice.Close()
+               End Sub)
+        ' 50 of syrup, taxes of 10 % and 5 %, 60 received.
+        Assert.Equal({"50", "5", "2.5", "57.5", "2.5"}, Cells("Select * From Sales", "Amount", "Tax", "AdditionalTax", "TotalAmount", "AmountReturn"))
+        Assert.Equal({"30", "60"}, Stock("B2"))
+        ' A purchase of 30 with taxes 1.5 and 0.6 and a discount of 1; its line of 10 from B2 is removed.
+        Db.Exec("Insert Into Vendor Values ('V1','Acme Drugs','1 Mill Road','Leeds','555',1000)")
+        Db.Exec("Insert Into Purchase Values ('10001','2025/01/05','2025/January','V1','Acme Drugs','1 Mill Road',30,1.5,0.6,1,31.1)")
+        Db.Exec("Insert Into PurchaseItem Values ('10001','1002','Cough Syrup','S1','5','2',10)")
+        Db.Exec("Insert Into PurchaseItem Values ('10001','1001','Paracetamol','B2','10','2',20)")
+        Dim list = Ui.Run(Function()
+                              ShowList(MyProject.Forms.frmPurchaseInvoice)
+                              Return MyProject.Forms.frmPurchaseInvoice
+                          End Function)
+        Ui.Post(Sub() Pick(list.dgrdItems, 0, "10001", True))
+        Dim a = Dialog(Of frmPurchaseInvoiceEdit_Admin)()
+        Ui.Run(Sub()
+                   Pick(a.dgrdItems, 3, "B2")
+                   Click(a.btnRemove)
+                   Click(a.btnSave)
+                   list.Close()
+               End Sub)
+        Assert.Equal({"10", "11.1"}, Cells("Select * From Purchase", "Amount", "TotalAmount"))
+        Assert.Equal({"980"}, Cells("Select * From Vendor", "Amount"))
+        Assert.Equal({"20", "40"}, Stock("B2"))
+    End Sub
 
     ''' <summary>Sales 10001 sold 4 of B1 and 2 of S1, sale 10002 sold 2 of B1 (batches as left by them).</summary>
     Private Shared Sub SeedSales()
@@ -238,11 +287,11 @@ Public Class SalesTests
                End Sub)
         Assert.Equal({"19", "114"}, Stock("S1"))
         Assert.Equal({"46", "92"}, Stock("B1"))
-        Assert.Equal({"10001", "Ann Lee", "10", "1", "0.5", "12"}, Cells("Select * From SalesReturn Where SalesReturnNo='10001'", "SalesNo", "CustomerName", "AmountReturn", "Tax", "AdditionalTax", "TotalAmountReturn"))
+        Assert.Equal({"10001", "Ann Lee", "10", "1", "0.5", "11.5"}, Cells("Select * From SalesReturn Where SalesReturnNo='10001'", "SalesNo", "CustomerName", "AmountReturn", "Tax", "AdditionalTax", "TotalAmountReturn"))
         Assert.Equal({"S1", "1", "10"}, Cells("Select * From SalesReturnItem Where ItemReturnNo='10001'", "BatchNo", "Qty", "Amount"))
         Assert.Equal({"10002", "B1", "2"}, Cells("Select * From SalesReturn, SalesReturnItem Where SalesReturnNo='10002' And ItemReturnNo='10002'", "SalesNo", "BatchNo", "Qty"))
-        Assert.Equal({"Sales Return", "56.5", "12", "44.5"}, Cells("Select * From AccountRegister Where VoucherNo='100003'", "AccountName", "OpeningBal", "Expenses", "ClosingBal"))
-        Assert.Equal({"44.5", "32.5"}, Cells("Select * From AccountRegister Where VoucherNo='100004'", "OpeningBal", "ClosingBal"))
+        Assert.Equal({"Sales Return", "56.5", "11.5", "45"}, Cells("Select * From AccountRegister Where VoucherNo='100003'", "AccountName", "OpeningBal", "Expenses", "ClosingBal"))
+        Assert.Equal({"45", "33.5"}, Cells("Select * From AccountRegister Where VoucherNo='100004'", "OpeningBal", "ClosingBal"))
         Ui.Run(Sub() MyProject.Forms.frmSalesReturn.Close())
     End Sub
 
@@ -266,6 +315,72 @@ Public Class SalesTests
                End Sub)
         Assert.Contains("This Sales Number Already Returned", Ui.TakeMessages())
         Assert.Equal({"44", "88"}, Stock("B1"))
+    End Sub
+
+    ''' <summary>
+    ''' A sale or a purchase counts as returned by the return's SalesNo or PurchaseNo, not by its own
+    ''' number: return 10001 is of sale 10002 and of purchase 10002. A sale's item typed by number goes
+    ''' back into its batch with the sold quantity.
+    ''' </summary>
+    <Fact>
+    Public Sub ReturnsRefuseOnlyASaleOrAPurchaseAlreadyReturned()
+        SeedSales()
+        Db.Clear("Vendor", "Purchase", "PurchaseReturn")
+        Db.Exec("Insert Into SalesReturn Values ('10001','2025/01/04','10002','2025/01/03','2025/January','10001','Cash','--','--',10,0,0,10,'--')")
+        Db.Exec("Insert Into Vendor Values ('V1','Acme Drugs','1 Mill Road','Leeds','555',1000)")
+        Db.Exec("Insert Into Purchase Values ('10001','2025/01/05','2025/January','V1','Acme Drugs','1 Mill Road',25,0,0,0,25)")
+        Db.Exec("Insert Into Purchase Values ('10002','2025/01/06','2025/January','V1','Acme Drugs','1 Mill Road',10,0,0,0,10)")
+        Db.Exec("Insert Into PurchaseReturn Values ('10001','2025/01/07','2025/January','10002','2025/01/06','V1','Acme Drugs','--',10,0,0,10,'--')")
+        Ui.Post(Sub()
+                    ShowList(MyProject.Forms.frmSalesReturn)
+                    Click(MyProject.Forms.frmSalesReturn.btnAddNew)
+                End Sub)
+        Dim s = Dialog(Of frmSalesReturnAdd)()
+        Ui.TakeMessages()
+        Ui.Run(Sub()
+                   s.txtPurchaseInvoiceNo.Text = "10002"
+                   Enter(s.txtPurchaseInvoiceNo)
+                   Assert.Equal("", s.txtVendorName.Text)
+                   s.txtPurchaseInvoiceNo.Text = "10001"
+                   Enter(s.txtPurchaseInvoiceNo)
+                   Assert.Equal("Ann Lee", s.txtVendorName.Text)
+                   s.txtItemNo.Text = "1001"
+                   Enter(s.txtItemNo)
+                   Click(s.btnAdd)
+                   Click(s.btnClose)
+                   MyProject.Forms.frmSalesReturn.Close()
+               End Sub)
+        Assert.Equal({"48", "96"}, Stock("B1"))
+        Ui.Post(Sub()
+                    ShowList(MyProject.Forms.frmPurchaseReturn)
+                    Click(MyProject.Forms.frmPurchaseReturn.btnAddNew)
+                End Sub)
+        Dim p = Dialog(Of frmPurchaseReturnAdd)()
+        Ui.Run(Sub()
+                   p.txtPurchaseInvoiceNo.Text = "10002"
+                   Enter(p.txtPurchaseInvoiceNo)
+                   Assert.Equal("", p.txtVendorName.Text)
+                   p.txtPurchaseInvoiceNo.Text = "10001"
+                   Enter(p.txtPurchaseInvoiceNo)
+                   Assert.Equal("Acme Drugs", p.txtVendorName.Text)
+               End Sub)
+        Ui.Post(Sub() Click(p.CloudStartMenuButton1))
+        Dim picker = Dialog(Of frmPurchaseReturnAddSelectPurchase)()
+        Ui.Run(Sub()
+                   Pick(picker.dgrdItems, 0, "10002", True)
+                   Assert.True(picker.Visible)
+                   Pick(picker.dgrdItems, 0, "10001", True)
+                   Assert.False(picker.Visible)
+               End Sub)
+        Ui.Pump()
+        Ui.Run(Sub()
+                   Click(p.btnClose)
+                   MyProject.Forms.frmPurchaseReturn.Close()
+               End Sub)
+        Dim m = Ui.TakeMessages()
+        Assert.Contains("This Sales Number Already Returned", m)
+        Assert.Contains("This Purchase Number Already Returned", m)
+        Assert.Contains("This Purchase No Already Returned", m)
     End Sub
 
     ''' <summary>Damage of a batch picked in the list and of an item typed by number; viewing; an administrator's edit.</summary>

@@ -19,6 +19,8 @@ Public Class frmDamageStockEdit
             dgrdItems.DataSource = ds.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

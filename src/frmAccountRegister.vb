@@ -187,10 +187,10 @@ Public Class frmAccountRegister
                     cmd.Parameters.AddWithValue("@VoucherNo", Convert.ToString(dgrdItems.Item(0, i).Value))
                     cmd.ExecuteNonQuery()
                     MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
-                    ' This refills the designer's dataset. If a filter has replaced the grid's
-                    ' DataSource, the grid keeps showing the filter's table until the filter runs
-                    ' again.
+                    ' This refills the designer's dataset and binds the grid back to it, so a
+                    ' filter's table no longer shows the removed record.
                     Me.AccountRegisterTableAdapter.Fill(Me.PharmacyPro12DataSet.AccountRegister)
+                    dgrdItems.DataSource = AccountRegisterBindingSource
                 Else
                     MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
                 End If
@@ -319,7 +319,7 @@ Public Class frmAccountRegister
             i = dgrdItems.CurrentRow.Index
             Dim strsql, sqlcon As String
             sqlcon = My.Settings.BriraVex14ConnectionString
-            Dim con As New SqlConnection(sqlcon)
+            Using con As New SqlConnection(sqlcon)
             con.Open()
             ' Print All sends the whole table to the report, whatever filter the grid is showing.
             strsql = "SELECT * FROM AccountRegister"
@@ -344,6 +344,7 @@ Public Class frmAccountRegister
             ' The report already holds its own DataSet, so closing this separate connection after
             ' Show does not affect the viewer.
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -357,7 +358,7 @@ Public Class frmAccountRegister
                 i = dgrdItems.CurrentRow.Index
                 Dim strsql, sqlcon As String
                 sqlcon = My.Settings.BriraVex14ConnectionString
-                Dim con As New SqlConnection(sqlcon)
+                Using con As New SqlConnection(sqlcon)
                 con.Open()
                 strsql = "SELECT * FROM AccountRegister Where VoucherNo=@VoucherNo"
                 Dim da As New SqlDataAdapter(strsql, con)
@@ -376,6 +377,7 @@ Public Class frmAccountRegister
                 frmReportsViewer.MdiParent = frmMain
                 frmReportsViewer.Show()
                 con.Close()
+                End Using
             Else
                 MsgBox("No Record Selected", MsgBoxStyle.Critical)
             End If

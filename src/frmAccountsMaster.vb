@@ -87,6 +87,8 @@ Public Class frmAccountsMaster
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 
@@ -163,15 +165,17 @@ Public Class frmAccountsMaster
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
     End Sub
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
+        Dim sqlConnection1 As SqlConnection = Nothing
         Try
             Dim rowid As Integer
             rowid = dgrdItems.CurrentRow.Index
-            Dim sqlConnection1 As SqlConnection
             sqlConnection1 = New SqlConnection(My.Settings.BriraVex14ConnectionString)
             sqlConnection1.Open()
 
@@ -205,6 +209,8 @@ Public Class frmAccountsMaster
         Catch ex As Exception
             MsgBox(ex.Message)
 
+        Finally
+            If sqlConnection1 IsNot Nothing Then sqlConnection1.Close()
         End Try
     End Sub
 End Class

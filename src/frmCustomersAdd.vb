@@ -130,6 +130,8 @@ Public Class frmCustomersAdd
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Finally
+                    conn.Close()
                 End Try
 
             End If
@@ -184,6 +186,8 @@ Public Class frmCustomersAdd
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
 
         End If

@@ -36,7 +36,7 @@ Public Class frmCustomersEdit
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
                     conn.Close()
                     MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                     ' The list is refilled before this form closes so it shows the edited values.
@@ -49,6 +49,8 @@ Public Class frmCustomersEdit
                 ' Any failure, such as no connection or an SQL error, only shows its message. The
                 ' form stays open with the entered values.
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
         End If
         ' With KeyPreview on, pressing Ctrl+C to copy in a text box also brings up this close
@@ -108,7 +110,7 @@ Public Class frmCustomersEdit
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 conn.Close()
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                 frmCustomer.CustomerTableAdapter.Fill(frmCustomer.PharmacyPro12DataSet.Customer)
@@ -118,6 +120,8 @@ Public Class frmCustomersEdit
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
 
     End Sub

@@ -93,6 +93,10 @@ Public Class frmDamageStock
     End If
   End Sub
 
+  Private Sub frmDamageStock_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    conn.Close()
+  End Sub
+
   Private Sub dgrdItems_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgrdItems.CellContentClick
   End Sub
 
@@ -191,7 +195,7 @@ Public Class frmDamageStock
         frmDamageStockEdit_Admin.txtTotalAmount.Text = Me.dgrdItems(4, mVar).Value
                 frmDamageStockEdit_Admin.ShowDialog()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
     ElseIf frmMain.txtdesig.Text = "User" Then
     Try
@@ -204,7 +208,7 @@ Public Class frmDamageStock
             frmDamageStockEdit.txtTotalAmount.Text = Me.dgrdItems(4, mVar).Value
             frmDamageStockEdit.ShowDialog()
       Catch ex As Exception
-
+        MsgBox(ex.Message, MsgBoxStyle.Critical)
       End Try
     End If
   End Sub
@@ -233,6 +237,7 @@ Public Class frmDamageStock
                         MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
                         ' The grid is refilled so that it no longer shows the deleted entry.
                         Me.DamageStockTableAdapter.Fill(Me.PharmacyPro12DataSet.DamageStock)
+                        dgrdItems.DataSource = DamageStockBindingSource
                     Else
                         MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
                     End If
@@ -310,6 +315,7 @@ Public Class frmDamageStock
         Dim myConnection As SqlConnection
         myConnection = New SqlConnection(ConnectionString)
         myConnection.Open()
+        Try
         Dim strSQL As String
 
         strSQL = "SELECT * FROM DamageStock Where AdjustmentId=@AdjustmentId"
@@ -335,7 +341,9 @@ Public Class frmDamageStock
         frmReportsViewer.CrystalReportViewer1.ReportSource = myReport
         frmReportsViewer.MdiParent = frmMain
         frmReportsViewer.Show()
+        Finally
         myConnection.Close()
+        End Try
       Else
         MsgBox("No Record Selected", MsgBoxStyle.Critical)
       End If
@@ -351,7 +359,9 @@ Public Class frmDamageStock
       Dim db As SqlDataAdapter
 
       Dim mVar As Integer
-      mVar = Me.dgrdItems.CurrentRow.Index
+      If Me.dgrdItems.CurrentRow IsNot Nothing Then
+        mVar = Me.dgrdItems.CurrentRow.Index
+      End If
 
       Dim ConnectionString As String
 
@@ -361,6 +371,7 @@ Public Class frmDamageStock
 
       myConnection = New SqlConnection(ConnectionString)
       myConnection.Open()
+      Try
 
 
       Dim strSQL As String
@@ -382,7 +393,9 @@ Public Class frmDamageStock
       frmReportsViewer.MdiParent = frmMain
       frmReportsViewer.Show()
 
+      Finally
       myConnection.Close()
+      End Try
 
     Catch ex As Exception
       MsgBox(ex.Message)

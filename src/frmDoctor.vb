@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Public Class frmDoctor
     ''' <summary>
     ''' One connection serves the whole form. Handlers open it only when it is Closed, and it is
-    ''' closed again only after a delete.
+    ''' closed again after a delete and when the form closes.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
@@ -55,6 +55,10 @@ Public Class frmDoctor
         Else
             Me.btnDelete.Visible = False
         End If
+    End Sub
+
+    Private Sub frmDoctor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
@@ -129,8 +133,8 @@ Public Class frmDoctor
     End Sub
     'EDIT DOCTOR DETAILS
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
-        ' If any cell holds DBNull, its conversion to String throws, and the empty Catch means the
-        ' edit form simply does not open.
+        ' If any cell holds DBNull, its conversion to String throws, and the Catch shows the message
+        ' instead of opening the edit form.
         Try
             Dim i As Integer
             i = dgrdItems.CurrentRow.Index
@@ -148,7 +152,7 @@ Public Class frmDoctor
             frmDoctorEdit.txtSpeciality.Text = dgrdItems(9, i).Value
             frmDoctorEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -286,7 +290,7 @@ Public Class frmDoctor
                 ' The report uses its own connection, separate from conn, and closes it once the
                 ' viewer is shown.
                 Dim conString As String = My.Settings.BriraVex14ConnectionString
-                Dim dbConnection As New SqlClient.SqlConnection(conString)
+                Using dbConnection As New SqlClient.SqlConnection(conString)
                 dbConnection.Open()
                 Dim cmdText As String = "SELECT * FROM Doctor Where DoctorNo=@DoctorNo"
                 Dim dbadapter1 As New SqlClient.SqlDataAdapter(cmdText, dbConnection)
@@ -310,6 +314,7 @@ Public Class frmDoctor
                 frmReportsViewer.MdiParent = frmMain
                 frmReportsViewer.Show()
                 dbConnection.Close()
+                End Using
             Else
                 MsgBox("No Record Selected", MsgBoxStyle.Critical)
             End If
@@ -321,9 +326,9 @@ Public Class frmDoctor
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             Dim a As Integer
-            a = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then a = dgrdItems.CurrentRow.Index
             Dim conString As String = My.Settings.BriraVex14ConnectionString
-            Dim dbConnection As New SqlClient.SqlConnection(conString)
+            Using dbConnection As New SqlClient.SqlConnection(conString)
             dbConnection.Open()
             Dim cmdText As String = "SELECT * FROM Doctor"
             Dim dbadapter1 As New SqlClient.SqlDataAdapter(cmdText, dbConnection)
@@ -341,6 +346,7 @@ Public Class frmDoctor
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             dbConnection.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

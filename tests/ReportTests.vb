@@ -126,6 +126,8 @@ Public Class ReportTests
                    MyProject.Forms.frmDoctor.Show()
                End Sub)
         Ui.Pump()
+        ' A search that finds nobody leaves the grid without a current row; Print All still prints everyone.
+        Ui.Run(Sub() MyProject.Forms.frmDoctor.txtDoctorName.Text = "Nobody")
         Assert.Equal({"D1", "D2"}, Shown("Doctor", Sub() MyProject.Forms.frmDoctor.PrintAllToolStripMenuItem.PerformClick()))
     End Sub
 

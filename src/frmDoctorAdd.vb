@@ -204,8 +204,10 @@ Public Class frmDoctorAdd
                         MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
                     End If
                 Catch ex As Exception
-                    ' Any failure after the dashes are filled, including a failed insert, only
-                    ' shows the message. The form stays open with the entered values.
+                    ' Any failure after the dashes are filled, including a failed insert, closes
+                    ' the connection and shows the message. The form stays open with the entered
+                    ' values.
+                    conn.Close()
                     MsgBox(ex.Message, MsgBoxStyle.Critical)
                 End Try
             End If
@@ -269,6 +271,7 @@ Public Class frmDoctorAdd
                     MsgBox("Save Process Cancelled By User!", MsgBoxStyle.Exclamation)
                 End If
             Catch ex As Exception
+                conn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If

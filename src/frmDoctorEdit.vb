@@ -134,8 +134,11 @@ Public Class frmDoctorEdit
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
-                    cmd1.ExecuteReader()
-                    conn.Close()
+                    Try
+                        cmd1.ExecuteReader()
+                    Finally
+                        conn.Close()
+                    End Try
                     MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                     ' The doctor list is refilled only after the update has run, so it shows the
                     ' saved values.
@@ -205,8 +208,11 @@ Public Class frmDoctorEdit
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                cmd1.ExecuteReader()
-                conn.Close()
+                Try
+                    cmd1.ExecuteReader()
+                Finally
+                    conn.Close()
+                End Try
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                 frmDoctor.DoctorTableAdapter.Fill(frmDoctor.PharmacyPro12DataSet.Doctor)
                 Me.Close()

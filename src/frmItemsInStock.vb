@@ -84,6 +84,10 @@ Public Class frmItemsInStock
 
     End Sub
 
+    Private Sub frmItemsInStock_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Try
             If conn.State = ConnectionState.Closed Then
@@ -234,8 +238,9 @@ Public Class frmItemsInStock
                     ' Closed check.
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
-                    ' Reloads the designer data set after the delete.
+                    ' Reloads the designer data set after the delete and shows it in the grid.
                     Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
+                    Me.dgrdItems.DataSource = ItemsBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -315,7 +320,9 @@ Public Class frmItemsInStock
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             Dim myrow As Integer
-            myrow = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then
+                myrow = dgrdItems.CurrentRow.Index
+            End If
             Dim sqlconnection1 As SqlConnection
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             sqlconnection1 = New SqlConnection(connstring)
@@ -349,7 +356,9 @@ Public Class frmItemsInStock
     Private Sub PrintAllBarcodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllBarcodeToolStripMenuItem.Click
         Try
             Dim myrow As Integer
-            myrow = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then
+                myrow = dgrdItems.CurrentRow.Index
+            End If
             Dim sqlconnection1 As SqlConnection
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             sqlconnection1 = New SqlConnection(connstring)

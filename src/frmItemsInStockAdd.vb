@@ -95,14 +95,14 @@ Public Class frmItemsInStockAdd
     ''' KeyPreview is set on the form, so this handler sees keys before the focused control does.
     ''' </summary>
     Private Sub frmItemsInStockAdd_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If CType(e.Control, Integer) = Keys.F4 Then
+        If e.KeyCode = Keys.F4 Then
             Try
                 If cmbManufacturer.Text = "" Then
                     cmbManufacturer.Text = "--"
                 End If
                 If textfieldsValidations() = False Then
                     If MsgBox(frmQuickLaunch.lblUserName.Text & ", Are You Sure To Save The Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                        Dim connection As SqlConnection = New SqlConnection()
+                        Using connection As SqlConnection = New SqlConnection()
                         connection.ConnectionString = mstrConnection
                         connection.Open()
 
@@ -149,6 +149,7 @@ Public Class frmItemsInStockAdd
                         End If
                         command.Dispose()
                         connection.Dispose()
+                        End Using
                         clearAllFields()
 
 
@@ -348,6 +349,8 @@ Public Class frmItemsInStockAdd
 
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly)
+            Finally
+                conn.Close()
             End Try
 
         End If
@@ -380,23 +383,25 @@ Public Class frmItemsInStockAdd
                 cmbManufacturer.Text = "--"
             End If
             If MsgBox(frmQuickLaunch.lblUserName.Text & ", Are You Sure To Save The Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                Dim connection As SqlConnection = New SqlConnection()
+                Using connection As SqlConnection = New SqlConnection()
                 connection.ConnectionString = mstrConnection
                 connection.Open()
 
-                Dim command As SqlCommand = connection.CreateCommand()
+                Using command As SqlCommand = connection.CreateCommand()
                 command.CommandText = _
                               "INSERT INTO Items VALUES (@ItemNo, @ItemTypes, @ManufacturerName, @MedicineName, @Barcoding, @AdditionalNotes)"
 
                 'PICKING UP THE IMAGE
                 Dim img() As Byte
                 Try
-                    Dim _MemoryStream As New MemoryStream()
-                    Dim b As Bitmap = New Bitmap(BarCodeControl1.BarCodeImage)
+                    Using _MemoryStream As New MemoryStream()
+                    Using b As Bitmap = New Bitmap(BarCodeControl1.BarCodeImage)
 
                     b.Save(_MemoryStream, System.Drawing.Imaging.ImageFormat.Jpeg)
                     img = _MemoryStream.ToArray()
                     _MemoryStream.Close()
+                    End Using
+                    End Using
                 Catch ex As System.Exception
                     MsgBox(ex.ToString())
 
@@ -422,6 +427,8 @@ Public Class frmItemsInStockAdd
                 End If
                 command.Dispose()
                 connection.Dispose()
+                End Using
+                End Using
                 ' Fields are cleared only after the insert and disposal, so the values read above
                 ' are still intact when the command runs.
                 clearAllFields()

@@ -130,6 +130,19 @@ Public Class MasterDataTests
                    f.Close()
                End Sub)
         Assert.Equal({"COUGHRUP|Syrup|Acme|COUGH SYRUP|1"}, Rows("Select ItemNo, ItemTypes, ManufacturerName, MedicineName, Barcoding Is Not Null from Items"))
+        ' F4 saves an item as well.
+        f = Open(Function() MyProject.Forms.frmItemsInStock)
+        InDialog(Of frmItemsInStockAdd)(Sub() f.ToolStripButton3.PerformClick(), Sub(d)
+                                                                                     d.cmbItemTypes.SelectedIndex = 0
+                                                                                     d.txtMEdicineName.Text = "ASPIRIN"
+                                                                                     d.txtBatchNo.Text = "A1"
+                                                                                     d.txtCostPrice.Text = "1"
+                                                                                     d.txtSellingPrice.Text = "2"
+                                                                                     d.txtQtyAvailable.Text = "3"
+                                                                                     Raise(d, "OnKeyDown", New KeyEventArgs(Keys.F4))
+                                                                                 End Sub)
+        Assert.Equal({"COUGH SYRUP", "ASPIRIN"}, Rows("Select MedicineName from Items"))
+        Ui.Run(Sub() f.Close())
     End Sub
 
     <Fact>

@@ -3,7 +3,7 @@ Public Class frmPatient
 
     ''' <summary>
     ''' One connection is shared by every handler here. Each handler opens it only if it is closed,
-    ''' and it stays open between events. Only the delete path closes it.
+    ''' and it stays open between events. The delete path and closing the form close it.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
@@ -61,6 +61,10 @@ Public Class frmPatient
         Else
             btnDelete.Visible = False
         End If
+    End Sub
+
+    Private Sub frmPatient_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub btnAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddNew.Click
@@ -182,16 +186,16 @@ Public Class frmPatient
             ' The edit form is filled by column position. The order must stay PatientNo, Patient
             ' Type, FullName, Address, City, State, Postal, Country, PhoneNo, Allergies, as set in
             ' the designer.
-            frmPatientEdit.txtDoctorNo.Text = dgrdItems.Item(0, i).Value
-            frmPatientEdit.txtAffiliation.Text = dgrdItems.Item(1, i).Value
-            frmPatientEdit.txtName.Text = dgrdItems.Item(2, i).Value
-            frmPatientEdit.txtAddress.Text = dgrdItems.Item(3, i).Value
-            frmPatientEdit.txtCity.Text = dgrdItems.Item(4, i).Value
-            frmPatientEdit.txtState.Text = dgrdItems.Item(5, i).Value
-            frmPatientEdit.txtZip.Text = dgrdItems.Item(6, i).Value
-            frmPatientEdit.txtCountry.Text = dgrdItems.Item(7, i).Value
-            frmPatientEdit.txtPhoneNo.Text = dgrdItems.Item(8, i).Value
-            frmPatientEdit.txtSpeciality.Text = dgrdItems.Item(9, i).Value
+            frmPatientEdit.txtDoctorNo.Text = Convert.ToString(dgrdItems.Item(0, i).Value)
+            frmPatientEdit.txtAffiliation.Text = Convert.ToString(dgrdItems.Item(1, i).Value)
+            frmPatientEdit.txtName.Text = Convert.ToString(dgrdItems.Item(2, i).Value)
+            frmPatientEdit.txtAddress.Text = Convert.ToString(dgrdItems.Item(3, i).Value)
+            frmPatientEdit.txtCity.Text = Convert.ToString(dgrdItems.Item(4, i).Value)
+            frmPatientEdit.txtState.Text = Convert.ToString(dgrdItems.Item(5, i).Value)
+            frmPatientEdit.txtZip.Text = Convert.ToString(dgrdItems.Item(6, i).Value)
+            frmPatientEdit.txtCountry.Text = Convert.ToString(dgrdItems.Item(7, i).Value)
+            frmPatientEdit.txtPhoneNo.Text = Convert.ToString(dgrdItems.Item(8, i).Value)
+            frmPatientEdit.txtSpeciality.Text = Convert.ToString(dgrdItems.Item(9, i).Value)
 
             frmPatientEdit.ShowDialog()
 
@@ -294,6 +298,7 @@ Public Class frmPatient
                     ' ClearBeforeFill is True, so this replaces the dataset's Patient rows rather
                     ' than appending to them.
                     Me.PatientTableAdapter.Fill(Me.PharmacyPro12DataSet.Patient)
+                    dgrdItems.DataSource = PatientBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -361,7 +366,7 @@ Public Class frmPatient
                 ConnStr = My.Settings.BriraVex14ConnectionString
                 ' This is a local connection, separate from the shared field, and is used only for
                 ' this report.
-                Dim conn As New SqlConnection(ConnStr)
+                Using conn As New SqlConnection(ConnStr)
                 conn.Open()
                 Dim mySelectQuery As String = "SELECT * FROM Patient Where PatientNo=@PatientNo"
                 Dim SqlDAP As New SqlDataAdapter(mySelectQuery, conn)
@@ -383,6 +388,7 @@ Public Class frmPatient
                 frmReportsViewer.Show()
                 ' The report reads from the filled dataset, not from this connection.
                 conn.Close()
+                End Using
             Else
                 MsgBox("No Record Selected", MsgBoxStyle.Critical)
             End If
@@ -394,10 +400,10 @@ Public Class frmPatient
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             Dim i As Integer
-            i = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then i = dgrdItems.CurrentRow.Index
             Dim ConnStr As String
             ConnStr = My.Settings.BriraVex14ConnectionString
-            Dim conn As New SqlConnection(ConnStr)
+            Using conn As New SqlConnection(ConnStr)
             conn.Open()
             Dim mySelectQuery As String = "SELECT * FROM Patient"
             Dim SqlDAP As New SqlDataAdapter(mySelectQuery, conn)
@@ -414,6 +420,7 @@ Public Class frmPatient
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

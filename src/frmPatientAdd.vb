@@ -133,10 +133,13 @@ Public Class frmPatientAdd
                             conn.Open()
                         End If
 
-                        ' If this throws, Close is skipped and the connection stays open. The next
-                        ' save then reuses it because Open only runs when the state is Closed.
-                        cmd.ExecuteNonQuery()
-                        conn.Close()
+                        ' The connection is closed even if this throws, so the next save opens it
+                        ' again because Open only runs when the state is Closed.
+                        Try
+                            cmd.ExecuteNonQuery()
+                        Finally
+                            conn.Close()
+                        End Try
 
                         MsgBox("Records Added Successfully!", MsgBoxStyle.Information)
                         ' Refreshes the patient list on frmPatient, and only after the insert
@@ -289,8 +292,11 @@ Public Class frmPatientAdd
                         conn.Open()
                     End If
 
-                    cmd.ExecuteNonQuery()
-                    conn.Close()
+                    Try
+                        cmd.ExecuteNonQuery()
+                    Finally
+                        conn.Close()
+                    End Try
 
                     MsgBox("Records Added Successfully!", MsgBoxStyle.Information)
                     frmPatient.PatientTableAdapter.Fill(frmPatient.PharmacyPro12DataSet.Patient)

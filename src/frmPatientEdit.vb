@@ -105,9 +105,8 @@ Public Class frmPatientEdit
                     ' The read-only txtDoctorNo holds the patient number that picks the row. If no
                     ' row matches, nothing is updated and the success message still shows.
                     cmd.Parameters.AddWithValue("@PatientNo", txtDoctorNo.Text)
-                    ' The connection is shared by the form, and an exception after Open leaves it
-                    ' open. Calling Open on an open connection throws, so it is opened only when
-                    ' closed.
+                    ' The connection is shared by the form and is closed again in Finally. Calling
+                    ' Open on an open connection throws, so it is opened only when closed.
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
@@ -124,6 +123,8 @@ Public Class frmPatientEdit
             Catch ex As Exception
                 ' On any failure the form stays open with its text intact, so the user can retry.
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Finally
+                conn.Close()
             End Try
         End If
         If e.KeyCode = Keys.C And e.Modifiers = Keys.Control Then
@@ -173,6 +174,8 @@ Public Class frmPatientEdit
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

@@ -215,9 +215,12 @@ Public Class frmPrescription
             SplitContainer1.Panel2Collapsed = False
             Label1.Visible = False
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Flag = False
+            Exit Sub
         End Try
-        ' This is set after the Try, so any click on the grid enables Delete and Print Selected,
-        ' even when the item lookup above threw. Delete clears it again.
+        ' This is set after the Try, so a click on the grid enables Delete and Print Selected
+        ' only when the item lookup above succeeded. Delete clears it again.
         Flag = True
 
 
@@ -228,7 +231,7 @@ Public Class frmPrescription
             Dim CRI As Integer = dgrdItems.CurrentRow.Index
             ' Cells are read by position, so this depends on the designer's column order: id,
             ' date, period, doctor no, doctor name, patient no, patient name, notes. A NULL cell
-            ' fails the conversion to String, and the empty Catch then skips the dialog.
+            ' fails the conversion to String, and the Catch then reports it and skips the dialog.
             frmPrescriptionEdit.txtPrescriptionNo.Text = dgrdItems.Item(0, CRI).Value
             frmPrescriptionEdit.dtpDate.Text = dgrdItems.Item(1, CRI).Value
             frmPrescriptionEdit.dtpMonth.Text = dgrdItems.Item(2, CRI).Value
@@ -239,7 +242,7 @@ Public Class frmPrescription
             frmPrescriptionEdit.txtAdditionalNotes.Text = dgrdItems.Item(7, CRI).Value
             frmPrescriptionEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

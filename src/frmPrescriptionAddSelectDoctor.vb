@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
 Public Class frmPrescriptionAddSelectDoctor
     ''' <summary>
-    ''' One connection is shared by every handler. It is opened on first use and then left open for
-    ''' the life of the form.
+    ''' One connection is shared by every handler. It is opened on first use and closed when the
+    ''' form closes.
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
@@ -21,6 +21,10 @@ Public Class frmPrescriptionAddSelectDoctor
     Private Sub frmPrescriptionAddSelectDoctor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DoctorTableAdapter.Fill(Me.PharmacyPro12DataSet.Doctor)
 
+    End Sub
+
+    Private Sub frmPrescriptionAddSelectDoctor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
@@ -176,7 +180,7 @@ Public Class frmPrescriptionAddSelectDoctor
                 frmPrescriptionAdd.txtDoctorName.Text = dgrdItems.Item(1, xrow).Value
                 Me.Close()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.OkOnly)
             End Try
         End If
     End Sub

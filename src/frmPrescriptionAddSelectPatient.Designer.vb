@@ -128,7 +128,7 @@ Partial Class frmPrescriptionAddSelectPatient
         '
         Me.ToolStripLabel1.Name = "ToolStripLabel1"
         Me.ToolStripLabel1.Size = New System.Drawing.Size(73, 22)
-        Me.ToolStripLabel1.Text = "Doctor No :"
+        Me.ToolStripLabel1.Text = "Patient No :"
         '
         'txtItemNo
         '
@@ -145,7 +145,7 @@ Partial Class frmPrescriptionAddSelectPatient
         '
         Me.ToolStripLabel4.Name = "ToolStripLabel4"
         Me.ToolStripLabel4.Size = New System.Drawing.Size(91, 22)
-        Me.ToolStripLabel4.Text = "Doctor Name :"
+        Me.ToolStripLabel4.Text = "Patient Name :"
         '
         'txtItemName
         '

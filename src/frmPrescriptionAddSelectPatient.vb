@@ -19,6 +19,11 @@ Public Class frmPrescriptionAddSelectPatient
 
     End Sub
 
+    Private Sub frmPrescriptionAddSelectPatient_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Returns the shared connection to the pool; handlers reopen it when it is closed.
+        conn.Close()
+    End Sub
+
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ' One connection is shared by every handler and left open after the first call.

@@ -398,6 +398,10 @@ Public Class frmPurchaseInvoiceAdd
 
                 ' Running invoice amount before tax and discount.
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
+                txtTax.Text = Val(txtAmount.Text) * Val(txtTaxRate.Text) / 100
+                txtAdditionalTax.Text = Val(txtAmount.Text) * Val(txtAdditionalTaxRate.Text) / 100
+                Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+                txtTotalAmount.Text = Total - Val(txtDiscount.Text)
 
                 txtItemNo.Text = ""
                 txtPurchaseQty.Clear()
@@ -485,8 +489,13 @@ Public Class frmPurchaseInvoiceAdd
             cmd2.ExecuteNonQuery()
 
             dgrdItems.Rows.Remove(dgrdItems.CurrentRow)
+            btnRemove.Visible = False
 
             txtAmount.Text = Val(txtAmount.Text) - Val(txtItemAmount.Text)
+            txtTax.Text = Val(txtAmount.Text) * Val(txtTaxRate.Text) / 100
+            txtAdditionalTax.Text = Val(txtAmount.Text) * Val(txtAdditionalTaxRate.Text) / 100
+            Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+            txtTotalAmount.Text = Total - Val(txtDiscount.Text)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
@@ -514,9 +523,8 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub txtTaxRate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTaxRate.TextChanged
-        ' Tax follows txtAmount only when the rate text changes; for example, amount 200 at rate 5
-        ' gives 10. Items added after the rate was typed do not change it until the rate is edited
-        ' again.
+        ' Tax follows txtAmount when the rate text changes and when an item is added or removed;
+        ' for example, amount 200 at rate 5 gives 10.
         txtTax.Text = Val(txtAmount.Text) * Val(txtTaxRate.Text) / 100
     End Sub
 
@@ -525,16 +533,14 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub txtTax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTax.TextChanged
-        ' This sum is before discount. Rewriting txtTotalAmount here replaces any discount already
-        ' subtracted, so the discount has to be entered after the tax rates for it to show in the
-        ' total.
+        ' This sum is before discount. The discount is then subtracted from it for the total.
         Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
-        txtTotalAmount.Text = Total
+        txtTotalAmount.Text = Total - Val(txtDiscount.Text)
     End Sub
 
     Private Sub txtAdditionalTax_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAdditionalTax.TextChanged
         Total = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
-        txtTotalAmount.Text = Total
+        txtTotalAmount.Text = Total - Val(txtDiscount.Text)
     End Sub
 
     Private Sub txtBalanceAmount_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBalanceAmount.TextChanged

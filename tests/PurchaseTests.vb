@@ -158,6 +158,32 @@ Public Class PurchaseTests
         Assert.Equal("10001", Value("Select PurchaseNo From Purchase"))
     End Sub
 
+    <Fact>
+    Public Sub PurchaseInvoiceTotalKeepsTaxesAndDiscountAsItemsAreAddedAndRemoved()
+        Open(Function() MyProject.Forms.frmPurchaseInvoice)
+        Ui.Post(Sub() MyProject.Forms.frmPurchaseInvoice.btnAddNew.PerformClick())
+        Dim f = Ui.WaitFor(Of frmPurchaseInvoiceAdd)()
+        PickIn(Of frmPurchaseInvoiceAddSelectVendor)(f.btnSelectVendor, 0)
+        Ui.Run(Sub()
+                   f.txtTaxRate.Text = "10"
+                   f.txtAdditionalTaxRate.Text = "5"
+                   f.txtDiscount.Text = "2"
+                   For Each line In {"I1 10", "I2 5"}
+                       f.txtItemNo.Text = line.Split(" "c)(0)
+                       Raise(f.txtItemNo, "OnKeyPress", Enter)
+                       Pick(f.dgrdSelectSubItem, 0, "OnDoubleClick")
+                       f.txtPurchaseQty.Text = line.Split(" "c)(1)
+                       Raise(f.txtPurchaseQty, "OnKeyPress", Enter)
+                   Next
+                   Pick(f.dgrdItems, 1)
+                   Raise(f.btnRemove, "OnClick")
+                   Raise(f.btnSave, "OnClick")
+               End Sub)
+        ' The rates and the discount are typed first; 10 aspirin at 2.50 stay, the syrup is removed.
+        Assert.Equal("25 2.5 1.25 2 26.75", Rows("Select Amount, Tax, AdditionalTax, Discount, TotalAmount From Purchase"))
+        Assert.Equal(1026.75D, CDec(Value("Select Amount From Vendor Where VendorNo='V1'")))
+    End Sub
+
     Private Sub AddReturn(purchase As Integer, item As String, qty As String, Optional ctrlS As Boolean = False)
         Ui.Post(Sub() MyProject.Forms.frmPurchaseReturn.btnAddNew.PerformClick())
         Dim f = Ui.WaitFor(Of frmPurchaseReturnAdd)()

@@ -25,6 +25,8 @@ Public Class frmPurchaseInvoiceEdit
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
 
     End Sub

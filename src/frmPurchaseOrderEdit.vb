@@ -33,6 +33,8 @@ Public Class frmPurchaseOrderEdit
             dgrdItems.DataSource = DataSetItems.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

@@ -152,6 +152,8 @@ Public Class frmPurchaseOrderEdit_Admin
             dgrdItems.DataSource = (DS.Tables(0))
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
         ' Remove stays disabled until a grid row is clicked, because dgrdItems_Click enables it.
         btnRemove.Enabled = False

@@ -26,6 +26,8 @@ Public Class frmPurchaseReturnEdit
         Catch ex As Exception
             ' Failures only show the message; the form still opens.
             MsgBox(ex.Message)
+        Finally
+            If conn.State <> ConnectionState.Closed Then conn.Close()
         End Try
     End Sub
 

@@ -53,6 +53,8 @@ Public Class frmQuickLaunch
             frmMain.txtPassword.Text = dt.Rows(0).Item(3)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

@@ -14,7 +14,7 @@ Public Class frmReportsDoctor
     Private Sub CloudStartMenuButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton4.Click
         Try
             Dim SqlString As String = My.Settings.BriraVex14ConnectionString
-            Dim con As SqlConnection = New SqlConnection(SqlString)
+            Using con As SqlConnection = New SqlConnection(SqlString)
             Dim commandstring As String
             Dim pAdapter As SqlDataAdapter
             Dim faAdapter As SqlDataAdapter
@@ -45,6 +45,7 @@ Public Class frmReportsDoctor
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -53,7 +54,7 @@ Public Class frmReportsDoctor
     Private Sub CloudStartMenuButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton1.Click
         Try
             Dim SqlString As String = My.Settings.BriraVex14ConnectionString
-            Dim con As SqlConnection = New SqlConnection(SqlString)
+            Using con As SqlConnection = New SqlConnection(SqlString)
             Dim commandstring As String
             Dim pAdapter As SqlDataAdapter
             Dim faAdapter As SqlDataAdapter
@@ -79,6 +80,7 @@ Public Class frmReportsDoctor
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -87,7 +89,7 @@ Public Class frmReportsDoctor
     Private Sub CloudStartMenuButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton2.Click
         Try
             Dim SqlString As String = My.Settings.BriraVex14ConnectionString
-            Dim con As SqlConnection = New SqlConnection(SqlString)
+            Using con As SqlConnection = New SqlConnection(SqlString)
             Dim commandstring As String
             Dim pAdapter As SqlDataAdapter
             Dim faAdapter As SqlDataAdapter
@@ -113,6 +115,7 @@ Public Class frmReportsDoctor
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -121,7 +124,7 @@ Public Class frmReportsDoctor
     Private Sub CloudStartMenuButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloudStartMenuButton3.Click
         Try
             Dim SqlString As String = My.Settings.BriraVex14ConnectionString
-            Dim con As SqlConnection = New SqlConnection(SqlString)
+            Using con As SqlConnection = New SqlConnection(SqlString)
             Dim commandstring As String
             Dim pAdapter As SqlDataAdapter
             Dim faAdapter As SqlDataAdapter
@@ -147,6 +150,7 @@ Public Class frmReportsDoctor
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)

@@ -25,6 +25,7 @@ Public Class frmReportsPatient
 
             myConnection = New SqlConnection(MyConnectionString)
 
+            Using myConnection
             myConnection.Open()
             ' Without a filter, every patient row is loaded into the report.
             MyString = "SELECT * FROM Patient"
@@ -53,6 +54,7 @@ Public Class frmReportsPatient
             ' Fill has already copied the rows into the DataSet, so the report can still use them
             ' after the connection closes.
             myConnection.Close()
+            End Using
 
             Exit Sub
 
@@ -82,6 +84,7 @@ Public Class frmReportsPatient
 
             myConnection = New SqlConnection(MyConnectionString)
 
+            Using myConnection
             myConnection.Open()
             MyString = "SELECT * FROM Patient Where FullName LIKE @Search"
 
@@ -107,6 +110,7 @@ Public Class frmReportsPatient
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             myConnection.Close()
+            End Using
 
             Exit Sub
 
@@ -132,6 +136,7 @@ Public Class frmReportsPatient
 
             myConnection = New SqlConnection(MyConnectionString)
 
+            Using myConnection
             myConnection.Open()
             MyString = "SELECT * FROM Patient Where City LIKE @Search"
 
@@ -156,6 +161,7 @@ Public Class frmReportsPatient
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             myConnection.Close()
+            End Using
 
             Exit Sub
 
@@ -180,6 +186,7 @@ Public Class frmReportsPatient
 
             myConnection = New SqlConnection(MyConnectionString)
 
+            Using myConnection
             myConnection.Open()
             MyString = "SELECT * FROM Patient Where State LIKE @Search"
 
@@ -204,6 +211,7 @@ Public Class frmReportsPatient
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             myConnection.Close()
+            End Using
 
             Exit Sub
 

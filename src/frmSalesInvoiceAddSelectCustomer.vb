@@ -11,10 +11,14 @@ Public Class frmSalesInvoiceAddSelectCustomer
         Me.CustomerTableAdapter.Fill(Me.PharmacyPro12DataSet1.Customer)
     End Sub
 
+    Private Sub frmSalesInvoiceAddSelectCustomer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub txtItemNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNo.TextChanged
         Try
-            ' The one connection is opened on first use and left open, so each later keystroke
-            ' reuses it.
+            ' The one connection is opened on first use and left open until the form closes, so
+            ' each later keystroke reuses it.
             If conn.State = ConnectionState.Closed Then conn.Open()
 
 

@@ -119,7 +119,7 @@ Public Class frmSalesInvoiceAddSelectItem
 
     ''' <summary>
     ''' Mirrors btnSelect_Click but needs no earlier click. Any error leaves this form open and
-    ''' shows no message.
+    ''' shows its message.
     ''' </summary>
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
@@ -166,7 +166,7 @@ Public Class frmSalesInvoiceAddSelectItem
             frmSalesInvoiceAdd.txtPurchaseQty.Select()
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

@@ -23,6 +23,8 @@ Public Class frmSalesInvoiceEdit
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

@@ -25,6 +25,8 @@ Public Class frmSalesReturnEdit
             Me.dgrdItems.DataSource = ds.Tables(0)
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 

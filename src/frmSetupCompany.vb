@@ -93,7 +93,7 @@ Public Class frmSetupCompany
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
             ProgressBar1.Value = ProgressBar1.Value + 1
-            ProgressBar2.Value = ProgressBar1.Value + 1
+            ProgressBar2.Value = ProgressBar2.Value + 1
         Catch ex As Exception
 
         End Try
@@ -101,22 +101,25 @@ Public Class frmSetupCompany
 
     Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
 
+        Dim tx As SqlTransaction = Nothing
         'Administrator
         Try
             If textfieldsValidations() = False Then
                 If conn.State = ConnectionState.Closed Then conn.Open()
+                tx = conn.BeginTransaction()
                 str = "Insert Into UserAccount Values (@UserName,@FirstName,'Administrator',@Password)"
-                Dim cmd As New SqlCommand(str, conn)
+                Dim cmd As New SqlCommand(str, conn, tx)
                 cmd.Parameters.AddWithValue("@UserName", frmUserSetup.txtUserName.Text)
                 cmd.Parameters.AddWithValue("@FirstName", frmUserSetup.txtFirstName.Text)
                 cmd.Parameters.AddWithValue("@Password", frmUserSetup.txtPassword.Text)
                 cmd.ExecuteNonQuery()
-                conn.Close()
             End If
            
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical)
+            conn.Close()
+            Exit Sub
         End Try
         'Store Info
 
@@ -140,7 +143,7 @@ Public Class frmSetupCompany
             If textfieldsValidations() = False Then
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 str = "Insert Into StoreInfo Values (@CompanyName,@Address,@City,@State,@Zip,@Country,@Phone,@TinNo,@DrugLicenseNo,'--',@TaxRate,'--',@AdditionalTaxRate,@Email)"
-                Dim cmd2 As New SqlCommand(str, conn)
+                Dim cmd2 As New SqlCommand(str, conn, tx)
                 cmd2.Parameters.AddWithValue("@CompanyName", txtCompanyName.Text)
                 cmd2.Parameters.AddWithValue("@Address", txtAddress.Text)
                 cmd2.Parameters.AddWithValue("@City", txtCity.Text)
@@ -154,12 +157,15 @@ Public Class frmSetupCompany
                 cmd2.Parameters.AddWithValue("@AdditionalTaxRate", txtAdditionalTaxRate.Text)
                 cmd2.Parameters.AddWithValue("@Email", txtEmail.Text)
                 cmd2.ExecuteNonQuery()
+                tx.Commit()
                 frmSetupComplete.Show()
                 Me.Hide()
             End If
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            conn.Close()
         End Try
     End Sub
 End Class

@@ -1,5 +1,6 @@
 ' Stands in for Microsoft SQL Server: the TDS 7.4 protocol as System.Data.SqlClient uses it (PRELOGIN without
-' encryption, LOGIN7 with a SQL login, SQL batch, RPC sp_executesql with typed parameters, attention).
+' encryption, LOGIN7 with a SQL login, SQL batch, RPC sp_executesql with typed parameters, attention, and the
+' transaction manager's begin, commit and rollback).
 Imports System.Globalization
 Imports System.IO
 Imports System.Net.Sockets
@@ -11,6 +12,7 @@ Class Session
     Private ReadOnly Net As NetworkStream
     Private PacketSize As Integer = 4096
     Private PacketId As Byte
+    Private InTransaction As Boolean
 
     Sub New(c As TcpClient)
         Client = c
@@ -28,7 +30,7 @@ Class Session
                     Case &H12 : w.Raw(Prelogin())
                     Case &H10 : Login(msg, w)
                     Case 1, 3
-                        If (status And &H18) <> 0 Then w.EnvChangeBytes(18, {}, {}) ' reset connection acknowledged
+                        If (status And &H18) <> 0 Then EndTransaction("ROLLBACK") : w.EnvChangeBytes(18, {}, {}) ' reset connection acknowledged
                         Dim pos = BitConverter.ToInt32(msg, 0)                      ' skip ALL_HEADERS
                         If type = 1 Then
                             Program.Execute(Encoding.Unicode.GetString(msg, pos, msg.Length - pos), New Dictionary(Of String, Object), w, False)
@@ -36,6 +38,7 @@ Class Session
                             Rpc(msg, pos, w)
                         End If
                     Case 6 : w.Done(&HFD, &H20, 0, 0)                               ' attention: DONE with ATTN
+                    Case 14 : Transaction(BitConverter.ToUInt16(msg, BitConverter.ToInt32(msg, 0)), w)
                     Case Else
                         w.ErrorToken(50002, "Unsupported TDS packet type " & type) : w.Done(&HFD, 2, 0, 0)
                 End Select
@@ -45,8 +48,44 @@ Class Session
         Catch ex As IOException
         Catch ex As SocketException
         Finally
+            EndTransaction("ROLLBACK")
             Client.Close()
         End Try
+    End Sub
+
+    ' Transaction manager request 5 (begin), 7 (commit) or 8 (rollback). From begin to its end this session holds the
+    ' database lock, so other sessions wait, and the one SQLite connection runs the transaction.
+    Private Sub Transaction(request As UShort, w As TokenWriter)
+        Dim id = BitConverter.GetBytes(1L)
+        Select Case request
+            Case 5
+                Threading.Monitor.Enter(Program.DbLock)
+                InTransaction = True
+                RunPlain("BEGIN")
+                w.EnvChangeBytes(8, id, {})
+            Case 7, 8
+                EndTransaction(If(request = 7, "COMMIT", "ROLLBACK"))
+                w.EnvChangeBytes(CByte(If(request = 7, 9, 10)), {}, id)
+            Case Else
+                w.ErrorToken(50002, "Unsupported transaction request " & request)
+        End Select
+        w.Done(&HFD, 0, 0, 0)
+    End Sub
+
+    Private Sub EndTransaction(sql As String)
+        If Not InTransaction Then Return
+        InTransaction = False
+        Try
+            RunPlain(sql)
+        Finally
+            Threading.Monitor.Exit(Program.DbLock)
+        End Try
+    End Sub
+
+    Private Shared Sub RunPlain(sql As String)
+        Using cmd As New Mono.Data.Sqlite.SqliteCommand(sql, Program.Db)
+            cmd.ExecuteNonQuery()
+        End Using
     End Sub
 
     Private Function ReadExact(n As Integer) As Byte()

@@ -139,13 +139,14 @@ Public Class frmUserInfo
             ' Designation, Password. The hidden Password column still holds its value.
             Dim introw As Integer = dgrdUserAccount.CurrentRow.Index
             frmUserInfoEdit.txtUserName.Text = dgrdUserAccount.Item(0, introw).Value
-            frmUserInfoEdit.txtFirstName.Text = dgrdUserAccount.Item(1, introw).Value
-            frmUserInfoEdit.cboDesignation.Text = dgrdUserAccount.Item(2, introw).Value
+            frmUserInfoEdit.txtFirstName.Text = Convert.ToString(dgrdUserAccount.Item(1, introw).Value)
+            frmUserInfoEdit.cboDesignation.Text = Convert.ToString(dgrdUserAccount.Item(2, introw).Value)
             frmUserInfoEdit.txtPassword.Text = dgrdUserAccount.Item(3, introw).Value
             ' The stored password fills both boxes so the edit form starts with them matching.
             frmUserInfoEdit.txtConfirmPassword.Text = dgrdUserAccount.Item(3, introw).Value
             frmUserInfoEdit.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -191,8 +192,8 @@ Public Class frmUserInfo
         Try
             If Flag = True Then
                 If MsgBox("Are You Sure To Delete Selected Record", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                    ' With no current row this throws, and the empty Catch ends the handler
-                    ' without deleting.
+                    ' With no current row this throws, and the Catch shows the error without
+                    ' deleting.
                     Dim intRow As Integer = dgrdUserAccount.CurrentRow.Index
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
@@ -206,6 +207,7 @@ Public Class frmUserInfo
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     conn.Close()
                     Me.UserAccountTableAdapter.Fill(Me.PharmacyPro12DataSet.UserAccount)
+                    dgrdUserAccount.DataSource = UserAccountBindingSource
                     ' Clearing Flag means another delete needs a fresh click on the grid.
                     Flag = False
                 End If
@@ -213,7 +215,7 @@ Public Class frmUserInfo
                 MsgBox("No Record Selected!", MsgBoxStyle.Critical)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -45,7 +45,7 @@ Public Class frmVendorsEdit
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
                     conn.Close()
                     MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                     ' This reloads the vendor list's data set so it shows the edit before this
@@ -72,6 +72,10 @@ Public Class frmVendorsEdit
     Private Sub frmVendorsEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Focus starts on the name, not the vendor number above it.
         txtVendorName.Select()
+    End Sub
+
+    Private Sub frmVendorsEdit_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        conn.Close()
     End Sub
 
     Private Sub txtVendorName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorName.KeyPress
@@ -132,7 +136,7 @@ Public Class frmVendorsEdit
                     If conn.State = ConnectionState.Closed Then
                         conn.Open()
                     End If
-                    cmd.ExecuteReader()
+                    cmd.ExecuteNonQuery()
                     conn.Close()
                     MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                     frmVendors.VendorTableAdapter.Fill(frmVendors.PharmacyPro12DataSet.Vendor)
@@ -179,7 +183,7 @@ Public Class frmVendorsEdit
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
                 End If
-                cmd.ExecuteReader()
+                cmd.ExecuteNonQuery()
                 conn.Close()
                 MsgBox("Records Saved Successfully!", MsgBoxStyle.Information)
                 frmVendors.VendorTableAdapter.Fill(frmVendors.PharmacyPro12DataSet.Vendor)

@@ -96,8 +96,8 @@ Public Class frmVendorsPayment
             frmVendorsPaymentEdit.txtAmountPaid.Text = dgrdItems.Item(7, r).Value
             frmVendorsPaymentEdit.txtBalanceAmount.Text = dgrdItems.Item(8, r).Value
             frmVendorsPaymentEdit.cmbPaymentMode.Text = dgrdItems.Item(9, r).Value
-            frmVendorsPaymentEdit.txtChequeNo.Text = dgrdItems.Item(10, r).Value
-            frmVendorsPaymentEdit.txtDescription.Text = dgrdItems.Item(11, r).Value
+            frmVendorsPaymentEdit.txtChequeNo.Text = Convert.ToString(dgrdItems.Item(10, r).Value)
+            frmVendorsPaymentEdit.txtDescription.Text = Convert.ToString(dgrdItems.Item(11, r).Value)
             frmVendorsPaymentEdit.ShowDialog()
         Catch ex As Exception
         End Try
@@ -187,8 +187,9 @@ Public Class frmVendorsPayment
                     cmd.ExecuteNonQuery()
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
-                    ' The designer-bound table is refilled so the deleted row drops out of it.
+                    ' The designer-bound table is refilled and shown, so the deleted row drops out.
                     Me.VendorPaymentTableAdapter.Fill(Me.PharmacyPro12DataSet.VendorPayment)
+                    dgrdItems.DataSource = VendorPaymentBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Processm Cancelled By User!", MsgBoxStyle.Exclamation)
@@ -206,7 +207,7 @@ Public Class frmVendorsPayment
         Try
             ' This uses its own connection, separate from the form's shared one.
             Dim sqlconn As System.String = My.Settings.BriraVex14ConnectionString
-            Dim con As New SqlConnection(sqlconn)
+            Using con As New SqlConnection(sqlconn)
             con.Open()
             Dim str As String
             str = "SELECT * FROM VendorPayment"
@@ -230,6 +231,7 @@ Public Class frmVendorsPayment
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

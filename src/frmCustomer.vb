@@ -84,6 +84,7 @@ Public Class frmCustomer
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     Me.CustomerTableAdapter.Fill(Me.PharmacyPro12DataSet.Customer)
+                    dgrdItems.DataSource = CustomerBindingSource
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
                 End If

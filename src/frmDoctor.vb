@@ -254,6 +254,7 @@ Public Class frmDoctor
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     ' This reloads the designer Doctor table so the deleted doctor leaves it.
                     Me.DoctorTableAdapter.Fill(Me.PharmacyPro12DataSet.Doctor)
+                    dgrdItems.DataSource = DoctorBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)

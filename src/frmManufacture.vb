@@ -157,6 +157,7 @@ Public Class frmManufacture
                     ' Refilling clears the table first, so the deleted row disappears from the
                     ' grid.
                     Me.ManufacturerTableAdapter.Fill(Me.PharmacyPro12DataSet.Manufacturer)
+                    dgrdManufacture.DataSource = ManufacturerBindingSource
                     Flag = False
                 Else
                     MsgBox("Delete Process Cancelled By User", MsgBoxStyle.Exclamation)

@@ -285,6 +285,7 @@ Public Class frmPrescription
                     ' Both tables are refilled so the dataset-bound grids drop the deleted rows.
                     Me.PrescriptionTableAdapter.Fill(Me.PharmacyPro12DataSet.Prescription)
                     Me.Prescription_ItemTableAdapter.Fill(Me.PharmacyPro12DataSet.Prescription_Item)
+                    dgrdItems.DataSource = PrescriptionBindingSource
                     Flag = False
                     conn.Close()
                 Else

@@ -308,10 +308,10 @@ Public Class frmPurchaseInvoice
                         cmd.Parameters.AddWithValue("@PurchaseNo", dgrdItems.Item(0, idx).Value & "")
                         cmd.ExecuteNonQuery()
                         MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
-                        ' The refill updates the dataset behind PurchaseBindingSource; if a filter
-                        ' box has replaced dgrdItems.DataSource, the grid keeps showing that
-                        ' table.
+                        ' The refill updates the dataset behind PurchaseBindingSource, and the grid is
+                        ' bound back to it in case a filter box replaced its DataSource.
                         Me.PurchaseTableAdapter.Fill(Me.PharmacyPro12DataSet.Purchase)
+                        dgrdItems.DataSource = PurchaseBindingSource
                     Else
                         MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
                     End If

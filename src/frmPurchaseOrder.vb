@@ -255,6 +255,7 @@ Public Class frmPurchaseOrder
                         ' The designer dataset is refilled so the deleted order drops out of the
                         ' PurchaseOrder table.
                         Me.PurchaseOrderTableAdapter.Fill(Me.PharmacyPro12DataSet.PurchaseOrder)
+                        dgrdItems.DataSource = PurchaseOrderBindingSource
                     Else
                         MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
 

@@ -288,6 +288,7 @@ Public Class frmSalesInvoice
                     conn.Close()
                     MsgBox("Record Deleted Successfully!", MsgBoxStyle.Information)
                     Me.SalesTableAdapter.Fill(Me.PharmacyPro12DataSet.Sales)
+                    dgrdItems.DataSource = SalesBindingSource
                 Else
                     MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
                 End If

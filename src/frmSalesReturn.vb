@@ -245,6 +245,7 @@ Public Class frmSalesReturn
                     ' ClearBeforeFill is True, so this refill replaces the dataset rows instead of
                     ' appending to them.
                     Me.SalesReturnTableAdapter.Fill(Me.PharmacyPro12DataSet.SalesReturn)
+                    dgrdItems.DataSource = SalesReturnBindingSource
                 Else
                     MsgBox("Delete Process Cancelled By USer!", MsgBoxStyle.Exclamation)
                 End If

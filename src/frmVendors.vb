@@ -85,6 +85,7 @@ Public Class frmVendors
                     conn.Close()
                     MsgBox("Selected Record Deleted Successfully!", MsgBoxStyle.Information)
                     Me.VendorTableAdapter.Fill(Me.PharmacyPro12DataSet.Vendor)
+                    dgrdItems.DataSource = VendorBindingSource
                 Else
                     MsgBox("Delete Process Cancelled By User!", MsgBoxStyle.Exclamation)
                 End If

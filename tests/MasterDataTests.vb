@@ -65,6 +65,15 @@ Public Class MasterDataTests
                    f.Close()
                End Sub)
         Assert.Equal({"10002|Bob Jones|--|Shelbyville|555-0101"}, Rows("Select * from Customer"))
+        ' A customer deleted while a search shows the list leaves the grid too.
+        f = Open(Function() MyProject.Forms.frmCustomer)
+        Ui.Run(Sub()
+                   f.txtCustomerName.Text = "Bob"
+                   ClickRow(f.dgrdItems, 0)
+                   f.btnDelete.PerformClick()
+               End Sub)
+        Assert.Empty(Cells(f.dgrdItems, 1))
+        Ui.Run(Sub() f.Close())
     End Sub
 
     <Fact>

@@ -175,7 +175,7 @@ Public Class frmAccountsMaster
         Dim sqlConnection1 As SqlConnection = Nothing
         Try
             Dim rowid As Integer
-            rowid = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then rowid = dgrdItems.CurrentRow.Index
             sqlConnection1 = New SqlConnection(My.Settings.BriraVex14ConnectionString)
             sqlConnection1.Open()
 

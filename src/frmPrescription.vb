@@ -509,9 +509,8 @@ Public Class frmPrescription
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            ' A current row is required. With an empty grid, CurrentRow is Nothing, and the error
-            ' message shows instead of the report.
-            Dim CRI As Integer = dgrdItems.CurrentRow.Index
+            Dim CRI As Integer
+            If dgrdItems.CurrentRow IsNot Nothing Then CRI = dgrdItems.CurrentRow.Index
 
             Dim conString As String = My.Settings.BriraVex14ConnectionString
 

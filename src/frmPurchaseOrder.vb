@@ -420,7 +420,7 @@ Public Class frmPurchaseOrder
             Dim rowindex As Integer
             ' This throws when the grid has no current row, which ends in the message box before
             ' any query runs.
-            rowindex = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then rowindex = dgrdItems.CurrentRow.Index
 
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             Dim conn As New SqlConnection(connstring)

@@ -367,7 +367,7 @@ Public Class frmSalesInvoice
     Private Sub PrintAllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
             Dim x As Integer
-            x = dgrdItems.CurrentRow.Index
+            If dgrdItems.CurrentRow IsNot Nothing Then x = dgrdItems.CurrentRow.Index
             Dim myConnection As SqlConnection
             Dim myCommand As SqlDataAdapter
             Dim myCommand2 As SqlDataAdapter

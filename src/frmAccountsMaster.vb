@@ -133,7 +133,7 @@ Public Class frmAccountsMaster
             frmAccountsMasterEdit.txtDescription.Text = dgrdItems.Item(2, rowid).Value
             frmAccountsMasterEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

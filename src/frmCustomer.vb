@@ -67,7 +67,7 @@ Public Class frmCustomer
             frmCustomersEdit.txtPhoneNo.Text = dgrdItems(4, i).Value
             frmCustomersEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -140,7 +140,7 @@ Public Class frmItemsInStock
             frmItemsInStockEdit.txtAdditionalNotes.Text = dgrdItems.Item(5, a).Value
             frmItemsInStockEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -129,7 +129,7 @@ Public Class frmManufacture
             frmManufactureEdit.txtCity.Text = dgrdManufacture.Item(2, Index).Value()
             frmManufactureEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

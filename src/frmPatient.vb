@@ -200,7 +200,7 @@ Public Class frmPatient
             frmPatientEdit.ShowDialog()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

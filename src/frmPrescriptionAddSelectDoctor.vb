@@ -167,7 +167,7 @@ Public Class frmPrescriptionAddSelectDoctor
             frmPrescriptionAdd.txtDoctorName.Text = dgrdItems.Item(1, xrow).Value
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -159,7 +159,7 @@ Public Class frmPrescriptionAddSelectPatient
             frmPrescriptionAdd.txtPatientName.Text = dgrdItems.Item(2, i).Value
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

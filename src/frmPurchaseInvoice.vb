@@ -368,7 +368,7 @@ Public Class frmPurchaseInvoice
                 frmPurchaseInvoiceEdit.ShowDialog()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

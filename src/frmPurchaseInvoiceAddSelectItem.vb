@@ -118,14 +118,14 @@ Public Class frmPurchaseInvoiceAddSelectItem
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' With no rows CurrentRow is Nothing, and the empty Catch then leaves the dialog open.
+            ' With no rows CurrentRow is Nothing, and the Catch shows the error and leaves the dialog open.
             Dim i As Integer = dgrdItems.CurrentRow.Index
             ' Column 0 must stay the ItemNo column; reordering the designer columns changes what
             ' is sent.
             frmPurchaseInvoiceAdd.txtItemNo.Text = CStr(dgrdItems.Item(0, i).Value)
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

@@ -289,7 +289,7 @@ Public Class frmPurchaseOrder
                 frmPurchaseOrderEdit_Admin.txtDescription.Text = dgrdItems.Item(6, ro).Value
                 frmPurchaseOrderEdit_Admin.ShowDialog()
             Catch ex As Exception
-
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         ElseIf frmMain.txtdesig.Text = "User" Then
             Try
@@ -304,6 +304,7 @@ Public Class frmPurchaseOrder
                 frmPurchaseOrderEdit.txtDescription.Text = dgrdItems.Item(6, ro).Value
                 frmPurchaseOrderEdit.ShowDialog()
             Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
         End If
     End Sub

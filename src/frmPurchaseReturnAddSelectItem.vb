@@ -119,7 +119,7 @@ Public Class frmPurchaseReturnAddSelectItem
             Me.Close()
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -138,8 +138,8 @@ Public Class frmPurchaseReturnAddSelectPurchase
                 da.SelectCommand.Parameters.AddWithValue("@VendorNo", dgrdItems.Item(3, curRow).Value)
                 dt = New DataTable
                 da.Fill(dt)
-                ' A vendor with no Vendor row makes Rows(0) throw. The empty Catch then ends the
-                ' handler with the dialog still open and the vendor fields already filled.
+                ' A vendor with no Vendor row makes Rows(0) throw. The Catch then shows the error and
+                ' ends the handler with the dialog still open and the vendor fields already filled.
                 frmPurchaseReturnAdd.txtBalanceAmount.Text = dt.Rows(0)(0)
                 ' The dialog closes only after every field has been copied. It stays open on
                 ' "already returned" and on any failure.
@@ -149,7 +149,7 @@ Public Class frmPurchaseReturnAddSelectPurchase
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

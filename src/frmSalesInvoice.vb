@@ -261,7 +261,7 @@ Public Class frmSalesInvoice
             ' does not open.
             frmSalesInvoiceEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -1096,7 +1096,7 @@ Public Class frmSalesInvoiceAdd
 
             dgrdSelectSubItem.Visible = False
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -215,11 +215,12 @@ Public Class frmSalesReturn
             frmSalesReturnEdit.txtAdditionalTax.Text = dgrdItems.Item(11, index).Value
             frmSalesReturnEdit.txtTotalAmount.Text = dgrdItems.Item(12, index).Value
             frmSalesReturnEdit.txtDescription.Text = dgrdItems.Item(13, index).Value
-            ' A DBNull in any copied cell throws before this line, and the empty Catch means the
-            ' edit form then does not open.
+            ' A DBNull in any copied cell throws before this line, and the Catch shows the error
+            ' instead of opening the edit form.
             frmSalesReturnEdit.ShowDialog()
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

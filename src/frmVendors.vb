@@ -68,7 +68,7 @@ Public Class frmVendors
             frmVendorsEdit.txtBalAmount.Text = dgrdItems(5, i).Value
             frmVendorsEdit.ShowDialog()
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -81,8 +81,8 @@ Public Class frmVendorsPayment
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
             Dim r As Integer
-            ' With no rows CurrentRow is Nothing. The empty Catch then makes the double-click do
-            ' nothing.
+            ' With no rows CurrentRow is Nothing. The Catch then shows the error and the
+            ' double-click does nothing else.
             r = dgrdItems.CurrentRow.Index
             ' Indexes 0 to 11 follow the designer's column order. Reordering or inserting columns
             ' shifts every line here.
@@ -100,6 +100,7 @@ Public Class frmVendorsPayment
             frmVendorsPaymentEdit.txtDescription.Text = Convert.ToString(dgrdItems.Item(11, r).Value)
             frmVendorsPaymentEdit.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

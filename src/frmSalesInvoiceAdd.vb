@@ -145,7 +145,7 @@ Public Class frmSalesInvoiceAdd
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
                 txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
                 txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
-                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
                 ' Only the per-line boxes are cleared. Customer, txtBatchNo, txtCP and
                 ' txtStockValue keep their values.
                 txtItemNo.Text = ""
@@ -262,7 +262,7 @@ Public Class frmSalesInvoiceAdd
                 ' For example, 124 at 5 percent gives 6.2.
                 txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
                 txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
-                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
                 txtItemNo.Text = ""
                 txtMEdicineName.Clear()
                 txtQtyInStock.Clear()
@@ -578,7 +578,7 @@ Public Class frmSalesInvoiceAdd
                 txtAmount.Text = Val(txtAmount.Text) - Val(txtItemAmount.Text)
                 txtTax.Text = Val(txtAmount.Text * txtTaxRate.Text / 100)
                 txtAdditionalTax.Text = Val(txtAmount.Text * txtAdditionalTaxRate.Text / 100)
-                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+                txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
                 txtChangeReturn.Text = Val(txtAmountReceived.Text) - Val(txtTotalAmount.Text)
 
                 txtItemNo.Text = ""
@@ -883,8 +883,7 @@ Public Class frmSalesInvoiceAdd
     End Sub
 
     ''' <summary>
-    ''' For example, 124 + 6.2 + 0 − 10 = 120.2. This is the only handler that subtracts the
-    ''' discount.
+    ''' For example, 124 + 6.2 + 0 − 10 = 120.2.
     ''' </summary>
     Private Sub txtDiscount_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtDiscount.TextChanged
 
@@ -1143,12 +1142,12 @@ Public Class frmSalesInvoiceAdd
     End Sub
 
     ''' <summary>
-    ''' The total is rebuilt from Amount, Tax and AdditionalTax whenever a tax figure changes.
+    ''' The total is rebuilt from Amount, Tax, AdditionalTax and Discount whenever a tax figure changes.
     ''' </summary>
     Private Sub txtTax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTax.TextChanged
         Try
 
-            txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+            txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
 
         Catch ex As Exception
 
@@ -1159,7 +1158,7 @@ Public Class frmSalesInvoiceAdd
     Private Sub txtAdditionalTax_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtAdditionalTax.TextChanged
         Try
 
-            txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text)
+            txtTotalAmount.Text = Val(txtAmount.Text) + Val(txtTax.Text) + Val(txtAdditionalTax.Text) - Val(txtDiscount.Text)
 
         Catch ex As Exception
 

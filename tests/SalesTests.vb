@@ -210,14 +210,15 @@ Public Class SalesTests
                        Enter(f.txtPurchaseQty)
                    Next
                    f.txtAmountReceived.Text = "60"
+                   f.txtDiscount.Text = "1"
                    Pick(f.dgrdItems, 2, "B2")
                    Click(f.btnRemove)
                    Click(f.btnSave)
                    Click(f.btnClose)
                    MyProject.Forms.frmSalesInvoice.Close()
                End Sub)
-        ' 50 of syrup, taxes of 10 % and 5 %, 60 received.
-        Assert.Equal({"50", "5", "2.5", "57.5", "2.5"}, Cells("Select * From Sales", "Amount", "Tax", "AdditionalTax", "TotalAmount", "AmountReturn"))
+        ' 50 of syrup, taxes of 10 % and 5 %, a discount of 1, 60 received.
+        Assert.Equal({"50", "5", "2.5", "56.5", "3.5"}, Cells("Select * From Sales", "Amount", "Tax", "AdditionalTax", "TotalAmount", "AmountReturn"))
         Assert.Equal({"30", "60"}, Stock("B2"))
         ' A purchase of 30 with taxes 1.5 and 0.6 and a discount of 1; its line of 10 from B2 is removed.
         Db.Exec("Insert Into Vendor Values ('V1','Acme Drugs','1 Mill Road','Leeds','555',1000)")

@@ -19,6 +19,10 @@ Public Class frmDamageStockAddSelectItem
         End Try
     End Sub
 
+    Private Sub frmDamageStockAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmDamageStockAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Flag = False
         ShowItems("", "")

@@ -8,6 +8,10 @@ Public Class frmPurchaseInvoiceAddSelectItem
     Dim str As String
     Dim Flag As Boolean
 
+    Private Sub frmPurchaseInvoiceAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmPurchaseInvoiceAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' One connection is shared by every handler and stays open after the first use, so

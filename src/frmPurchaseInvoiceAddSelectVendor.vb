@@ -9,6 +9,10 @@ Public Class frmPurchaseInvoiceAddSelectVendor
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim Flag As Boolean
 
+    Private Sub frmPurchaseInvoiceAddSelectVendor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmPurchaseInvoiceAddSelectVendor_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Flag = False
         Search("VendorNo", "")

@@ -8,6 +8,10 @@ Public Class frmPurchaseOrderAddSelectItem
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim Flag As Boolean
 
+    Private Sub frmPurchaseOrderAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmPurchaseOrderAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Flag = False
         Search("ItemNo", "")

@@ -12,6 +12,10 @@ Public Class frmPurchaseReturnAddSelectItem
     ''' </summary>
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
+    Private Sub frmPurchaseReturnAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmPurchaseReturnAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             If conn.State = ConnectionState.Closed Then

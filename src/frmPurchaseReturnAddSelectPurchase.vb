@@ -8,6 +8,10 @@ Public Class frmPurchaseReturnAddSelectPurchase
     Dim str As String
     Dim Flag As Boolean
 
+    Private Sub frmPurchaseReturnAddSelectPurchase_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmPurchaseReturnAddSelectPurchase_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Columns were added at design time and AutoGenerateColumns is off, so a search that swaps
         ' in a new table keeps this column order. The selection handlers read cells by position: 0

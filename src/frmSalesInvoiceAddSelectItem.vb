@@ -8,6 +8,10 @@ Public Class frmSalesInvoiceAddSelectItem
     Private str As String
 
 
+    Private Sub frmSalesInvoiceAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmSalesInvoiceAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ItemsTableAdapter.Fill(Me.PharmacyPro12DataSet.Items)
         Try

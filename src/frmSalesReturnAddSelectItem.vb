@@ -7,6 +7,10 @@ Public Class frmSalesReturnAddSelectItem
     Dim str As String
     Dim Flag As Boolean
 
+    Private Sub frmSalesReturnAddSelectItem_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmSalesReturnAddSelectItem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Flag = False
         Try

@@ -20,6 +20,10 @@ Public Class frmSalesReturnAddSelectSales
         End Try
     End Sub
 
+    Private Sub frmSalesReturnAddSelectSales_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        conn.Close()
+    End Sub
+
     Private Sub frmSalesReturnAddSelectSales_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Flag = False
         ShowSales("", "")

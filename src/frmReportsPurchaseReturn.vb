@@ -13,7 +13,7 @@ Public Class frmReportsPurchaseReturn
     ''' </summary>
     Private Sub ShowReport(ByVal where As String, ByVal search As String)
         Try
-            Dim con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+            Using con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
             con.Open()
             Dim da As New SqlDataAdapter("SELECT * FROM PurchaseReturn" & where, con)
             da.SelectCommand.Parameters.AddWithValue("@Search", search)
@@ -34,6 +34,7 @@ Public Class frmReportsPurchaseReturn
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

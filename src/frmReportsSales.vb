@@ -12,7 +12,7 @@ Public Class frmReportsSales
     ''' </summary>
     Private Sub ShowReport(ByVal where As String, ByVal search As String)
         Try
-            Dim con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
+            Using con As New SqlConnection(My.Settings.BriraVex14ConnectionString)
             con.Open()
             Dim da As New SqlDataAdapter("SELECT * FROM Sales" & where, con)
             da.SelectCommand.Parameters.AddWithValue("@Search", search)
@@ -29,6 +29,7 @@ Public Class frmReportsSales
             frmReportsViewer.MdiParent = frmMain
             frmReportsViewer.Show()
             con.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

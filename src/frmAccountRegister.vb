@@ -315,8 +315,6 @@ Public Class frmAccountRegister
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim i As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then i = dgrdItems.CurrentRow.Index
             Dim strsql, sqlcon As String
             sqlcon = My.Settings.BriraVex14ConnectionString
             Using con As New SqlConnection(sqlcon)

@@ -174,8 +174,6 @@ Public Class frmAccountsMaster
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Dim sqlConnection1 As SqlConnection = Nothing
         Try
-            Dim rowid As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then rowid = dgrdItems.CurrentRow.Index
             sqlConnection1 = New SqlConnection(My.Settings.BriraVex14ConnectionString)
             sqlConnection1.Open()
 

@@ -358,11 +358,6 @@ Public Class frmDamageStock
       Dim da As SqlDataAdapter
       Dim db As SqlDataAdapter
 
-      Dim mVar As Integer
-      If Me.dgrdItems.CurrentRow IsNot Nothing Then
-        mVar = Me.dgrdItems.CurrentRow.Index
-      End If
-
       Dim ConnectionString As String
 
       ConnectionString = My.Settings.BriraVex14ConnectionString

@@ -326,8 +326,6 @@ Public Class frmDoctor
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim a As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then a = dgrdItems.CurrentRow.Index
             Dim conString As String = My.Settings.BriraVex14ConnectionString
             Using dbConnection As New SqlClient.SqlConnection(conString)
             dbConnection.Open()

@@ -319,10 +319,6 @@ Public Class frmItemsInStock
     ''' </summary>
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim myrow As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then
-                myrow = dgrdItems.CurrentRow.Index
-            End If
             Dim sqlconnection1 As SqlConnection
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             sqlconnection1 = New SqlConnection(connstring)
@@ -355,10 +351,6 @@ Public Class frmItemsInStock
     ''' </summary>
     Private Sub PrintAllBarcodeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllBarcodeToolStripMenuItem.Click
         Try
-            Dim myrow As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then
-                myrow = dgrdItems.CurrentRow.Index
-            End If
             Dim sqlconnection1 As SqlConnection
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             sqlconnection1 = New SqlConnection(connstring)

@@ -399,8 +399,6 @@ Public Class frmPatient
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim i As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then i = dgrdItems.CurrentRow.Index
             Dim ConnStr As String
             ConnStr = My.Settings.BriraVex14ConnectionString
             Using conn As New SqlConnection(ConnStr)

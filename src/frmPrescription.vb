@@ -509,8 +509,6 @@ Public Class frmPrescription
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim CRI As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then CRI = dgrdItems.CurrentRow.Index
 
             Dim conString As String = My.Settings.BriraVex14ConnectionString
 

@@ -420,8 +420,6 @@ Public Class frmPurchaseInvoice
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim id As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then id = dgrdItems.CurrentRow.Index
             Dim constring As String = My.Settings.BriraVex14ConnectionString
             Dim conn As New SqlClient.SqlConnection(constring)
             conn.Open()

@@ -418,10 +418,8 @@ Public Class frmPurchaseOrder
 
     Private Sub PrintAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim rowindex As Integer
             ' This throws when the grid has no current row, which ends in the message box before
             ' any query runs.
-            If dgrdItems.CurrentRow IsNot Nothing Then rowindex = dgrdItems.CurrentRow.Index
 
             Dim connstring As String = My.Settings.BriraVex14ConnectionString
             Dim conn As New SqlConnection(connstring)

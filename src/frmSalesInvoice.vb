@@ -366,8 +366,6 @@ Public Class frmSalesInvoice
 
     Private Sub PrintAllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintAllToolStripMenuItem.Click
         Try
-            Dim x As Integer
-            If dgrdItems.CurrentRow IsNot Nothing Then x = dgrdItems.CurrentRow.Index
             Dim myConnection As SqlConnection
             Dim myCommand As SqlDataAdapter
             Dim myCommand2 As SqlDataAdapter

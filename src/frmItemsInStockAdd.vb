@@ -209,16 +209,16 @@ Public Class frmItemsInStockAdd
     Private Sub txtMEdicineName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMEdicineName.TextChanged
         'FOR DETERMINING THE ITEM NO. BASED ON THE MEDICINE NAME
         Try
-            Dim foo As String = txtMEdicineName.Text
+            Dim medicineName As String = txtMEdicineName.Text
             Dim chunkOfText As String
             Dim charsToExtract As Integer
             ' The item number is the first half of the medicine name (rounded down) followed by
             ' its last three characters, e.g. "PARACETAMOL" (11 chars) gives "PARAC" + "MOL" =
             ' "PARACMOL". A name shorter than three characters makes Substring throw, the catch
             ' swallows it, and the item number and barcode keep their previous values.
-            charsToExtract = foo.Length \ 2
-            chunkOfText = foo.Substring(0, charsToExtract)
-            txtItemNo.Text = chunkOfText & "" & foo.Substring(foo.Length - 3)
+            charsToExtract = medicineName.Length \ 2
+            chunkOfText = medicineName.Substring(0, charsToExtract)
+            txtItemNo.Text = chunkOfText & "" & medicineName.Substring(medicineName.Length - 3)
             ' The barcode and its caption always follow the item number, so the saved barcode
             ' image encodes this derived value.
             BarCodeControl1.CodeText = txtItemNo.Text

@@ -187,8 +187,7 @@ Public Class frmDamageStockAdd
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) + Val(txtAmount.Text)
 
                 ' Rows.Add returns the index of the new row, which the cell writes below use.
-                Dim row As Integer = dgrdItems.Rows.Add
-                Dim x As Integer = CInt(row.ToString)
+                Dim x As Integer = dgrdItems.Rows.Add
                 dgrdItems.Item(0, x).Value = txtItemNo.Text
                 dgrdItems.Item(1, x).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, x).Value = txtCOstPrice.Text

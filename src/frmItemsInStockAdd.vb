@@ -324,19 +324,17 @@ Public Class frmItemsInStockAdd
                     conn.Close()
 
                     Dim R As Integer
-                    Dim RString As String
                     ' The grid row is added only after the insert has run; a failed insert jumps
                     ' to the catch and leaves the grid unchanged. Column indexes 0 to 5 follow the
                     ' designer order BatchNo, CostPrice, SellingPrice, Quantity, ExpiryDate,
                     ' StockValue.
                     R = dgrdItems.Rows.Add()
-                    RString = R.ToString
-                    dgrdItems.Item(0, CInt(RString)).Value = txtBatchNo.Text
-                    dgrdItems.Item(1, CInt(RString)).Value = txtCostPrice.Text
-                    dgrdItems.Item(2, CInt(RString)).Value = txtSellingPrice.Text
-                    dgrdItems.Item(3, CInt(RString)).Value = txtQtyAvailable.Text
-                    dgrdItems.Item(4, CInt(RString)).Value = dtpExpiry.Text
-                    dgrdItems.Item(5, CInt(RString)).Value = txtStockValue.Text
+                    dgrdItems.Item(0, R).Value = txtBatchNo.Text
+                    dgrdItems.Item(1, R).Value = txtCostPrice.Text
+                    dgrdItems.Item(2, R).Value = txtSellingPrice.Text
+                    dgrdItems.Item(3, R).Value = txtQtyAvailable.Text
+                    dgrdItems.Item(4, R).Value = dtpExpiry.Text
+                    dgrdItems.Item(5, R).Value = txtStockValue.Text
                     dtpExpiry.Refresh()
                     'Clear Textboxes
                     txtBatchNo.Clear()

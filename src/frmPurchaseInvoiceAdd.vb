@@ -385,9 +385,7 @@ Public Class frmPurchaseInvoiceAdd
                 cmd2.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                 cmd2.ExecuteNonQuery()
 
-                Dim iNew As Integer = dgrdItems.Rows.Add() 'a new row is added and returns index of new row
-                Dim str1 As String = iNew.ToString
-                Dim iIndex As Integer = CInt(str1)
+                Dim iIndex As Integer = dgrdItems.Rows.Add() 'a new row is added and returns index of new row
 
                 dgrdItems.Item(0, iIndex).Value = txtItemNo.Text
                 dgrdItems.Item(1, iIndex).Value = dgrdSelectSubItem.Item(1, row).Value

@@ -102,8 +102,7 @@ Public Class frmPurchaseOrderAdd
 
                 ' Rows.Add returns the new row's index. AllowUserToAddRows is False, so there is
                 ' no trailing blank row and the index always points at the row just added.
-                Dim rowId As Integer = dgrdItems.Rows.Add()
-                Dim rowIndex As Integer = CType(rowId.ToString(), Integer)
+                Dim rowIndex As Integer = dgrdItems.Rows.Add()
                 dgrdItems.Item(0, rowIndex).Value = txtItemNo.Text
                 dgrdItems.Item(1, rowIndex).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, rowIndex).Value = txtOrderQty.Text
@@ -377,9 +376,7 @@ Public Class frmPurchaseOrderAdd
                     cmd.Parameters.AddWithValue("@OrderQty", txtOrderQty.Text)
                     cmd.ExecuteNonQuery()
 
-                    Dim rowId As Integer = dgrdItems.Rows.Add()
-
-                    Dim rowIndex As Integer = CType(rowId.ToString(), Integer)
+                    Dim rowIndex As Integer = dgrdItems.Rows.Add()
                     dgrdItems.Item(0, rowIndex).Value = txtItemNo.Text
                     dgrdItems.Item(1, rowIndex).Value = txtMEdicineName.Text
                     dgrdItems.Item(2, rowIndex).Value = txtOrderQty.Text

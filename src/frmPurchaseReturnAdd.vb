@@ -146,15 +146,13 @@ Public Class frmPurchaseReturnAdd
                 cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                 cmd.ExecuteNonQuery()
-                Dim ItmLst As Integer
                 Dim i As Integer
-                ItmLst = dgrdItems.Rows.Add()
-                i = Integer.Parse(ItmLst.ToString())
-                dgrdItems(0, CInt(i)).Value = txtItemNo.Text
-                dgrdItems(1, CInt(i)).Value = txtMEdicineName.Text
-                dgrdItems(2, CInt(i)).Value = txtPurchaseQty.Text
-                dgrdItems(3, CInt(i)).Value = txtCostPrice.Text
-                dgrdItems(4, CInt(i)).Value = txtItemAmount.Text
+                i = dgrdItems.Rows.Add()
+                dgrdItems(0, i).Value = txtItemNo.Text
+                dgrdItems(1, i).Value = txtMEdicineName.Text
+                dgrdItems(2, i).Value = txtPurchaseQty.Text
+                dgrdItems(3, i).Value = txtCostPrice.Text
+                dgrdItems(4, i).Value = txtItemAmount.Text
                 txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
                 ' With an amount of 200 and rates of 5 and 2, tax is 10, additional tax is 4 and
                 ' the total is 214.
@@ -252,19 +250,17 @@ Public Class frmPurchaseReturnAdd
                     cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                     cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                     cmd.ExecuteNonQuery()
-                    Dim ItmLst As Integer
                     Dim i As Integer
                     ' Rows.Add returns the new row index. Cells 0 to 5 follow the designer column
                     ' order, and dgrdItems_Click and btnRemove_Click read them back by the same
                     ' positions.
-                    ItmLst = dgrdItems.Rows.Add()
-                    i = Integer.Parse(ItmLst.ToString())
-                    dgrdItems(0, CInt(i)).Value = txtItemNo.Text
-                    dgrdItems(1, CInt(i)).Value = txtMEdicineName.Text
-                    dgrdItems(2, CInt(i)).Value = txtBatchNo.Text
-                    dgrdItems(3, CInt(i)).Value = txtPurchaseQty.Text
-                    dgrdItems(4, CInt(i)).Value = txtCostPrice.Text
-                    dgrdItems(5, CInt(i)).Value = txtItemAmount.Text
+                    i = dgrdItems.Rows.Add()
+                    dgrdItems(0, i).Value = txtItemNo.Text
+                    dgrdItems(1, i).Value = txtMEdicineName.Text
+                    dgrdItems(2, i).Value = txtBatchNo.Text
+                    dgrdItems(3, i).Value = txtPurchaseQty.Text
+                    dgrdItems(4, i).Value = txtCostPrice.Text
+                    dgrdItems(5, i).Value = txtItemAmount.Text
                     ' Keeps a running total of line amounts, so lines of 120 and 80 give 200. No
                     ' tax is added on this path.
                     txtAmount.Text = Val(txtAmount.Text) + Val(txtItemAmount.Text)
@@ -451,8 +447,8 @@ Public Class frmPurchaseReturnAdd
         Try
             Dim i As Integer
             i = dgrdItems.CurrentRow.Index
-            txtItemNo.Text = dgrdItems(0, CInt(i)).Value
-            txtBatchNo.Text = dgrdItems(2, CInt(i)).Value
+            txtItemNo.Text = dgrdItems(0, i).Value
+            txtBatchNo.Text = dgrdItems(2, i).Value
             ' A missing SubItems row only leaves the stock box unchanged. The remaining fields
             ' still fill.
             Try
@@ -461,7 +457,7 @@ Public Class frmPurchaseReturnAdd
                 End If
                 str = "Select Qty From SubItems Where ItemNo=@ItemNo AND BatchNo=@BatchNo"
                 Dim da1 As SqlDataAdapter = New SqlDataAdapter(str, conn)
-                da1.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems(0, CInt(i)).Value)
+                da1.SelectCommand.Parameters.AddWithValue("@ItemNo", dgrdItems(0, i).Value)
                 da1.SelectCommand.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 Dim dt1 As DataTable = New DataTable
                 da1.Fill(dt1)
@@ -470,10 +466,10 @@ Public Class frmPurchaseReturnAdd
 
             End Try
            
-            txtMEdicineName.Text = dgrdItems(1, CInt(i)).Value
-            txtPurchaseQty.Text = dgrdItems(3, CInt(i)).Value
-            txtCostPrice.Text = dgrdItems(4, CInt(i)).Value
-            txtItemAmount.Text = dgrdItems(5, CInt(i)).Value
+            txtMEdicineName.Text = dgrdItems(1, i).Value
+            txtPurchaseQty.Text = dgrdItems(3, i).Value
+            txtCostPrice.Text = dgrdItems(4, i).Value
+            txtItemAmount.Text = dgrdItems(5, i).Value
             btnRemove.Visible = True
         Catch ex As Exception
 

@@ -124,13 +124,10 @@ Public Class frmSalesInvoiceAdd
                 cmd3.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                 cmd3.ExecuteNonQuery()
 
-                Dim a As Integer
+                Dim s As Integer
                 ' Rows.Add returns the new row's index. Cells 0–5 follow the designer's column
                 ' order, and dgrdItems_Click reads them back by the same indexes.
-                a = dgrdItems.Rows.Add()
-
-                Dim s As Integer
-                s = a.ToString
+                s = dgrdItems.Rows.Add()
                 dgrdItems.Item(0, s).Value = txtItemNo.Text
                 dgrdItems.Item(1, s).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, s).Value = txtBatchNo.Text
@@ -244,11 +241,8 @@ Public Class frmSalesInvoiceAdd
                 cmd3.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                 cmd3.ExecuteNonQuery()
 
-                Dim a As Integer
-                a = dgrdItems.Rows.Add()
-
                 Dim s As Integer
-                s = a.ToString
+                s = dgrdItems.Rows.Add()
                 dgrdItems.Item(0, s).Value = txtItemNo.Text
                 dgrdItems.Item(1, s).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, s).Value = txtPurchaseQty.Text

@@ -133,11 +133,8 @@ Public Class frmSalesReturnAdd
                 cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                 cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                 cmd.ExecuteNonQuery()
-                Dim i As Integer
                 Dim j As Integer
-                i = dgrdItems.Rows.Add()
-                ' j is the same index as i.
-                j = CInt(i.ToString)
+                j = dgrdItems.Rows.Add()
                 dgrdItems.Item(0, j).Value = txtItemNo.Text
                 dgrdItems.Item(1, j).Value = txtMEdicineName.Text
                 dgrdItems.Item(2, j).Value = txtBatchNo.Text
@@ -221,10 +218,8 @@ Public Class frmSalesReturnAdd
                     cmd.Parameters.AddWithValue("@CostPrice", txtCostPrice.Text)
                     cmd.Parameters.AddWithValue("@Amount", txtItemAmount.Text)
                     cmd.ExecuteNonQuery()
-                    Dim i As Integer
                     Dim j As Integer
-                    i = dgrdItems.Rows.Add()
-                    j = CInt(i.ToString)
+                    j = dgrdItems.Rows.Add()
                     dgrdItems.Item(0, j).Value = txtItemNo.Text
                     dgrdItems.Item(1, j).Value = txtMEdicineName.Text
                     dgrdItems.Item(2, j).Value = txtBatchNo.Text

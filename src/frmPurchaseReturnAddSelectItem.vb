@@ -98,7 +98,7 @@ Public Class frmPurchaseReturnAddSelectItem
             ' Indexes follow the designer column order: 0 is the hidden ItemPurchaseNo, then
             ' ItemNo, MedicineName, Qty, Price, ItemAmount. Reordering the columns changes which
             ' value lands in which box.
-            frmPurchaseReturnAdd.txtItemNo.Text = CType(dgrdItems(1, RowIndex).Value, Object)
+            frmPurchaseReturnAdd.txtItemNo.Text = dgrdItems(1, RowIndex).Value
             frmPurchaseReturnAdd.txtMEdicineName.Text = CType(dgrdItems(2, RowIndex).Value, Object)
             frmPurchaseReturnAdd.txtPurchaseQty.Text = CType(dgrdItems(3, RowIndex).Value, Object)
             frmPurchaseReturnAdd.txtCostPrice.Text = CType(dgrdItems(4, RowIndex).Value, Object)
@@ -136,7 +136,7 @@ Public Class frmPurchaseReturnAddSelectItem
 
                 Dim RowIndex As Integer = dgrdItems.CurrentRow.Index
 
-                frmPurchaseReturnAdd.txtItemNo.Text = CType(dgrdItems(1, RowIndex).Value, Object)
+                frmPurchaseReturnAdd.txtItemNo.Text = dgrdItems(1, RowIndex).Value
                 frmPurchaseReturnAdd.txtMEdicineName.Text = CType(dgrdItems(2, RowIndex).Value, Object)
                 frmPurchaseReturnAdd.txtPurchaseQty.Text = CType(dgrdItems(3, RowIndex).Value, Object)
                 frmPurchaseReturnAdd.txtCostPrice.Text = CType(dgrdItems(4, RowIndex).Value, Object)

@@ -33,7 +33,7 @@ Public Class frmAccountsMasterAdd
     End Function
 
     Private Sub txtAccountName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAccountName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtDescription.Select()
         End If
     End Sub

@@ -64,7 +64,7 @@ Public Class frmCustomersEdit
 
     Private Sub txtCustomerName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCustomerName.KeyPress
         ' Enter (13) moves focus to the next field in entry order.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAddress.Select()
         End If
     End Sub
@@ -73,7 +73,7 @@ Public Class frmCustomersEdit
     End Sub
 
     Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCity.Select()
         End If
     End Sub
@@ -82,7 +82,7 @@ Public Class frmCustomersEdit
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtPhoneNo.Select()
         End If
     End Sub

@@ -68,7 +68,7 @@ Public Class frmDoctorAdd
     ''' Affiliation, Speciality. Speciality has no handler, so the chain stops there.
     ''' </summary>
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAddress.Select()
         End If
     End Sub
@@ -78,7 +78,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCity.Select()
         End If
     End Sub
@@ -88,7 +88,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtState.Select()
         End If
     End Sub
@@ -98,7 +98,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtState.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtZip.Select()
         End If
     End Sub
@@ -108,7 +108,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtZip_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZip.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCountry.Select()
         End If
     End Sub
@@ -118,7 +118,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtCountry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountry.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtPhoneNo.Select()
         End If
     End Sub
@@ -128,7 +128,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAffiliation.Select()
         End If
     End Sub
@@ -138,7 +138,7 @@ Public Class frmDoctorAdd
     End Sub
 
     Private Sub txtAffiliation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAffiliation.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtSpeciality.Select()
         End If
     End Sub

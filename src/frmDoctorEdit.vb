@@ -16,7 +16,7 @@ Public Class frmDoctorEdit
     ''' Phone, Affiliation, Speciality.
     ''' </summary>
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAddress.Select()
         End If
     End Sub
@@ -24,7 +24,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCity.Select()
         End If
     End Sub
@@ -33,7 +33,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtState.Select()
         End If
     End Sub
@@ -42,7 +42,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtState.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtZip.Select()
         End If
     End Sub
@@ -51,7 +51,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtZip_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZip.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCountry.Select()
         End If
     End Sub
@@ -60,7 +60,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtCountry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountry.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtPhoneNo.Select()
         End If
     End Sub
@@ -69,7 +69,7 @@ Public Class frmDoctorEdit
 
     End Sub
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAffiliation.Select()
         End If
     End Sub
@@ -81,7 +81,7 @@ Public Class frmDoctorEdit
     ''' Speciality is the last stop; it has no Enter handler.
     ''' </summary>
     Private Sub txtAffiliation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAffiliation.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtSpeciality.Select()
         End If
     End Sub

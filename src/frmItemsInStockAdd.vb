@@ -201,7 +201,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtMEdicineName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMEdicineName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtBatchNo.Select()
         End If
     End Sub
@@ -233,7 +233,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtBatchNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBatchNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCostPrice.Select()
         End If
     End Sub
@@ -244,7 +244,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtLocation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCostPrice.Select()
         End If
     End Sub
@@ -254,7 +254,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtCostPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCostPrice.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 ' Enter on cost price also refreshes the stock value before moving on.
                 txtStockValue.Text = Val(CDbl(txtQtyAvailable.Text) * CDbl(txtCostPrice.Text))
@@ -280,7 +280,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtSellingPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSellingPrice.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             dtpExpiry.Select()
         End If
     End Sub
@@ -290,7 +290,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub txtQtyAvailable_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQtyAvailable.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             ' Enter on the quantity box saves one batch. Item number and medicine name are not
             ' cleared, so several batches can be entered under one item before Save writes the
             ' Items row.
@@ -364,7 +364,7 @@ Public Class frmItemsInStockAdd
     End Sub
 
     Private Sub dtpExpiry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtpExpiry.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtQtyAvailable.Select()
         End If
     End Sub

@@ -188,7 +188,7 @@ Public Class frmItemsInStockEdit
     ''' expiry, quantity. Enter on quantity saves the batch.
     ''' </summary>
     Private Sub txtMEdicineName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMEdicineName.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtBatchNo.Select()
         End If
     End Sub
@@ -198,7 +198,7 @@ Public Class frmItemsInStockEdit
     End Sub
 
     Private Sub txtBatchNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBatchNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtCostPrice.Select()
         End If
     End Sub
@@ -216,7 +216,7 @@ Public Class frmItemsInStockEdit
     ''' previous value stays.
     ''' </summary>
     Private Sub txtCostPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCostPrice.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 txtStockValue.Text = (Val(txtQtyAvailable.Text * txtCostPrice.Text))
             Catch ex As Exception
@@ -232,7 +232,7 @@ Public Class frmItemsInStockEdit
         End Try
     End Sub
     Private Sub txtSellingPrice_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSellingPrice.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             dtpExpiry.Select()
         End If
     End Sub
@@ -245,7 +245,7 @@ Public Class frmItemsInStockEdit
     ''' because the same validation runs.
     ''' </summary>
     Private Sub txtQtyAvailable_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtQtyAvailable.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If textfieldsValidations() = False Then
                     ' Recomputed before the insert so the stored stock value matches the quantity
@@ -294,7 +294,7 @@ Public Class frmItemsInStockEdit
     End Sub
 
     Private Sub dtpExpiry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dtpExpiry.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtQtyAvailable.Select()
         End If
     End Sub
@@ -406,7 +406,7 @@ Public Class frmItemsInStockEdit
     ''' </summary>
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         Try
-            If Asc(e.KeyChar) = 13 Then
+            If Asc(e.KeyChar) = Keys.Return Then
 
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 str = "Select * From Items Where ItemNo=@ItemNo"

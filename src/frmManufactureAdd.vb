@@ -52,7 +52,7 @@ Public Class frmManufactureAdd
     End Sub
 
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
-        If Asc(e.KeyChar) = 13 Then txtCity.Select()
+        If Asc(e.KeyChar) = Keys.Return Then txtCity.Select()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

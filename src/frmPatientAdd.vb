@@ -174,7 +174,7 @@ Public Class frmPatientAdd
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
         ' Enter moves to the next field. The chain runs Affiliation, Name, Address, City, State,
         ' Zip, Country, PhoneNo, Speciality, and stops at Speciality, which has no handler.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtAddress.Select()
         End If
     End Sub
@@ -184,7 +184,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtCity.Select()
         End If
     End Sub
@@ -194,7 +194,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtState.Select()
         End If
     End Sub
@@ -204,7 +204,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtState.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtZip.Select()
         End If
     End Sub
@@ -214,7 +214,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtZip_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZip.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtCountry.Select()
         End If
     End Sub
@@ -224,7 +224,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtCountry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountry.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtPhoneNo.Select()
         End If
     End Sub
@@ -234,7 +234,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtSpeciality.Select()
         End If
     End Sub
@@ -244,7 +244,7 @@ Public Class frmPatientAdd
     End Sub
 
     Private Sub txtAffiliation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAffiliation.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Me.txtName.Select()
         End If
     End Sub

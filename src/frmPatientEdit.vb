@@ -13,7 +13,7 @@ Public Class frmPatientEdit
     Private Sub txtName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtName.KeyPress
         ' Enter (character 13) moves focus along Name, Address, City, State, Zip, Country, Phone,
         ' Patient Type, Allergies. That chain is set by these KeyPress handlers, not by TabIndex.
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtAddress.Select()
     End Sub
 
@@ -21,7 +21,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtAddress_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAddress.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtCity.Select()
     End Sub
 
@@ -29,7 +29,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtState.Select()
     End Sub
 
@@ -37,7 +37,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtState_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtState.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtZip.Select()
     End Sub
 
@@ -45,7 +45,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtZip_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtZip.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtCountry.Select()
     End Sub
 
@@ -53,7 +53,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtCountry_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCountry.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtPhoneNo.Select()
     End Sub
 
@@ -61,7 +61,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtAffiliation.Select()
     End Sub
 
@@ -69,7 +69,7 @@ Public Class frmPatientEdit
 
     End Sub
     Private Sub txtAffiliation_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAffiliation.KeyPress
-        If Asc(e.KeyChar) = 13 Then _
+        If Asc(e.KeyChar) = Keys.Return Then _
         txtSpeciality.Select()
     End Sub
 

@@ -48,7 +48,7 @@ Public Class frmPrescriptionAdd
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If conn.State = ConnectionState.Closed Then conn.Open()
                 str = "Select * from Items Where ItemNo=@ItemNo"

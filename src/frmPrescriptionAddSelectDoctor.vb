@@ -30,7 +30,7 @@ Public Class frmPrescriptionAddSelectDoctor
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
             ' A State of 0 means Closed, so an already open connection is reused.
-            If conn.State = 0 Then
+            If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
 
@@ -72,7 +72,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub txtItemNo_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemNo.TextChanged
         Try
-            If conn.State = 0 Then
+            If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
             ' LIKE matches anywhere in the value, so "12" finds both 10012 and 11200. An empty box
@@ -95,7 +95,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub txtItemName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemName.TextChanged
         Try
-            If conn.State = 0 Then
+            If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
             Dim da As New System.Data.SqlClient.SqlDataAdapter("Select * from Doctor where FullName LIKE '%' + @Search + '%'", conn)
@@ -114,7 +114,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub txtItemType_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtItemType.TextChanged
         Try
-            If conn.State = 0 Then
+            If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
             Dim da As New System.Data.SqlClient.SqlDataAdapter("Select * from Doctor where Address LIKE '%' + @Search + '%'", conn)
@@ -133,7 +133,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub txtManufacturer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtManufacturer.TextChanged
         Try
-            If conn.State = 0 Then
+            If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If
             Dim da As New System.Data.SqlClient.SqlDataAdapter("Select * from Doctor where City LIKE '%' + @Search + '%'", conn)

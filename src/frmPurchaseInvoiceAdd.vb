@@ -265,7 +265,7 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
@@ -315,7 +315,7 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub txtPurchaseQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPurchaseQty.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
 
                 If txtItemNo.Text = "" Then
@@ -431,7 +431,7 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub dgrdSelectSubItem_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles dgrdSelectSubItem.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Dim row As Integer
             ' Subtracts one because by the time KeyPress sees Enter, the grid has already moved
             ' the current row down.
@@ -513,7 +513,7 @@ Public Class frmPurchaseInvoiceAdd
     End Sub
 
     Private Sub txtTaxRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTaxRate.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
 
             txtAdditionalTaxRate.Select()
 

@@ -36,7 +36,7 @@ Public Class frmPurchaseOrderAdd
     End Sub
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         ' Key code 13 is Enter. It runs the lookup instead of adding a character.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If conn.State = ConnectionState.Closed Then
                     conn.Open()
@@ -345,7 +345,7 @@ Public Class frmPurchaseOrderAdd
     ''' together.
     ''' </summary>
     Private Sub txtOrderQty_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtOrderQty.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If txtItemNo.Text = "" Then
                     MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)

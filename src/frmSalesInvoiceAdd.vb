@@ -58,7 +58,7 @@ Public Class frmSalesInvoiceAdd
     ''' </summary>
     Private Sub txtPurchaseQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPurchaseQty.KeyPress
         ' Character 13 is Enter.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
 
                 If txtItemNo.Text = "" Then
@@ -821,7 +821,7 @@ Public Class frmSalesInvoiceAdd
 
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
 
             Dim da As SqlDataAdapter
             If conn.State = ConnectionState.Closed Then
@@ -900,7 +900,7 @@ Public Class frmSalesInvoiceAdd
     ''' Enter in Amount Received runs the whole save, the same as the Save button and Ctrl+S.
     ''' </summary>
     Private Sub txtAmountReceived_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtAmountReceived.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
 
                 If txtVendorNo.Text = "" Then
@@ -1098,7 +1098,7 @@ Public Class frmSalesInvoiceAdd
     ''' Enter moves to the additional tax rate.
     ''' </summary>
     Private Sub txtTaxRate_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTaxRate.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAdditionalTaxRate.Select()
         End If
     End Sub

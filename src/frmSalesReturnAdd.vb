@@ -30,7 +30,7 @@ Public Class frmSalesReturnAdd
     End Sub
 
     Private Sub txtPurchaseInvoiceNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPurchaseInvoiceNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             ' Any error in this lookup is swallowed by the empty catch, so a failed query shows no
             ' message.
             Try
@@ -177,7 +177,7 @@ Public Class frmSalesReturnAdd
     End Sub
 
     Private Sub txtReturnQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtReturnQty.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If txtItemNo.Text = "" Then
                     MsgBox("Please Enter Item No.", MsgBoxStyle.Critical)
@@ -291,7 +291,7 @@ Public Class frmSalesReturnAdd
 
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             If txtPurchaseInvoiceNo.Text = "" Then
                 MsgBox("Select Sales Invoice First!", MsgBoxStyle.Critical)
                 txtPurchaseInvoiceNo.Clear()

@@ -52,15 +52,15 @@ Public Class frmVendorsAdd
     End Sub
 
     Private Sub txtVendorName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorName.KeyPress
-        If Asc(e.KeyChar) = 13 Then txtAddress.Select()
+        If Asc(e.KeyChar) = Keys.Return Then txtAddress.Select()
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then txtPhoneNo.Select()
+        If Asc(e.KeyChar) = Keys.Return Then txtPhoneNo.Select()
     End Sub
 
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then txtBalAmount.Select()
+        If Asc(e.KeyChar) = Keys.Return Then txtBalAmount.Select()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -81,7 +81,7 @@ Public Class frmVendorsEdit
     Private Sub txtVendorName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorName.KeyPress
         ' Character 13 is Enter. Enter moves Name to Address, City to Phone and Phone to Balance.
         ' Address has no Enter handler, so the chain resumes at City.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtAddress.Select()
         End If
     End Sub
@@ -91,7 +91,7 @@ Public Class frmVendorsEdit
     End Sub
 
     Private Sub txtCity_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtCity.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtPhoneNo.Select()
         End If
     End Sub
@@ -101,7 +101,7 @@ Public Class frmVendorsEdit
     End Sub
 
     Private Sub txtPhoneNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPhoneNo.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             txtBalAmount.Select()
         End If
     End Sub
@@ -113,7 +113,7 @@ Public Class frmVendorsEdit
     Private Sub txtBalAmount_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtBalAmount.KeyPress
         ' Enter in the balance box saves. This block, the Ctrl+S block and btnSave_Click do the
         ' same steps and must be changed together.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If txtAddress.Text = "" Then
                     txtAddress.Text = "--"

@@ -133,7 +133,7 @@ Partial Public Class frmMain
 
     ''' <summary>
     ''' End stops the process at once without raising further closing events. Because
-    ''' Form1.ShowDialog blocks, the backup window finishes before the program ends.
+    ''' frmBackup.ShowDialog blocks, the backup window finishes before the program ends.
     ''' </summary>
     Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'End the Application.
@@ -143,7 +143,7 @@ Partial Public Class frmMain
                 " " & vbCr & _
                 "Do You Want To Create Backup Of Database?", vbQuestion + vbYesNo, _
                "Close Interface?") = MsgBoxResult.Yes Then
-                Form1.ShowDialog()
+                frmBackup.ShowDialog()
                 End
             Else : End
             End If
@@ -304,7 +304,7 @@ Partial Public Class frmMain
                 " " & vbCr & _
                 "Do You Want To Create Backup Of Database?", vbQuestion + vbYesNo, _
                "Close Interface?") = MsgBoxResult.Yes Then
-                Form1.ShowDialog()
+                frmBackup.ShowDialog()
                 End
             Else : End
             End If
@@ -584,7 +584,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupToolStripMenuItem.Click
-        Form1.ShowDialog()
+        frmBackup.ShowDialog()
     End Sub
 
     ''' <summary>

@@ -151,7 +151,7 @@ Public Class ShellTests
                 LogIn("admin", "secret")
                 Ui.Answer(DialogResult.Yes, DialogResult.Yes)
                 Ui.Post(Sub() Click(MyProject.Forms.frmMain.btnExit))
-                Dim f = Ui.WaitFor(Of Form1)()
+                Dim f = Ui.WaitFor(Of frmBackup)()
                 Ui.Run(Sub() f.txtPath.Text = backup)
                 Ui.Post(Sub() Click(f.btnSave))
                 Thread.Sleep(20000)
@@ -186,7 +186,7 @@ Public Class ShellTests
         Dim file = Path.Combine(Path.GetTempPath(), "brabedex-" & Guid.NewGuid().ToString("N") & ".bak")
 
         Ui.Post(Sub() MyProject.Forms.frmMain.BackupToolStripMenuItem.PerformClick())
-        Dim f = Ui.WaitFor(Of Form1)()
+        Dim f = Ui.WaitFor(Of frmBackup)()
         Ui.Run(Sub()
                    f.txtPath.Text = file
                    Click(f.btnSave)
@@ -217,7 +217,7 @@ Public Class ShellTests
         Restart(Admin)
         LogIn("admin", "secret")
         Ui.Post(Sub() MyProject.Forms.frmMain.BackupToolStripMenuItem.PerformClick())
-        Dim f = Ui.WaitFor(Of Form1)()
+        Dim f = Ui.WaitFor(Of frmBackup)()
         Ui.Run(Sub()
                    f.txtPath.Text = ""
                    Click(f.btnSave)

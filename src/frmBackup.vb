@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 ''' <summary>
 ''' Database backup: BACKUP DATABASE to the chosen file. Opened from Master > Backup and on exit.
 ''' </summary>
-Public Class Form1
+Public Class frmBackup
     Dim conn As New SqlConnection(My.Settings.BriraVex14ConnectionString)
     Dim str As String
 

@@ -27,7 +27,7 @@ Public Class frmPurchaseReturnEdit
             ' Failures only show the message; the form still opens.
             MsgBox(ex.Message)
         Finally
-            If conn.State <> ConnectionState.Closed Then conn.Close()
+            conn.Close()
         End Try
     End Sub
 

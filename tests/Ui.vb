@@ -68,11 +68,11 @@ Public Module Ui
         t.Start()
         ready.Wait()
         uiContext = context
-        Run(Sub()
-                Dim timer As New Windows.Forms.Timer With {.Interval = 50}
-                AddHandler timer.Tick, AddressOf AnswerMessageBoxes
-                timer.Start()
-            End Sub)
+        context.Send(Sub()
+                         Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+                         AddHandler timer.Tick, AddressOf AnswerMessageBoxes
+                         timer.Start()
+                     End Sub, Nothing)
         AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf Shutdown
     End Sub
 
@@ -91,6 +91,7 @@ Public Module Ui
 
     ''' <summary>Runs an action on the UI thread and waits for it; its exception fails the test.</summary>
     Public Sub Run(action As Action)
+        WaitForClosedDialogs()
         Dim err As Exception = Nothing
         uiContext.Send(Sub()
                            Try
@@ -110,11 +111,7 @@ Public Module Ui
 
     ''' <summary>Starts an action on the UI thread without waiting, for one that opens a modal dialog.</summary>
     Public Sub Post(action As Action)
-        ' A dialog closed by the last step is hidden but its ShowDialog has not returned yet: wait for that first.
-        For i As Integer = 1 To 100
-            If Not Run(Function() Application.OpenForms.Cast(Of Form)().Concat(Seen).Any(Function(f) Not f.IsDisposed AndAlso f.Modal AndAlso Not f.Visible)) Then Exit For
-            Thread.Sleep(50)
-        Next
+        WaitForClosedDialogs()
         uiContext.Post(Sub()
                            Try
                                action()
@@ -124,6 +121,17 @@ Public Module Ui
                        End Sub, Nothing)
     End Sub
     Private postError As Exception
+
+    ' A dialog closed by the last step is hidden but its ShowDialog, and the posted action that opened it, have not
+    ' returned yet: wait for that first, or the next action may close a form that the posted one still uses.
+    Private Sub WaitForClosedDialogs()
+        For i As Integer = 1 To 100
+            Dim waiting As Boolean
+            uiContext.Send(Sub() waiting = Application.OpenForms.Cast(Of Form)().Concat(Seen).Any(Function(f) Not f.IsDisposed AndAlso f.Modal AndAlso Not f.Visible), Nothing)
+            If Not waiting Then Exit For
+            Thread.Sleep(50)
+        Next
+    End Sub
 
     ''' <summary>A posted action of an earlier test that failed after that test ended (its form closed under it).</summary>
     Public Sub ForgetPostError()

@@ -29,7 +29,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            ' A State of 0 means Closed, so an already open connection is reused.
+            ' An already open connection is reused.
             If conn.State = ConnectionState.Closed Then
                 conn.Open()
             End If

@@ -82,7 +82,7 @@ Public Class frmDamageStockAdd
     End Sub
 
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        ' Character 13 is Enter. Item details load only on Enter, not as the user types.
+        ' Item details load only on Enter, not as the user types.
         If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If conn.State = ConnectionState.Closed Then

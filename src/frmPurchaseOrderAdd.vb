@@ -35,7 +35,7 @@ Public Class frmPurchaseOrderAdd
         frmPurchaseOrderAddSelectItem.ShowDialog()
     End Sub
     Private Sub txtItemNo_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
-        ' Key code 13 is Enter. It runs the lookup instead of adding a character.
+        ' Enter runs the lookup instead of adding a character.
         If Asc(e.KeyChar) = Keys.Return Then
             Try
                 If conn.State = ConnectionState.Closed Then

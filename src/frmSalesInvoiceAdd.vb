@@ -57,7 +57,6 @@ Public Class frmSalesInvoiceAdd
     ''' saved.
     ''' </summary>
     Private Sub txtPurchaseQty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPurchaseQty.KeyPress
-        ' Character 13 is Enter.
         If Asc(e.KeyChar) = Keys.Return Then
             Try
 

@@ -79,7 +79,7 @@ Public Class frmVendorsEdit
     End Sub
 
     Private Sub txtVendorName_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtVendorName.KeyPress
-        ' Character 13 is Enter. Enter moves Name to Address, City to Phone and Phone to Balance.
+        ' Enter moves Name to Address, City to Phone and Phone to Balance.
         ' Address has no Enter handler, so the chain resumes at City.
         If Asc(e.KeyChar) = Keys.Return Then
             txtAddress.Select()

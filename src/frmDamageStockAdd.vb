@@ -120,8 +120,9 @@ Public Class frmDamageStockAdd
     Private Sub txtDamageQty_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDamageQty.TextChanged
         Try
             ' Val reads only the leading number and yields 0 for text that is not numeric, so
-            ' "12abc" counts as 12.
-            If Val(txtDamageQty.Text) > Val(txtQtyAvailable.Text) Then
+            ' "12abc" counts as 12. A row clicked for Remove (which enables btnRemove first) loads
+            ' a quantity that goes back to stock, so it is not held to what is left.
+            If btnRemove.Enabled = False And Val(txtDamageQty.Text) > Val(txtQtyAvailable.Text) Then
                 MsgBox("Damage Qty Cannot BE More Than Qty Available!", MsgBoxStyle.Critical)
                 ' Clear raises this handler again with empty text. Val gives 0, so QtyLeft resets
                 ' to the full quantity available.
@@ -255,11 +256,14 @@ Public Class frmDamageStockAdd
                 cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
                 cmd.ExecuteNonQuery()
 
-                ' This removes every DamageStockItem row with this adjustment id and item number.
-                str = "Delete from DamageStockItem Where ItemAdjustmentId=@AdjustmentId and ItemNo=@ItemNo"
+                ' This removes one DamageStockItem row like the clicked line, so an item listed twice
+                ' keeps its other line.
+                str = "Delete Top (1) from DamageStockItem Where ItemAdjustmentId=@AdjustmentId and ItemNo=@ItemNo and BatchNo=@BatchNo and DamageQty=@DamageQty"
                 Dim cmd1 As New SqlCommand(str, conn)
                 cmd1.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd1.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmd1.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
+                cmd1.Parameters.AddWithValue("@DamageQty", txtDamageQty.Text)
                 cmd1.ExecuteNonQuery()
                 ' txtAmount holds the amount copied from the clicked grid row.
                 txtTotalAmount.Text = Val(txtTotalAmount.Text) - Val(txtAmount.Text)

@@ -244,10 +244,12 @@ Public Class frmDamageStockEdit_Admin
                 ''End of Update Code
 
                 'DELETE THE ITEM NO FROM DB ISSUANCE
-                str = "Delete from DamageStockItem Where ItemAdjustmentId=@AdjustmentId and ItemNo=@ItemNo"
+                str = "Delete Top (1) from DamageStockItem Where ItemAdjustmentId=@AdjustmentId and ItemNo=@ItemNo and BatchNo=@BatchNo and DamageQty=@DamageQty"
                 Dim cmd As New SqlCommand(str, conn)
                 cmd.Parameters.AddWithValue("@AdjustmentId", txtAdjustmentId.Text)
                 cmd.Parameters.AddWithValue("@ItemNo", txtItemNo.Text)
+                cmd.Parameters.AddWithValue("@BatchNo", txtBatchNo.Text)
+                cmd.Parameters.AddWithValue("@DamageQty", txtDamageQty.Text)
                 cmd.ExecuteNonQuery()
 
                 ' txtAmount holds the row amount loaded by the grid click. For example, a total of

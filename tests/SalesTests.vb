@@ -459,6 +459,43 @@ Public Class SalesTests
         Assert.Equal({"20", "120"}, Stock("S1"))
     End Sub
 
+    ''' <summary>An item listed three times: Remove takes back one line, even one above what is left, here and in the administrator's edit.</summary>
+    <Fact>
+    Public Sub DamageStockRemovesOneLineOfAnItemListedTwice()
+        Start("DamageStock", "DamageStockId", "DamageStockItem")
+        Dim list = Ui.Run(Function()
+                              ShowList(MyProject.Forms.frmDamageStock)
+                              Return MyProject.Forms.frmDamageStock
+                          End Function)
+        Ui.Post(Sub() Click(list.ToolStripButton3))
+        Dim f = Dialog(Of frmDamageStockAdd)()
+        Ui.Run(Sub()
+                   For Each qty In {"12", "3", "1"}
+                       f.txtItemNo.Text = "1002"
+                       Enter(f.txtItemNo)
+                       f.txtDamageQty.Text = qty
+                       Click(f.btnAdd)
+                   Next
+                   Pick(f.dgrdItems, 3, "12")
+                   Click(f.btnRemove)
+                   Click(f.btnSave)
+               End Sub)
+        Assert.Equal({"16", "96"}, Stock("S1"))
+        Assert.Equal(2, Db.Query("Select * From DamageStockItem").Rows.Count)
+        Ui.Post(Sub() Pick(list.dgrdItems, 0, "10001", True))
+        Dim a = Dialog(Of frmDamageStockEdit_Admin)()
+        Ui.Run(Sub()
+                   Pick(a.dgrdItems, 4, "1")
+                   Click(a.btnRemove)
+                   Click(a.btnSave)
+                   list.Close()
+               End Sub)
+        Assert.Equal({"17", "102"}, Stock("S1"))
+        Assert.Equal({"3", "18"}, Cells("Select * From DamageStockItem", "DamageQty", "Amount"))
+        Assert.Equal({"18"}, Cells("Select * From DamageStock", "TotalAmount"))
+        Assert.Equal(1, Db.Query("Select * From DamageStockItem").Rows.Count)
+    End Sub
+
     <Fact>
     Public Sub PrescriptionForAPatientByADoctorIsSavedViewedEditedAndDeleted()
         Start("Doctor", "Patient", "Prescription", "PrescriptionId", "Prescription_Item")

@@ -87,6 +87,7 @@ Module Program
     Private ReadOnly Tokens As New Regex("'(?:[^']|'')*'|\[[^\]]*\]|@\w+|\w+|\s+|.", RegexOptions.Singleline)
     Private ReadOnly SetRx As New Regex("^\s*SET\s+\w+(\s*,\s*\w+)*\s+(ON|OFF)\b\s*", RegexOptions.IgnoreCase)
     Private ReadOnly UseRx As New Regex("^\s*USE\s+\S+\s*$", RegexOptions.IgnoreCase)
+    Private ReadOnly DeleteTopRx As New Regex("^\s*DELETE\s+TOP\s*\(\s*(\d+)\s*\)\s+FROM\s+(\w+)\s+WHERE\s+(.*)$", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
     Private ReadOnly DiskRx As New Regex("^\s*(BACKUP|RESTORE)\s+DATABASE\s+\S+\s+(TO|FROM)\s+DISK\s*=\s*(N?'((?:[^']|'')*)'|(@\w+))", RegexOptions.IgnoreCase)
 
     ' Runs a batch (or the statement of an sp_executesql call) and writes its token stream.
@@ -104,7 +105,8 @@ Module Program
                 ElseIf stmt.Trim() = "" OrElse UseRx.IsMatch(stmt) Then
                     w.Done(doneTok, 1, 0, 0)
                 Else
-                    RunSqlite(stmt, prms, w, doneTok)
+                    ' DELETE TOP (n) FROM t WHERE c: the first n rows that c finds, by rowid.
+                    RunSqlite(DeleteTopRx.Replace(stmt, "DELETE FROM $2 WHERE rowid IN (SELECT rowid FROM $2 WHERE $3 LIMIT $1)"), prms, w, doneTok)
                 End If
             Next
             If inProc Then

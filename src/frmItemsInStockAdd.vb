@@ -376,6 +376,12 @@ Public Class frmItemsInStockAdd
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
+            ' The batch boxes are empty once a batch is listed, so only the item's own fields are
+            ' required here; the item number comes from the medicine name.
+            If cmbItemTypes.Text = "" Or txtMEdicineName.Text = "" Or txtItemNo.Text = "" Then
+                MsgBox("Please Enter Item Type And Medicine Name.", MsgBoxStyle.Critical)
+                Exit Sub
+            End If
             ' Manufacturer may be left unselected; "--" is stored in its place.
             If cmbManufacturer.Text = "" Then
                 cmbManufacturer.Text = "--"

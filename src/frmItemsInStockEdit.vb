@@ -402,7 +402,7 @@ Public Class frmItemsInStockEdit
 
     ''' <summary>
     ''' On Enter, loads the item and its batches. If no item matches, or a read column is null, the
-    ''' error is swallowed. Fields assigned before that point keep their new values.
+    ''' error is shown. Fields assigned before that point keep their new values.
     ''' </summary>
     Private Sub txtItemNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtItemNo.KeyPress
         Try
@@ -446,7 +446,7 @@ Public Class frmItemsInStockEdit
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub

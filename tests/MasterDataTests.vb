@@ -127,11 +127,17 @@ Public Class MasterDataTests
                      Rows("Select ItemNo, ItemName, BatchNo, CostPrice, SellingPrice, Qty, StockValue from SubItems"))
         Ui.Run(Sub() f.txtFullName.Text = "COUGH")
         Assert.Equal({"COUGHRUP"}, Cells(f.dgrdItems, 0))
+        Ui.TakeMessages()
         InDialog(Of frmItemsInStockEdit)(Sub() Raise(f.dgrdItems, "OnDoubleClick"), Sub(d)
+                                                                                        d.txtItemNo.Text = "NOSUCH"
+                                                                                        PressEnter(d.txtItemNo)
+                                                                                        d.txtItemNo.Text = "COUGHRUP"
+                                                                                        PressEnter(d.txtItemNo)
                                                                                         ClickRow(d.dgrdItems, 0)
                                                                                         d.txtMEdicineName.Text = "COUGH SYRUP"
                                                                                         Raise(d.btnSave, "OnClick")
                                                                                     End Sub)
+        Assert.Contains("There is no row at position 0.", Ui.TakeMessages())
         Ui.Run(Sub()
                    f.ToolStripButton1.PerformClick()
                    ClickRow(f.dgrdItems, 0)
@@ -240,7 +246,7 @@ Public Class MasterDataTests
     End Sub
 
     <Fact>
-    Public Sub ItemBatchRefusesAnEmptyQuantity()
+    Public Sub ItemBatchRefusesAnEmptyQuantityAndItemAnEmptyType()
         Db.Clear("Items", "SubItems")
         Dim f = Open(Function() MyProject.Forms.frmItemsInStock)
         Ui.TakeMessages()
@@ -249,11 +255,15 @@ Public Class MasterDataTests
                                                                                      d.txtBatchNo.Text = "A1"
                                                                                      PressEnter(d.txtQtyAvailable)
                                                                                      Assert.Equal(Color.Silver, d.txtQtyAvailable.BackColor)
+                                                                                     Raise(d.btnSave, "OnClick")
                                                                                      d.Close()
                                                                                      f.Close()
                                                                                  End Sub)
-        Assert.Contains("Highlighted", Ui.TakeMessages().Single())
+        Dim m = Ui.TakeMessages()
+        Assert.Contains("Highlighted", m(0))
+        Assert.Equal("Please Enter Item Type And Medicine Name.", m.Last())
         Assert.Equal(0, Db.Query("Select * from SubItems").Rows.Count)
+        Assert.Equal(0, Db.Query("Select * from Items").Rows.Count)
     End Sub
 
     <Fact>

@@ -180,6 +180,8 @@ Partial Public Class frmMain
             Counter = 0
             PerPixelAlphaForm.Hide()
             Timer2.Enabled = True
+            ' Detaching first leaves this handler attached once, however often the pointer moves.
+            RemoveHandler Application.Idle, AddressOf Me.frmMain_Idle
             AddHandler Application.Idle, AddressOf Me.frmMain_Idle
 
             MposL = Cursor.Position.X

@@ -38,6 +38,13 @@ Public Class ShellTests
                End Sub)
     End Sub
 
+    ''' <summary>How often the main window's idle handler is attached (Mono keeps Application.Idle on its X11 driver).</summary>
+    Private Shared Function IdleHandlersOfMain() As Integer
+        Dim driver = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI").GetField("driver", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).GetValue(Nothing)
+        Dim idle = CType(driver.GetType().GetField("Idle", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(driver), [Delegate])
+        Return idle.GetInvocationList().Count(Function(h) h.Target Is MyProject.Forms.frmMain)
+    End Function
+
     Private Shared Function Visible(f As Func(Of Form)) As Boolean
         Return Ui.Run(Function() f().Visible)
     End Function
@@ -130,6 +137,11 @@ Public Class ShellTests
         Assert.True(Visible(Function() MyProject.Forms.frmMain), "log in again")
         Assert.Equal("Bob Baker (User)", Ui.Run(Function() MyProject.Forms.frmQuickLaunch.lblUserName.Text))
         Assert.Equal("User", Ui.Run(Function() MyProject.Forms.frmMain.txtdesig.Text))
+        For Each x In {1, 0, 1, 0}
+            Ui.Run(Sub() Cursor.Position = New Point(x, Screen.PrimaryScreen.Bounds.Height - 1))
+            Ui.Pump(1200)
+        Next
+        Assert.Equal(1, Ui.Run(Function() IdleHandlersOfMain()))
 
         ' 30 minutes without a key or a mouse movement: one tick short of it, then the timer's own tick.
         Ui.Run(Sub() GetType(frmMain).GetField("Counter", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(MyProject.Forms.frmMain, 1799))

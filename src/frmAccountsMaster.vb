@@ -126,7 +126,7 @@ Public Class frmAccountsMaster
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
             Dim rowid As Integer
-            ' Any exception here, such as no current row, is ignored and no edit dialog opens.
+            ' Any exception here, such as no current row, is shown and no edit dialog opens.
             rowid = dgrdItems.CurrentRow.Index
             frmAccountsMasterEdit.txtAccountNo.Text = dgrdItems.Item(0, rowid).Value
             frmAccountsMasterEdit.txtAccountName.Text = dgrdItems.Item(1, rowid).Value

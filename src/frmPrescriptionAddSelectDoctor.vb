@@ -158,7 +158,7 @@ Public Class frmPrescriptionAddSelectDoctor
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' On an empty grid CurrentRow is Nothing. The exception is swallowed and the form
+            ' On an empty grid CurrentRow is Nothing. The exception is shown and the form
             ' stays open.
             Dim xrow As Integer = dgrdItems.CurrentRow.Index
 

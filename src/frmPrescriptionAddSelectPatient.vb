@@ -150,7 +150,7 @@ Public Class frmPrescriptionAddSelectPatient
 
     Private Sub dgrdItems_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgrdItems.DoubleClick
         Try
-            ' CurrentRow is Nothing on an empty grid; the exception is swallowed and the form
+            ' CurrentRow is Nothing on an empty grid; the exception is shown and the form
             ' stays open.
             Dim i As Integer = dgrdItems.CurrentRow.Index
             ' Indexes 0 and 2 follow the designer column order, PatientNo then FullName;

@@ -257,7 +257,7 @@ Public Class frmSalesInvoice
             frmSalesInvoiceEdit.txtTotalAmount.Text = dgrdItems.Item(11, x).Value
             frmSalesInvoiceEdit.txtAmountReceived.Text = dgrdItems.Item(12, x).Value
             frmSalesInvoiceEdit.txtChangeReturn.Text = dgrdItems.Item(13, x).Value
-            ' Any error above, including having no current row, is swallowed and the edit form
+            ' Any error above, including having no current row, is shown and the edit form
             ' does not open.
             frmSalesInvoiceEdit.ShowDialog()
         Catch ex As Exception

@@ -133,7 +133,8 @@ Public Class ReportTests
 
     <Fact>
     Public Sub NewItemShowsAndStoresABarcodeThatReadsBack()
-        Db.Clear("Items")
+        Db.Clear("Items", "ItemTypes")
+        Db.Exec("Insert Into ItemTypes Values ('10001','Tablet','--')")
         Ui.Run(Sub()
                    MyProject.Forms.frmItemsInStock.MdiParent = MyProject.Forms.frmMain
                    MyProject.Forms.frmItemsInStock.Show()
@@ -141,6 +142,7 @@ Public Class ReportTests
         Ui.Post(Sub() MyProject.Forms.frmItemsInStock.ToolStripButton3.PerformClick())
         Dim add = Ui.WaitFor(Of frmItemsInStockAdd)()
         Dim shown = Ui.Run(Function()
+                               add.cmbItemTypes.SelectedIndex = 0
                                add.txtMEdicineName.Text = "PARACETAMOL"
                                Application.DoEvents()
                                Dim bmp As New Bitmap(add.BarCodeControl1.Width, add.BarCodeControl1.Height)

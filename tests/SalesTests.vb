@@ -461,7 +461,7 @@ Public Class SalesTests
 
     ''' <summary>An item listed three times: Remove takes back one line, even one above what is left, here and in the administrator's edit.</summary>
     <Fact>
-    Public Sub DamageStockRemovesOneLineOfAnItemListedTwice()
+    Public Sub DamageStockRemovesOneLineOfAnItemListedThrice()
         Start("DamageStock", "DamageStockId", "DamageStockItem")
         Dim list = Ui.Run(Function()
                               ShowList(MyProject.Forms.frmDamageStock)
